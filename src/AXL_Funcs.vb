@@ -1,0 +1,453 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports System.Security.Cryptography.X509Certificates
+
+
+Module AXL_Funcs
+#Region " DATA DECLARATIONS "
+
+    Dim axl As New Cisco_AXL.AXLAPIService
+
+    Public Const strErrorOccuredC As String = "<div class=""norecords"">An error occured - please see log</div>"
+
+#End Region
+
+#Region " AXL INITIALIZATION and GENERAL "
+    '###################################################################################################################################################################################
+    Function IsIpAddressValid(ByVal Address As String) As Boolean
+        Dim valid As Boolean = True
+        Return valid
+    End Function
+    '###################################################################################################################################################################################
+    Sub AXL_Init(ByVal CCM_IP As String, ByVal user As String, ByVal pswd As String)
+    End Sub
+#End Region
+
+#Region " GET VERSION "
+    '###################################################################################################################################################################################
+    Sub GetCCMVersion(ByRef err As String, ByRef CCMVersion As String)
+    End Sub
+
+    Sub TestCCMVersion(ByRef err As String, ByRef msg As String, ByRef CCMVersion As String, ByRef TestPassed As Boolean)
+    End Sub
+#End Region
+
+#Region " GET PHONES "
+    '###################################################################################################################################################################################
+    Sub GetPhones(ByRef err As String, ByRef PhoneAllInfo() As CPhoneAllInfo, ByVal licensed As String)
+    End Sub
+#End Region
+
+#Region " GET SQL CMDS AS ARRAY "
+    Sub GetSqlcmdArr(ByVal SQLcmd As String, ByRef arr(,) As String, ByRef h As Hashtable, ByRef err As String)
+    End Sub
+    '###################################################################################################################################################################################
+    Function ArrDisplay(ByRef arr(,) As String, ByVal h As Hashtable) As String
+        Return ""
+    End Function
+#End Region
+
+#Region " GET SQL CMDS AS ONE STRING "
+    Sub GetSqlcmdList(ByVal SQLcmd As String, ByVal param As String, ByRef list As String, ByRef err As String)
+    End Sub
+
+    Sub GetSqlcmdDoubleList(ByVal SQLcmd As String, ByVal param1 As String, ByVal param2 As String, ByVal separator As String, ByRef list As String, ByRef err As String)
+    End Sub
+
+    '###################################################################################################################################################################################
+    Sub GetSqlcmdDNandPartitionList(ByVal SQLcmd As String, ByVal param1 As String, ByVal param2 As String, ByVal separator As String, ByRef list As String, ByRef err As String)
+    End Sub
+#End Region
+
+#Region " GET SQL ONE STRING OR TWO STRINGS "
+    Sub GetSqlSingleVal(ByVal SQLcmd As String, ByRef val As String, ByRef err As String)
+    End Sub
+
+    Sub GetSqlDoubleVal(ByVal SQLcmd As String, ByRef val1 As String, ByRef val2 As String, ByRef err As String)
+    End Sub
+#End Region
+
+#Region " LISTS - SYS. CONFIG. "
+
+    Sub L_CUCM_Server(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+    '###################################################################################################################################################################################
+    Sub L_CUCM_CiscoUnifiedCM(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+    '###################################################################################################################################################################################
+    Sub L_CUCM_CiscoUnifiedCMGroup(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+
+    Sub L_CUCM_PhoneNTPReference(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+
+    Sub L_CUCM_DateTimeGroup(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+
+    Sub L_CUCM_PresenceGroup(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+
+    Function GetRegionbyUUID(ByVal axl As Cisco_AXL.AXLAPIService, ByVal uuid As String) As Cisco_AXL.XRegion
+        Return Nothing
+    End Function
+
+    Sub L_CUCM_Region(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+
+    Sub L_CUCM_DevicePool(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+    '###################################################################################################################################################################################
+    Sub L_CUCM_DeviceMobilityGroup(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+
+    Sub L_CUCM_DeviceMobilityInfo(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+
+    Sub L_CUCM_DHCPServer(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+    '###################################################################################################################################################################################
+    Sub L_CUCM_DHCPSubnet(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+
+    Sub L_CUCM_LDAPSystem(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings, ByRef SyncEnabled As Boolean)
+    End Sub
+    '###################################################################################################################################################################################
+    Sub L_CUCM_LDAPDirectory(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+    '###################################################################################################################################################################################
+    Sub L_CUCM_LDAPAuthentication(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+    '###################################################################################################################################################################################
+
+
+    Sub L_CUCM_Location(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+    '###################################################################################################################################################################################
+    Sub L_CUCM_PhysicalLocation(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+
+    Sub L_CUCM_SRST(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+
+    Sub L_CUCM_MLPPDomain(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+
+    '###################################################################################################################################################################################
+    Sub L_CUCM_EnterpriseParameters(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+
+    Sub L_CUCM_ServiceParameters(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+
+#End Region
+
+#Region " LISTS -  SECURITY "
+
+    Sub L_CUCM_PhoneSecurityProfile(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+    '###################################################################################################################################################################################
+    Sub L_CUCM_SIPTrunkSecurityProfile(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+#End Region
+
+#Region " LISTS - SERVICE "
+    '###################################################################################################################################################################################
+    Sub L_CUCM_ApplicationServer(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+
+    Sub L_CUCM_LicenseUnitReport(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+
+#End Region
+
+#Region " LISTS - CALL ROUTING - CLASS OF CONTROL "
+    '###################################################################################################################################################################################
+    Sub L_CUCM_AARGroup(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+    '###################################################################################################################################################################################
+    Sub L_CUCM_ApplicationDialRules(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+
+    Sub L_CUCM_DirectoryLookupDialRules(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+
+    Sub L_CUCM_SIPDialRules(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+
+    '###################################################################################################################################################################################
+
+#End Region
+
+#Region " LISTS - CALL ROUTING - ROUTE PLAN "
+
+    Sub L_CUCM_RouteFilter(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+    '###################################################################################################################################################################################
+    Sub L_CUCM_RouteList_RouteGroup(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+
+    Sub MemberPortList(ByVal SQLcmd As String, ByRef list As String, ByRef err As String)
+    End Sub
+
+    Sub L_CUCM_RoutePattern(ByRef err As String, ByRef HTMLstr As String, ByRef HTMLshort As String, ByRef settings As CobjSettings)
+    End Sub
+    '###################################################################################################################################################################################
+    Sub L_CUCM_HP_HL_LG(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+
+    Sub L_CUCM_HuntPilot(ByRef err As String, ByRef HTMLstr As String, ByRef HTMLshort As String, ByRef settings As CobjSettings)
+    End Sub
+    '###################################################################################################################################################################################
+    Sub L_CUCM_SIPRoutePattern(ByRef err As String, ByRef HTMLstr As String, ByRef HTMLshort As String, ByRef settings As CobjSettings)
+    End Sub
+    '###################################################################################################################################################################################
+    Sub L_CUCM_TimeScheduleAndPeriod(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+    '###################################################################################################################################################################################
+    Sub L_CUCM_Partition(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+    '###################################################################################################################################################################################
+    Sub L_CUCM_CallingSearchSpace(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+    '###################################################################################################################################################################################
+    Sub L_CUCM_IntercomRoutePartition(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+
+    Sub L_CUCM_IntercomCallingSearchSpace(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+    End Sub
+
+    Sub L_CUCM_IntercomDirectoryNumber(ByRef err As String, ByRef HTMLdetail As String, ByRef HTMLshort As String, ByRef settings As CobjSettings)
+    End Sub
+	'###################################################################################################################################################################################
+	Sub L_CUCM_IntercomTranslationPattern(ByRef err As String, ByRef HTMLstr As String, ByRef HTMLshort As String, ByRef settings As CobjSettings)
+	End Sub
+
+	'###################################################################################################################################################################################
+	Sub L_CUCM_ClientMatterCodes(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+	'###################################################################################################################################################################################
+	Sub L_CUCM_ForcedAuthorizationCodes(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+
+	Sub L_CUCM_TranslationPattern(ByRef err As String, ByRef HTMLstr As String, ByRef HTMLshort As String, ByRef settings As CobjSettings)
+	End Sub
+
+	Sub L_CUCM_CallPark(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+
+	Sub L_CUCM_DirectedCallPark(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+	'###################################################################################################################################################################################
+	Sub L_CUCM_CallPickupGroup(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+
+	Sub L_CUCM_DirectoryNumber(ByRef err As String, ByRef HTMLdetail As String, ByRef HTMLshort As String, ByRef settings As CobjSettings)
+	End Sub
+	'###################################################################################################################################################################################
+	Sub L_CUCM_MeetMeNumberPattern(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+	'###################################################################################################################################################################################
+	Sub L_CUCM_RoutePlanReport(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+	'###################################################################################################################################################################################
+	Sub L_CUCM_TransformationPattern(ByRef err As String, ByRef HTMLstr As String, ByRef HTMLshort As String, ByRef settings As CobjSettings)
+	End Sub
+
+
+#End Region
+
+#Region " LISTS - MEDIA RESOURCES "
+
+	Sub L_CUCM_MobilityConfiguration(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+	'###################################################################################################################################################################################
+	Sub L_CUCM_Annunciator(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+
+	Sub L_CUCM_ConferenceBridge(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+	'###################################################################################################################################################################################
+	Sub L_CUCM_MediaTerminationPoint(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+	'###################################################################################################################################################################################
+
+	Sub L_CUCM_MoHSources(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+
+	Sub L_CUCM_MoHServers(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+	'###################################################################################################################################################################################
+	Sub L_CUCM_Transcoder(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+	'###################################################################################################################################################################################
+	Sub L_CUCM_MediaResourceGroupsLists(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+#End Region
+
+#Region " LISTS - VOICE MAIL "
+	'###################################################################################################################################################################################
+	Sub L_CUCM_MobileVoiceAccess(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+	'###################################################################################################################################################################################
+	Sub L_CUCM_CiscoVoiceMailPort(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+
+	Sub L_CUCM_VoiceMailPilot_Profiles(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+	'###################################################################################################################################################################################
+	Sub L_CUCM_MWI(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+	'###################################################################################################################################################################################
+#End Region
+
+#Region " LISTS - DEVICE - GATEWAYS "
+
+	Sub L_CUCM_CTIRoutePoint(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+	'###################################################################################################################################################################################
+	Sub L_CUCM_Gatekeeper(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+	Sub L_CUCM_Gateway_MGCP(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+	'###################################################################################################################################################################################
+	Sub L_CUCM_Gateway_H323(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+	'###################################################################################################################################################################################
+	Sub L_CUCM_Gateway_Analog(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+
+#End Region
+
+#Region " LISTS - DEVICE - PHONE "
+	Sub ListPhonesDetail_HTML(ByRef err As String, ByRef D_HTMLstr As String, ByRef S_HTMLstr As String, ByRef CSVfilename As String)
+	End Sub
+
+
+	Sub L_CUCM_Phone(ByRef err As String, ByRef Titles As ArrayList, ByRef HTMLtables As ArrayList, ByRef PhoneCounters As ArrayList, ByRef settings As CobjSettings)
+	End Sub
+#End Region 'phones
+
+#Region " LISTS - DEVICE - TRUNK "
+	Sub L_CUCM_Trunk(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+
+
+	Sub L_CUCM_RemoteDestination(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+
+#End Region 'trunk
+
+
+#Region " LISTS - DEVICE - SETTIGS "
+
+	Sub L_CUCM_DeviceDefaults(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+	'###################################################################################################################################################################################
+	Sub L_CUCM_FirmwareLoadInformation(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+#End Region
+
+#Region " LISTS - DEVICE SETTING - PHONE "
+
+	Sub L_CUCM_DefaultDeviceProfile(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+
+	Sub L_CUCM_DeviceProfile(ByRef err As String, ByRef Titles As ArrayList, ByRef HTMLtables As ArrayList, ByRef PhoneCounters As ArrayList, ByRef settings As CobjSettings)
+	End Sub
+
+
+	Sub L_CUCM_PhoneButtonTemplate(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+	'###################################################################################################################################################################################
+	Sub L_CUCM_SoftkeyTemplate(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+
+	Sub L_CUCM_PhoneServices(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+	'###################################################################################################################################################################################
+	Sub L_CUCM_SIPProfile(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+#End Region
+
+#Region " LISTS - DEVICE SETTINGS - DEVICE SETTINGS "
+	Sub L_CUCM_CommonDeviceConfiguration(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+	'###################################################################################################################################################################################
+	Sub L_CUCM_AccessList(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+#End Region
+
+
+#Region " LISTS - USER - DEVICES "
+
+
+	'###################################################################################################################################################################################
+	Sub L_CUCM_CommonPhoneProfile(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+	'###################################################################################################################################################################################
+	Sub L_CUCM_RemoteDestinationProfile(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+#End Region
+
+#Region " LISTS - USER - SETTINGS "
+	'###################################################################################################################################################################################
+	Sub L_CUCM_RecordingProfile(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+#End Region
+
+#Region " LISTS - USER - CApF "
+	'###################################################################################################################################################################################
+	Sub L_CUCM_AC_PilotPoint(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+#End Region
+
+#Region " LISTS - USER - CApF - AC PHONE PROFILE "
+	'###################################################################################################################################################################################
+	Sub L_CUCM_ACUser(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+#End Region
+
+#Region " LISTS - USER_MGT - PARAMETERS- CREDENTIAL POLICY"
+	Sub L_CUCM_CredentialPolicyDefault(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+
+	'###################################################################################################################################################################################
+	Sub L_CUCM_CredentialPolicy(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+#End Region
+
+#Region "LISTS - USER_MGT - USERS - APPLICATION USER"
+	Sub L_CUCM_ApplicationUser(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+#End Region
+
+#Region "LISTS  - USER_MGT - USERS - END USER"
+	Sub L_CUCM_EndUser(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+#End Region
+
+#Region "LISTS  - USER_MGT - USER GROUPS - ROLE"
+	Sub L_CUCM_Role(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+
+	Sub L_CUCM_UserGroup(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+#End Region
+
+#Region "LISTS  - USER_MGT - USER GROUPS - ROLE"
+	Sub L_CUCM_ApplicationUserCAPFProfile(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+
+	Sub L_CUCM_EndUserCAPFProfile(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+
+
+#End Region
+
+#Region "LISTS  - BULK_ADMIN - UPDATE PHONES - SIP REALM"
+	Sub L_CUCM_SIPRealm(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+	End Sub
+#End Region
+
+
+End Module
