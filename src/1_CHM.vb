@@ -206,3 +206,87 @@ Public Class CTable
         isTableClosed = True
     End Sub
 End Class
+
+''' <summary>
+''' HTML writer behind CTable and CSimpleTable: every call appends to the text that html returns.
+''' </summary>
+Public Class Cdoc
+    Private sb As New StringBuilder
+    Public maxTHcols As Integer
+    Private THcols As Integer
+
+    Public Property html() As String
+        Get
+            Return sb.ToString
+        End Get
+        Set(ByVal Value As String)
+            sb = New StringBuilder(Value)
+        End Set
+    End Property
+
+    Private Shared Function WidthAttr(ByVal width As Integer) As String
+        If width > 0 Then Return " width=""" & width & """"
+        Return ""
+    End Function
+
+    Public Sub openTABLE(Optional ByVal cssClass As String = "report", Optional ByVal border As Integer = 1, Optional ByVal width As Integer = -1)
+        sb.Append("<table class=""" & cssClass & """ border=""" & border & """" & WidthAttr(width) & ">" & vbCrLf)
+    End Sub
+    Public Sub openCAPTION(ByVal caption As String)
+        sb.Append("<caption>" & caption & "</caption>" & vbCrLf)
+    End Sub
+    Public Sub openTR_TH(Optional ByVal cssClass As String = "", Optional ByVal align As String = "", Optional ByVal TOCtitle As String = "")
+        THcols = 0
+        sb.Append("<tr" & IIf(cssClass = "", "", " class=""" & cssClass & """") & IIf(align = "", "", " align=""" & align & """") & ">")
+        If TOCtitle <> "" Then sb.Append("<a name=""" & TOCtitle & """></a>")
+    End Sub
+    Public Sub openTR_TD(Optional ByVal cssClass As String = "", Optional ByVal align As String = "", Optional ByVal valign As String = "top")
+        sb.Append("<tr" & IIf(cssClass = "", "", " class=""" & cssClass & """") & IIf(align = "", "", " align=""" & align & """") & " valign=""" & valign & """>")
+    End Sub
+    Public Sub writeTH(ByVal val As String, Optional ByVal width As Integer = -1)
+        writeTHco(val, width, 1)
+    End Sub
+    Public Sub writeTHco(ByVal val As String, ByVal width As Integer, ByVal colspan As Integer)
+        sb.Append("<th" & WidthAttr(width) & IIf(colspan > 1, " colspan=""" & colspan & """", "") & ">" & val & "</th>")
+        THcols += colspan
+        If THcols > maxTHcols Then maxTHcols = THcols
+    End Sub
+    Public Sub writeTD(ByVal val As String, Optional ByVal width As Integer = -1)
+        writeTDco(val, width, 1)
+    End Sub
+    Public Sub writeTDco(ByVal val As String, ByVal width As Integer, ByVal colspan As Integer)
+        sb.Append("<td" & WidthAttr(width) & IIf(colspan > 1, " colspan=""" & colspan & """", "") & ">" & val & "</td>")
+    End Sub
+    Public Sub closeTR()
+        sb.Append("</tr>" & vbCrLf)
+    End Sub
+    Public Sub closeTABLE()
+        sb.Append("</table>" & vbCrLf)
+    End Sub
+    ''' <summary>
+    ''' One header row of groups; each entry is "title" or "title:columns it spans".
+    ''' </summary>
+    Public Sub writeHeaderGroups(ByVal cssClass As String, ByVal groups() As String)
+        openTR_TH(cssClass)
+        For Each g As String In groups
+            Dim p() As String = g.Split(":"c)
+            writeTHco(p(0), -1, IIf(p.Length > 1, Val(p(p.Length - 1)), 1))
+        Next
+        closeTR()
+    End Sub
+    Public Sub writeLn(ByVal text As String, Optional ByVal cssClass As String = "")
+        sb.Append("<div class=""" & cssClass & """>" & text & "</div>" & vbCrLf)
+    End Sub
+End Class
+
+''' <summary>
+''' The HTML report file.
+''' </summary>
+Public Class CHTMLfile
+End Class
+
+''' <summary>
+''' The HTML Help project of the report, compiled into a .chm.
+''' </summary>
+Public Class CHM_file
+End Class

@@ -25,10 +25,10 @@ Public Class CPhoneAllInfo
         ' be set on both phones.
         If Sort_ByModel = True Then
 
-            If Me.PhoneInfo.Model > other.PhoneInfo.Model Then
+            If Me.PhoneInfo.Model_Number > other.PhoneInfo.Model_Number Then
                 Return Sort_Value
             End If
-            If Me.PhoneInfo.Model < other.PhoneInfo.Model Then
+            If Me.PhoneInfo.Model_Number < other.PhoneInfo.Model_Number Then
                 Return -Sort_Value
             End If
         End If

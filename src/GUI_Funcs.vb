@@ -43,3 +43,9 @@ Module GUI_Funcs
         Form1.RTB_Logging.Clear()
     End Sub
 End Module
+
+Module GUI
+    Public Sub ErrMsg(ByVal str As String)
+        MsgBox(str, MsgBoxStyle.Critical)
+    End Sub
+End Module

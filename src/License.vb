@@ -24,7 +24,7 @@ Partial Public Class License
 	Private Sub New()
 	End Sub
 
-	Public Shared Event InvalidateLicenseEvent As InvalidateLicenseEventHandler
+	Private Shared InvalidateLicenseEventEvent As InvalidateLicenseEventHandler
 
 	''' <summary>
 	''' Invalidates the license file, you will have to call an activation.
@@ -37,7 +37,7 @@ Partial Public Class License
 		Return ""
 	End Function
 
-	Public Shared Event CheckConfirmationCodeEvent As CheckConfirmationCodeEventHandler
+	Private Shared CheckConfirmationCodeEventEvent As CheckConfirmationCodeEventHandler
 
 	''' <summary>
 	''' Checks the confirmation identification given by a support representative.
@@ -62,7 +62,7 @@ Partial Public Class License
 		RaiseEvent LoadLicenseEvent(license)
 	End Sub
 
-	Public Shared Event ReactivateLicenseEvent As ReactivateLicenseEventHandler
+	Private Shared ReactivateLicenseEventEvent As ReactivateLicenseEventHandler
 
 	''' <summary>
 	''' Reactivates the evaluation of the software.
@@ -240,5 +240,9 @@ Partial Public Class License
 	Public Delegate Function CheckConfirmationCodeEventHandler(ByVal harwareID As String, ByVal confirmationCode As String) As Boolean
 
 	Public Delegate Function InvalidateLicenseEventHandler() As String
+
+	Public Delegate Sub LoadLicenseEventHandler(ByVal license() As Byte)
+
+	Public Delegate Function ReactivateLicenseEventHandler(ByVal code As String) As Boolean
 
 End Class

@@ -2,7 +2,7 @@
 ''' Values are set explicitly. Keep them fixed, because anything comparing or storing the number
 ''' depends on 0 and 1.
 ''' </summary>
-Public Enum FeatureLimit
+Public Enum EvaluationType
     Trial_Days = 0
     Runtime_Minutes = 1
 End Enum

@@ -628,4 +628,18 @@ Namespace RIS
             End Set
         End Property
     End Class
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.1433")> _
+    Public Delegate Sub SelectCmDeviceCompletedEventHandler(ByVal sender As Object, ByVal e As SelectCmDeviceCompletedEventArgs)
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.1433")> _
+    Public Delegate Sub SelectCtiItemCompletedEventHandler(ByVal sender As Object, ByVal e As SelectCtiItemCompletedEventArgs)
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.1433")> _
+    Public Delegate Sub ExecuteCCMSQLStatementCompletedEventHandler(ByVal sender As Object, ByVal e As ExecuteCCMSQLStatementCompletedEventArgs)
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.1433")> _
+    Public Delegate Sub GetServerInfoCompletedEventHandler(ByVal sender As Object, ByVal e As GetServerInfoCompletedEventArgs)
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.1433")> _
+    Public Delegate Sub SelectCmDeviceSIPCompletedEventHandler(ByVal sender As Object, ByVal e As SelectCmDeviceSIPCompletedEventArgs)
 End Namespace
