@@ -15,8 +15,12 @@ Module AXL_Funcs
 #Region " AXL INITIALIZATION and GENERAL "
     '###################################################################################################################################################################################
     Function IsIpAddressValid(ByVal Address As String) As Boolean
-        Dim valid As Boolean = True
-        Return valid
+        Dim parts() As String = Address.Trim.Split("."c)
+        If parts.Length <> 4 Then Return False
+        For Each p As String In parts
+            If p = "" OrElse p.Length > 3 OrElse Not p.All(AddressOf Char.IsDigit) OrElse CInt(p) > 255 Then Return False
+        Next
+        Return True
     End Function
     '###################################################################################################################################################################################
     Sub AXL_Init(ByVal CCM_IP As String, ByVal user As String, ByVal pswd As String)

@@ -62,27 +62,90 @@ Public Class Form1
 #Region "form code"
 
 
+    ''' <summary>
+    ''' The report content, from ReportContent.txt: group|name|title|description per chapter, in
+    ''' report order; a chapter is the L_CUCM_ routine of its name in AXL_Funcs.
+    ''' </summary>
+    Public Shared Chapters As String()()
+
+    Public Shared Function ChapterPath(ByVal c As String()) As String
+        Return "Content;" & c(0) & ";" & c(2)
+    End Function
+
+    ''' <summary>
+    ''' Checks each node of the report-content tree that the settings hold.
+    ''' </summary>
+    Private Sub CheckTreeNodes(ByVal nodes As TreeNodeCollection)
+        For Each nd As TreeNode In nodes
+            nd.Checked = ConfigData.IsChecked(nd.FullPath)
+            CheckTreeNodes(nd.Nodes)
+        Next
+    End Sub
+
     Private fn_config As String
     Private ConfigData As ConfigC
     Dim HtmlFile As CHTMLfile
     Dim ChmFile As CHM_file
     Public Sub B_CfgSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_CfgSave.Click
-
-
+        With ConfigData.data
+            .AXLserver = T_IP.Text
+            .AXLserverAdmin = T_User.Text
+            .AXLserverPwd = T_password.Text
+            .T_outputPath = T_OutputPath.Text
+            .T_Report = T_Report.Text
+            .T_Comment = T_Comment.Text
+            .CB_Report_CSS = CB_Report_CSS.Text
+            .CB_Format = CB_Format.SelectedIndex
+            .CB_Report_SIDETOC = CB_Report_SIDETOC.Checked
+            .CB_Descriptions = CB_Descriptions.Checked
+            .CB_CreateCHM = CB_CreateCHM.Checked
+            .CB_CreateWord = CB_CreateWord.Checked
+            .CB_DeleteTempFiles = CB_DeleteTempFiles.Checked
+            .CB_PI_ByModel = CB_PI_ByModel.Checked
+            .CB_PI_RegisteredFirst = CB_PI_RegisteredFirst.Checked
+            .CB_PI_Sort = CB_PI_Sort.SelectedIndex
+        End With
+        ConfigData.Save()
     End Sub
     Private Function CountOptionsSelected() As Integer
-
-        Return 0
-
+        Dim n As Integer = 0
+        For Each c As String() In Chapters
+            If ConfigData.IsChecked(ChapterPath(c)) Then n += 1
+        Next
+        Return n
     End Function
     Private Sub B_CfgCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_CfgCancel.Click
-
+        ConfigData.Load()
+        LoadGUIfromConfigData()
     End Sub
     Public Sub LoadGUIfromConfigData()
-
+        With ConfigData.data
+            T_IP.Text = .AXLserver
+            T_User.Text = .AXLserverAdmin
+            T_password.Text = .AXLserverPwd
+            T_OutputPath.Text = .T_outputPath
+            T_Report.Text = .T_Report
+            T_Comment.Text = .T_Comment
+            LoadReportStyleCB(.CB_Report_CSS)
+            CB_Format.SelectedIndex = .CB_Format
+            CB_Report_SIDETOC.Checked = .CB_Report_SIDETOC
+            CB_Descriptions.Checked = .CB_Descriptions
+            CB_CreateCHM.Checked = .CB_CreateCHM
+            CB_CreateWord.Checked = .CB_CreateWord
+            CB_DeleteTempFiles.Checked = .CB_DeleteTempFiles
+            CB_PI_ByModel.Checked = .CB_PI_ByModel
+            CB_PI_RegisteredFirst.Checked = .CB_PI_RegisteredFirst
+            CB_PI_Sort.SelectedIndex = .CB_PI_Sort
+        End With
+        ConfigData.InitializeHashtable()
+        CheckTreeNodes(FormReportContent.TV_Content.Nodes)
     End Sub
     Public Sub LoadReportStyleCB(ByRef filename As String)
-
+        CB_Report_CSS.Items.Clear()
+        For Each css As String In Directory.GetFiles(Path.Combine(My.Application.Info.DirectoryPath, "styles"), "*.css")
+            CB_Report_CSS.Items.Add(Path.GetFileName(css))
+        Next
+        CB_Report_CSS.SelectedIndex = Math.Max(CB_Report_CSS.Items.IndexOf("" & filename), 0)
     End Sub
     Public Sub DisplayLicenseStatus()
 
@@ -103,7 +166,11 @@ Public Class Form1
     End Sub
 
     Public Sub OpenBrowser(ByVal sURL As String)
-
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start("xdg-open", """" & sURL & """")
+        Else
+            Process.Start(sURL)
+        End If
     End Sub
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
 
@@ -119,35 +186,50 @@ Public Class Form1
 
     End Sub
     Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
-
+        lasttab = TabControl1.SelectedIndex
     End Sub
 
     Private Sub B_Generate_Test_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Generate_Test.Click
 
     End Sub
     Private Sub T_IP_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_IP.LostFocus
-
-
+        If Not IsIpAddressValid(T_IP.Text) Then
+            MsgBox("The server address '" & T_IP.Text & "' is not a valid IPv4 address.", MsgBoxStyle.Exclamation)
+        End If
     End Sub
     Public Function IsIpAddressValid(ByVal Address As String) As Boolean
-        Return True
-
+        Return AXL_Funcs.IsIpAddressValid(Address)
     End Function
     Private Sub B_Test_AXL_Funcs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Test_AXL_Funcs.Click
 
     End Sub
     Private Sub B_Dir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Dir.Click
-
-
+        FolderBrowserDialog1.SelectedPath = T_OutputPath.Text
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then T_OutputPath.Text = FolderBrowserDialog1.SelectedPath
     End Sub
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-
-
+        CancelGenerate = True
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MainWindow = Me
-
+        CsoapStats.L_TxRxMsgs = SOAP_TxRxMsgs
+        CsoapStats.L_RxRxBytes = SOAP_TxRxBytes
+        Chapters = (From l In File.ReadAllLines(Path.Combine(My.Application.Info.DirectoryPath, "ReportContent.txt")) Where l.Trim <> "" Select l.Split("|"c)).ToArray()
+        Dim paths As New List(Of String)({"Content"})
+        For Each c As String() In Chapters
+            If Not paths.Contains("Content;" & c(0)) Then paths.Add("Content;" & c(0))
+            paths.Add(ChapterPath(c))
+        Next
+        FormReportContent.LoadTree(paths.ToArray())
+        fn_config = Path.Combine(My.Application.Info.DirectoryPath, "ReportTool.cfg")
+        ConfigData = New ConfigC(fn_config)
+        ConfigData.Load()
+        If ConfigData.data.tree Is Nothing Then
+            ConfigData.data.tree = paths.ToArray()
+            ConfigData.data.N_Objects = paths.Count
+        End If
+        LoadGUIfromConfigData()
     End Sub
 
     Private Sub B_Generate_Inventory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Generate_Inventory.Click
@@ -164,7 +246,7 @@ Public Class Form1
     End Sub
 
     Private Sub B_DirOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_DirOpen.Click
-
+        OpenBrowser(T_OutputPath.Text)
     End Sub
 
     Private Sub LinkLabel_ViewReport_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel_ViewReport.LinkClicked
@@ -188,14 +270,19 @@ Public Class Form1
     End Sub
 
     Private Sub B_Show_ReportContents_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Show_ReportContents.Click
-
+        FormReportContent.ShowDialog()
+        ' The dialog's buttons only hide it; under Mono that leaves this window disabled.
+        Enabled = True
+        FormReportContent.GetTree(ConfigData.data.tree, ConfigData.data.N_Objects)
+        ConfigData.InitializeHashtable()
     End Sub
     ''' <summary>
     ''' settings is ByRef, so the method may replace the caller's object, not only change its
     ''' fields.
     ''' </summary>
     Public Sub GetSettings(ByVal obj As String, ByRef settings As CobjSettings)
-
+        If settings Is Nothing Then settings = New CobjSettings
+        settings.checked = ConfigData.IsChecked(obj)
     End Sub
     Public Sub AddChapterToDocuments(ByVal title As String, ByVal level As Integer, ByVal html As String, Optional ByVal NoDescription As Boolean = False)
 

@@ -116,8 +116,8 @@ Public Class FormReportContent
 
     End Sub
     ''' <summary>
-    ''' Pre-order walk that adds one CfgObject per node to Cfg_AL, so a parent always comes before
-    ''' its children.
+    ''' Pre-order walk that adds one CfgObject per checked node to Cfg_AL, so a parent always comes
+    ''' before its children.
     ''' </summary>
     Private Sub PrintRecursive(ByVal n As TreeNode, ByRef str As String, ByRef offset As Integer, ByRef Cfg_AL As ArrayList)
         Dim tmp As String
@@ -151,7 +151,7 @@ Public Class FormReportContent
                 NodeFullpath = ""
             End If
 
-            Cfg_AL.Add(New Main.CfgObject(Key, NodeParent, Value, NodeFullpath))
+            If n.Checked Then Cfg_AL.Add(New Main.CfgObject(Key, NodeParent, Value, NodeFullpath))
 
 
             For Each nd As TreeNode In n.Nodes
@@ -328,14 +328,15 @@ Public Class FormReportContent
             ' Each entry is split on ";", the tree's PathSeparator, giving one piece per level.
             MyArray = ElementEntry.Split(sep)
             offset = 0
+            TV_Content.SelectedNode = TV_Content.Nodes(0)
             For Each Element As String In MyArray
 
                 ' very first item is not visible - so we need to take the next one (if there is any)
 
                 offset += 1
+                If offset = 1 Then Continue For
                 ' Each piece is looked up under the currently selected node, and a match moves the
-                ' selection down. With no selection, an error box appears and the rest of the
-                ' entry is skipped.
+                ' selection down.
                 subs = TV_Content.SelectedNode()
 
                 If subs Is Nothing Then
@@ -348,9 +349,7 @@ Public Class FormReportContent
                 ' verify if the node Exists, then next step is interesting
                 FoundOrInserted = False
                 For Each nod As TreeNode In subs.Nodes()
-                    ' The child's full path, such as "Content;Phones", is compared with the single
-                    ' piece.
-                    If nod.FullPath = Element Then
+                    If nod.Text = Element Then
                         TV_Content.SelectedNode = nod ' and select it
                         FoundOrInserted = True
                     End If

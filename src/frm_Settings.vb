@@ -17,15 +17,28 @@ Public Class ConfigC
 
     Public Sub Load()
         If File.Exists(filename) = True Then
+            Dim fs As New FileStream(filename, FileMode.Open, FileAccess.Read)
+            Try
+                data = CType(New BinaryFormatter().Deserialize(fs), DataC)
+            Finally
+                fs.Close()
+            End Try
+            Hinitialised = False
         End If
-
     End Sub
     Public Sub Save()
-
+        Dim fs As New FileStream(filename, FileMode.Create, FileAccess.Write)
+        Try
+            Call New BinaryFormatter().Serialize(fs, data)
+        Finally
+            fs.Close()
+        End Try
+        Hinitialised = False
     End Sub
 
     Public Function IsChecked(ByVal obj As String) As Boolean
         If Hinitialised = False Then InitializeHashtable()
+        Return H.ContainsKey(obj)
     End Function
 
     ''' <summary>

@@ -1,10 +1,10 @@
 Public Class StartTests
     <Fact>
     Public Sub MainWindowStartsWithItsTabs()
-        Dim f As Form1 = Global.ReportTool.My.MyProject.Forms.Form1
-        f.Show()
-        Application.DoEvents()
-        Assert.Equal({"Generate", "Config", "About", "ReadMe"}, f.TabControl1.TabPages.Cast(Of TabPage).Select(Function(t) t.Text).ToArray())
-        Assert.NotNull(f.RTB_Logging)
+        Ui.Run(Sub()
+                   Dim f As Form1 = Ui.MainWindow()
+                   Assert.Equal({"Generate", "Config", "About", "ReadMe"}, f.TabControl1.TabPages.Cast(Of TabPage).Select(Function(t) t.Text).ToArray())
+                   Assert.Same(f.Generate, f.RTB_Logging.Parent)
+               End Sub)
     End Sub
 End Class
