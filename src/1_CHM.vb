@@ -90,10 +90,10 @@ Public Class CSimpleTable
 
     Public Property html() As String
         Get
-            Return ""
+            Return doc.html
         End Get
         Set(ByVal Value As String)
-
+            doc.html = Value
         End Set
     End Property
 
@@ -125,7 +125,11 @@ Public Class CTable
     Public doc As Cdoc
     Public Nrows, row As Integer
 
-    Public Shared licensed As Boolean = True
+    Public Shared licensed As Boolean = License.Licensed
+    ''' <summary>
+    ''' Rows an unlicensed table shows.
+    ''' </summary>
+    Public Const UnlicensedRowsC As Integer = 10
     Public isTableClosed As Boolean
     ''' <summary>
     ''' Already HTML-encoded, so write it without further escaping. It renders as &lt; No records
@@ -142,9 +146,10 @@ Public Class CTable
 
     Public Property html() As String
         Get
-            Return ""
+            Return doc.html
         End Get
         Set(ByVal Value As String)
+            doc.html = Value
         End Set
     End Property
     Public Sub AddHeader(ByVal rowVals() As String)
@@ -178,6 +183,11 @@ Public Class CTable
 
 
     Public Sub AddRow(ByVal rowVals() As String)
+        row += 1
+        If Not licensed AndAlso row > UnlicensedRowsC Then
+            If row = UnlicensedRowsC + 1 Then AddRowSpan("Only the first " & UnlicensedRowsC & " rows are shown: the rest needs a licence.")
+            Exit Sub
+        End If
         doc.openTR_TD()
         For Each val As String In rowVals
             doc.writeTD(val)

@@ -10,6 +10,11 @@ Module AXL_Funcs
 
     Public Const strErrorOccuredC As String = "<div class=""norecords"">An error occured - please see log</div>"
 
+    ''' <summary>
+    ''' Major versions of Unified CM that the report reads.
+    ''' </summary>
+    Const SupportedVersions As String = "5 6 7"
+
 #End Region
 
 #Region " AXL INITIALIZATION and GENERAL "
@@ -23,16 +28,57 @@ Module AXL_Funcs
         Return True
     End Function
     '###################################################################################################################################################################################
+    ''' <summary>
+    ''' The message for err and the log when an AXL call fails.
+    ''' </summary>
+    Function AxlError(ByVal ex As Exception) As String
+        Dim wex As System.Net.WebException = TryCast(ex, System.Net.WebException)
+        If wex Is Nothing Then Return ex.Message
+        Dim r As System.Net.HttpWebResponse = TryCast(wex.Response, System.Net.HttpWebResponse)
+        If r IsNot Nothing AndAlso r.StatusCode = System.Net.HttpStatusCode.Unauthorized Then Return "The server refused the login: wrong user or password."
+        If r Is Nothing Then Return "The server can't be reached: " & wex.Message
+        Return wex.Message
+    End Function
+
+    ''' <summary>
+    ''' Puts each value into the place of the next ? of SQLcmd, quoted, its single quotes doubled.
+    ''' </summary>
+    Function BindValues(ByVal SQLcmd As String, ByVal values() As String) As String
+        If values Is Nothing Then Return SQLcmd
+        Dim parts() As String = SQLcmd.Split("?"c)
+        Dim sql As String = parts(0)
+        For i As Integer = 1 To parts.Length - 1
+            sql &= "'" & values(i - 1).Replace("'", "''") & "'" & parts(i)
+        Next
+        Return sql
+    End Function
+    '###################################################################################################################################################################################
     Sub AXL_Init(ByVal CCM_IP As String, ByVal user As String, ByVal pswd As String)
+        axl.Init(CCM_IP, user, pswd)
     End Sub
 #End Region
 
 #Region " GET VERSION "
     '###################################################################################################################################################################################
     Sub GetCCMVersion(ByRef err As String, ByRef CCMVersion As String)
+        Try
+            Dim res As Cisco_AXL.GetCCMVersionRes = axl.getCCMVersion(New Cisco_AXL.GetCCMVersionReq)
+            CCMVersion = res.return.componentVersion.version
+        Catch ex As Exception
+            err = AxlError(ex)
+            CLogger.Err("GetCCMVersion: " & err)
+        End Try
     End Sub
 
     Sub TestCCMVersion(ByRef err As String, ByRef msg As String, ByRef CCMVersion As String, ByRef TestPassed As Boolean)
+        TestPassed = False
+        GetCCMVersion(err, CCMVersion)
+        If err <> "" Then
+            msg = "Connection test failed: " & err
+            Exit Sub
+        End If
+        TestPassed = SupportedVersions.Contains(CCMVersion.Split("."c)(0))
+        msg = "Unified CM version " & CCMVersion & IIf(TestPassed, " - test passed", " - test failed: the program does not report on this version")
     End Sub
 #End Region
 
@@ -43,31 +89,98 @@ Module AXL_Funcs
 #End Region
 
 #Region " GET SQL CMDS AS ARRAY "
-    Sub GetSqlcmdArr(ByVal SQLcmd As String, ByRef arr(,) As String, ByRef h As Hashtable, ByRef err As String)
+    Sub GetSqlcmdArr(ByVal SQLcmd As String, ByRef arr(,) As String, ByRef h As Hashtable, ByRef err As String, Optional ByVal values() As String = Nothing)
+        arr = New String(-1, -1) {}
+        h = New Hashtable
+        Try
+            Dim req As New Cisco_AXL.ExecuteSQLQueryReq
+            req.sql = BindValues(SQLcmd, values)
+            Dim res As Cisco_AXL.ExecuteSQLQueryRes = axl.executeSQLQuery(req)
+            Dim rows As New List(Of Xml.XmlElement())
+            If res.return IsNot Nothing Then
+                For Each row As Object In res.return
+                    rows.Add(CType(row, Xml.XmlNode()).OfType(Of Xml.XmlElement).ToArray())
+                Next
+            End If
+            If rows.Count = 0 Then Exit Sub
+            For Each col As Xml.XmlElement In rows(0)
+                h(col.LocalName) = h.Count
+            Next
+            arr = New String(rows.Count - 1, h.Count - 1) {}
+            For r As Integer = 0 To rows.Count - 1
+                For Each col As Xml.XmlElement In rows(r)
+                    If h.ContainsKey(col.LocalName) Then arr(r, h(col.LocalName)) = col.InnerText
+                Next
+            Next
+        Catch ex As Exception
+            err = AxlError(ex)
+            CLogger.Err("SQL: " & SQLcmd & " : " & err)
+        End Try
     End Sub
     '###################################################################################################################################################################################
     Function ArrDisplay(ByRef arr(,) As String, ByVal h As Hashtable) As String
-        Return ""
+        Dim names(h.Count - 1) As String
+        For Each k As String In h.Keys
+            names(h(k)) = k
+        Next
+        Dim t As New CTable(arr.GetLength(0), "")
+        t.AddHeader(names)
+        For r As Integer = 0 To arr.GetLength(0) - 1
+            Dim vals(h.Count - 1) As String
+            For c As Integer = 0 To h.Count - 1
+                vals(c) = NONE(arr(r, c))
+            Next
+            t.AddRow(vals)
+        Next
+        If arr.GetLength(0) = 0 Then t.NoRecords()
+        t.Close()
+        Return t.html
     End Function
 #End Region
 
 #Region " GET SQL CMDS AS ONE STRING "
-    Sub GetSqlcmdList(ByVal SQLcmd As String, ByVal param As String, ByRef list As String, ByRef err As String)
+    Sub GetSqlcmdList(ByVal SQLcmd As String, ByVal param As String, ByRef list As String, ByRef err As String, Optional ByVal values() As String = Nothing)
+        GetSqlcmdDoubleList(SQLcmd, param, Nothing, "", list, err, values)
     End Sub
 
-    Sub GetSqlcmdDoubleList(ByVal SQLcmd As String, ByVal param1 As String, ByVal param2 As String, ByVal separator As String, ByRef list As String, ByRef err As String)
+    Sub GetSqlcmdDoubleList(ByVal SQLcmd As String, ByVal param1 As String, ByVal param2 As String, ByVal separator As String, ByRef list As String, ByRef err As String, Optional ByVal values() As String = Nothing)
+        Dim arr(,) As String = Nothing, h As Hashtable = Nothing
+        list = ""
+        GetSqlcmdArr(SQLcmd, arr, h, err, values)
+        For r As Integer = 0 To arr.GetLength(0) - 1
+            If r > 0 Then list &= "<br>"
+            list &= S(arr(r, h(param1)))
+            If param2 IsNot Nothing Then list &= separator & S(arr(r, h(param2)))
+        Next
     End Sub
 
     '###################################################################################################################################################################################
-    Sub GetSqlcmdDNandPartitionList(ByVal SQLcmd As String, ByVal param1 As String, ByVal param2 As String, ByVal separator As String, ByRef list As String, ByRef err As String)
+    Sub GetSqlcmdDNandPartitionList(ByVal SQLcmd As String, ByVal param1 As String, ByVal param2 As String, ByVal separator As String, ByRef list As String, ByRef err As String, Optional ByVal values() As String = Nothing)
+        Dim arr(,) As String = Nothing, h As Hashtable = Nothing
+        list = ""
+        GetSqlcmdArr(SQLcmd, arr, h, err, values)
+        For r As Integer = 0 To arr.GetLength(0) - 1
+            If r > 0 Then list &= "<br>"
+            list &= S(arr(r, h(param1)))
+            If arr(r, h(param2)) <> "" Then list &= separator & S(arr(r, h(param2)))
+        Next
     End Sub
 #End Region
 
 #Region " GET SQL ONE STRING OR TWO STRINGS "
-    Sub GetSqlSingleVal(ByVal SQLcmd As String, ByRef val As String, ByRef err As String)
+    Sub GetSqlSingleVal(ByVal SQLcmd As String, ByRef val As String, ByRef err As String, Optional ByVal values() As String = Nothing)
+        Dim val2 As String = ""
+        GetSqlDoubleVal(SQLcmd, val, val2, err, values)
     End Sub
 
-    Sub GetSqlDoubleVal(ByVal SQLcmd As String, ByRef val1 As String, ByRef val2 As String, ByRef err As String)
+    Sub GetSqlDoubleVal(ByVal SQLcmd As String, ByRef val1 As String, ByRef val2 As String, ByRef err As String, Optional ByVal values() As String = Nothing)
+        Dim arr(,) As String = Nothing, h As Hashtable = Nothing
+        val1 = ""
+        val2 = ""
+        GetSqlcmdArr(SQLcmd, arr, h, err, values)
+        If arr.GetLength(0) = 0 Then Exit Sub
+        val1 = arr(0, 0)
+        If arr.GetLength(1) > 1 Then val2 = arr(0, 1)
     End Sub
 #End Region
 
@@ -190,7 +303,7 @@ Module AXL_Funcs
     Sub L_CUCM_RouteList_RouteGroup(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
     End Sub
 
-    Sub MemberPortList(ByVal SQLcmd As String, ByRef list As String, ByRef err As String)
+    Sub MemberPortList(ByVal SQLcmd As String, ByRef list As String, ByRef err As String, Optional ByVal values() As String = Nothing)
     End Sub
 
     Sub L_CUCM_RoutePattern(ByRef err As String, ByRef HTMLstr As String, ByRef HTMLshort As String, ByRef settings As CobjSettings)

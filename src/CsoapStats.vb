@@ -14,6 +14,11 @@ Public Class CsoapStats
     End Sub
 
     Public Shared Sub DeleteCounters()
+        Total_TxMsgs = 0
+        Total_RxMsgs = 0
+        Total_TxBytes = 0
+        Total_RxBytes = 0
+        ShowTotals()
     End Sub
 
     Public Shared Sub IncTxBytes(ByVal Tx_Bytes As Integer)
@@ -25,9 +30,24 @@ Public Class CsoapStats
 
     End Sub
 
+    ''' <summary>
+    ''' Shows the totals in the two labels, on the thread that owns them.
+    ''' </summary>
+    Private Shared Sub ShowTotals()
+        If L_TxRxMsgs Is Nothing OrElse Not L_TxRxMsgs.IsHandleCreated Then Exit Sub
+        L_TxRxMsgs.BeginInvoke(New MethodInvoker(Sub()
+                                                      L_TxRxMsgs.Text = Total_TxMsgs & " / " & Total_RxMsgs
+                                                      L_RxRxBytes.Text = Total_TxBytes & " / " & Total_RxBytes
+                                                  End Sub))
+    End Sub
+
     Public Shared Sub IncTxMsgs()
+        Total_TxMsgs += 1
+        ShowTotals()
     End Sub
     Public Shared Sub IncRxMsgs()
+        Total_RxMsgs += 1
+        ShowTotals()
     End Sub
 
 End Class

@@ -201,7 +201,17 @@ Public Class Form1
         Return AXL_Funcs.IsIpAddressValid(Address)
     End Function
     Private Sub B_Test_AXL_Funcs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Test_AXL_Funcs.Click
-
+        Dim ip As String = T_IP.Text, user As String = T_User.Text, pswd As String = T_password.Text
+        Dim t As New Threading.Thread(Sub()
+                                          Dim err As String = "", msg As String = "", version As String = ""
+                                          Dim passed As Boolean
+                                          LogMe("Testing the connection to " & ip & " ...")
+                                          AXL_Init(ip, user, pswd)
+                                          TestCCMVersion(err, msg, version, passed)
+                                          LogMe(msg)
+                                      End Sub)
+        t.IsBackground = True
+        t.Start()
     End Sub
     Private Sub B_Dir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Dir.Click
         FolderBrowserDialog1.SelectedPath = T_OutputPath.Text

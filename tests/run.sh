@@ -11,4 +11,6 @@ if [ -n "$need" ]; then
   $SUDO apt-get update -qq
   DEBIAN_FRONTEND=noninteractive $SUDO apt-get install -y -qq $need
 fi
+bash stubs/CucmStandIn/start.sh
+trap 'kill $(cat ${STANDIN_STATE:-/tmp/cucm-standin}/pid) 2>/dev/null || true' EXIT
 xvfb-run -a dotnet test tests/ReportTool.Tests

@@ -275,10 +275,16 @@ Namespace Cisco_AXL
         End Function
 
         Public Sub Init(ByVal IP As String, ByVal user As String, ByVal pswd As String)
+            Me.Url = "https://" & IP & ":8443/axl/"
+            Me.Credentials = New System.Net.NetworkCredential(user, pswd)
+            System.Net.ServicePointManager.ServerCertificateValidationCallback = AddressOf ValidateCertificate
         End Sub
 
         Protected Overloads Overrides Function GetWebRequest(ByVal Uri As System.Uri) As System.Net.WebRequest
-            Return Nothing
+            Dim request As System.Net.WebRequest = MyBase.GetWebRequest(Uri)
+            Dim credential As System.Net.NetworkCredential = Me.Credentials.GetCredential(Uri, "Basic")
+            request.Headers("Authorization") = "Basic " & System.Convert.ToBase64String(System.Text.Encoding.UTF8.GetBytes(credential.UserName & ":" & credential.Password))
+            Return request
         End Function
 
         ''' <summary>
@@ -2055,9 +2061,10 @@ Namespace Cisco_AXL
         ''' SOAPAction getRegion. Uses the shared NameAndGUIDRequest; the reply maps to
         ''' GetRegionRes.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("getRegion", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Bare)>  _
+        <TraceExtensionAttribute(), System.Web.Services.Protocols.SoapDocumentMethodAttribute("getRegion", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Bare)>  _
         Public Function getRegion(<System.Xml.Serialization.XmlElementAttribute("getRegion", [Namespace]:="http://www.cisco.com/AXL/API/1.0")> ByVal getRegion1 As NameAndGUIDRequest) As <System.Xml.Serialization.XmlElementAttribute("getRegionResponse", [Namespace]:="http://www.cisco.com/AXL/API/1.0")> GetRegionRes
-            Return Nothing
+            Dim results() As Object = Me.Invoke("getRegion", New Object() {getRegion1})
+            Return CType(results(0),GetRegionRes)
         End Function
 
         Public Function BegingetRegion(ByVal getRegion1 As NameAndGUIDRequest, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
@@ -2962,9 +2969,10 @@ Namespace Cisco_AXL
         ''' <summary>
         ''' SOAPAction getCCMVersion. Takes GetCCMVersionReq; the reply maps to GetCCMVersionRes.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("getCCMVersion", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Bare)>  _
+        <TraceExtensionAttribute(), System.Web.Services.Protocols.SoapDocumentMethodAttribute("getCCMVersion", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Bare)>  _
         Public Function getCCMVersion(<System.Xml.Serialization.XmlElementAttribute("getCCMVersion", [Namespace]:="http://www.cisco.com/AXL/API/1.0")> ByVal getCCMVersion1 As GetCCMVersionReq) As <System.Xml.Serialization.XmlElementAttribute("getCCMVersionResponse", [Namespace]:="http://www.cisco.com/AXL/API/1.0")> GetCCMVersionRes
-            Return Nothing
+            Dim results() As Object = Me.Invoke("getCCMVersion", New Object() {getCCMVersion1})
+            Return CType(results(0),GetCCMVersionRes)
         End Function
 
         Public Function BegingetCCMVersion(ByVal getCCMVersion1 As GetCCMVersionReq, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
@@ -3093,9 +3101,10 @@ Namespace Cisco_AXL
         ''' executeSQLQuery element, and the reply element executeSQLQueryResponse maps to
         ''' ExecuteSQLQueryRes.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("executeSQLQuery", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Bare)>  _
+        <TraceExtensionAttribute(), System.Web.Services.Protocols.SoapDocumentMethodAttribute("executeSQLQuery", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Bare)>  _
         Public Function executeSQLQuery(<System.Xml.Serialization.XmlElementAttribute("executeSQLQuery", [Namespace]:="http://www.cisco.com/AXL/API/1.0")> ByVal executeSQLQuery1 As ExecuteSQLQueryReq) As <System.Xml.Serialization.XmlElementAttribute("executeSQLQueryResponse", [Namespace]:="http://www.cisco.com/AXL/API/1.0")> ExecuteSQLQueryRes
-            Return Nothing
+            Dim results() As Object = Me.Invoke("executeSQLQuery", New Object() {executeSQLQuery1})
+            Return CType(results(0),ExecuteSQLQueryRes)
         End Function
 
         ''' <summary>
