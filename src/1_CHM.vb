@@ -290,9 +290,60 @@ Public Class Cdoc
 End Class
 
 ''' <summary>
-''' The HTML report file.
+''' The HTML report file in the output folder, named from the report title and date: a header with
+''' title, comment, server and date, a table of contents of every header and chapter, and the
+''' chapters, with the chosen style sheet copied beside it.
 ''' </summary>
 Public Class CHTMLfile
+    Public filename As String
+    Private css As String
+    Private sideTOC As Boolean
+    Private head As String
+    Private toc As New StringBuilder
+    Private body As New StringBuilder
+    Private N As Integer
+
+    Public Sub New(ByVal outputPath As String, ByVal title As String, ByVal comment As String, ByVal server As String, ByVal version As String, ByVal cssFile As String, ByVal sideTOC As Boolean)
+        If title = "" Then title = "Report"
+        Dim name As String = title
+        For Each c As Char In Path.GetInvalidFileNameChars()
+            name = name.Replace(c, "_"c)
+        Next
+        filename = Path.Combine(outputPath, name & "_" & Now.ToString("yyyyMMdd_HHmmss") & ".html")
+        css = cssFile
+        Me.sideTOC = sideTOC
+        head = "<h1>" & S(title) & "</h1>" & vbCrLf & "<p>" & S(comment) & "</p>" & vbCrLf &
+               "<p>Server: " & S(server) & ", version " & S(version) & "<br>Date: " & Now.ToString("yyyy-MM-dd HH:mm") & "</p>" & vbCrLf
+    End Sub
+
+    Private Function Anchor(ByVal title As String, ByVal level As Integer) As String
+        N += 1
+        toc.Append("<div style=""margin-left:" & (level - 1) * 16 & "px""><a href=""#c" & N & """>" & S(title) & "</a></div>" & vbCrLf)
+        Return "<h" & level + 1 & " id=""c" & N & """>" & S(title) & "</h" & level + 1 & ">" & vbCrLf
+    End Function
+
+    Public Sub AddHeader(ByVal title As String, ByVal level As Integer)
+        body.Append(Anchor(title, level))
+    End Sub
+
+    Public Sub AddChapter(ByVal title As String, ByVal level As Integer, ByVal html As String, ByVal description As String)
+        body.Append(Anchor(title, level))
+        If description <> "" Then body.Append("<div class=""description"">" & S(description) & "</div>" & vbCrLf)
+        body.Append(html & vbCrLf)
+    End Sub
+
+    Public Sub Save()
+        Dim cssName As String = ""
+        If File.Exists(css) Then
+            cssName = Path.GetFileName(css)
+            File.Copy(css, Path.Combine(Path.GetDirectoryName(filename), cssName), True)
+        End If
+        File.WriteAllText(filename, "<!DOCTYPE html>" & vbCrLf & "<html><head><meta charset=""utf-8""><title>" & head.Substring(4, head.IndexOf("</h1>") - 4) & "</title>" &
+                          "<link rel=""stylesheet"" type=""text/css"" href=""" & cssName & """></head>" & vbCrLf &
+                          "<body" & IIf(sideTOC, " class=""sidetoc""", "") & ">" & vbCrLf &
+                          "<div id=""toc""><h2>Contents</h2>" & vbCrLf & toc.ToString & "</div>" & vbCrLf &
+                          "<div id=""content"">" & vbCrLf & head & body.ToString & "</div></body></html>" & vbCrLf, Encoding.UTF8)
+    End Sub
 End Class
 
 ''' <summary>

@@ -123,18 +123,51 @@ Module AXL_Funcs
         For Each k As String In h.Keys
             names(h(k)) = k
         Next
-        Dim t As New CTable(arr.GetLength(0), "")
-        t.AddHeader(names)
+        Return ArrTable(arr, "", names, Enumerable.Repeat("NONE", names.Length).ToArray())
+    End Function
+    '###################################################################################################################################################################################
+    ''' <summary>
+    ''' The usual chapter: one query and a table of its rows, with the columns in the query's order,
+    ''' each through the formatter that formats names. An error leaves err set and gives
+    ''' strErrorOccuredC.
+    ''' </summary>
+    Function ChapterTable(ByVal caption As String, ByVal SQLcmd As String, ByVal headers() As String, ByVal formats() As String, ByRef err As String, Optional ByVal values() As String = Nothing) As String
+        Dim arr(,) As String = Nothing, h As Hashtable = Nothing
+        GetSqlcmdArr(SQLcmd, arr, h, err, values)
+        If err <> "" Then Return strErrorOccuredC
+        Return ArrTable(arr, caption, headers, formats)
+    End Function
+
+    ''' <summary>
+    ''' A table of arr's rows under headers; each column through the formatter of AXL_Funcs_Helper
+    ''' that formats names (S, NONE, NoneUnlimited, TF, YN, TB, BoolEnabled; "" keeps the value).
+    ''' </summary>
+    Function ArrTable(ByRef arr(,) As String, ByVal caption As String, ByVal headers() As String, ByVal formats() As String) As String
+        Dim t As New CTable(arr.GetLength(0), caption)
+        t.AddHeader(headers)
         For r As Integer = 0 To arr.GetLength(0) - 1
-            Dim vals(h.Count - 1) As String
-            For c As Integer = 0 To h.Count - 1
-                vals(c) = NONE(arr(r, c))
+            Dim vals(headers.Length - 1) As String
+            For c As Integer = 0 To headers.Length - 1
+                vals(c) = FormatValue(formats(c), arr(r, c))
             Next
             t.AddRow(vals)
         Next
         If arr.GetLength(0) = 0 Then t.NoRecords()
         t.Close()
         Return t.html
+    End Function
+
+    Function FormatValue(ByVal format As String, ByVal value As String) As String
+        Select Case format
+            Case "" : Return value
+            Case "NONE" : Return NONE(value)
+            Case "NoneUnlimited" : Return NoneUnlimited(value)
+            Case "TF" : Return TF(value)
+            Case "YN" : Return YN(value)
+            Case "TB" : Return TB(value)
+            Case "BoolEnabled" : Return BoolEnabled(value)
+        End Select
+        Return S(value)
     End Function
 #End Region
 
@@ -187,31 +220,64 @@ Module AXL_Funcs
 #Region " LISTS - SYS. CONFIG. "
 
     Sub L_CUCM_Server(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = ChapterTable("Server", "select name, description from processnode where systemnode = 'f' order by name", {"Host name / IP address", "Description"}, {"S", "NONE"}, err)
     End Sub
     '###################################################################################################################################################################################
     Sub L_CUCM_CiscoUnifiedCM(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = ChapterTable("Cisco Unified CM", "select c.name, c.description, p.name as server from callmanager c left join processnode p on p.pkid = c.fkprocessnode order by c.name",
+                               {"Name", "Description", "Server"}, {"S", "NONE", "S"}, err)
     End Sub
     '###################################################################################################################################################################################
     Sub L_CUCM_CiscoUnifiedCMGroup(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = ChapterTable("Cisco Unified CM Group", "select g.name, m.priority, c.name as callmanager, g.tftpdefault from callmanagergroup g left join callmanagergroupmember m on m.fkcallmanagergroup = g.pkid left join callmanager c on c.pkid = m.fkcallmanager order by g.name, m.priority",
+                               {"Name", "Priority", "Cisco Unified CM", "Auto-registration default"}, {"S", "S", "NONE", "YN"}, err)
     End Sub
 
     Sub L_CUCM_PhoneNTPReference(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
     End Sub
 
     Sub L_CUCM_DateTimeGroup(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = ChapterTable("Date/Time Group", "select name, timezone, dateformat from datetimesetting order by name", {"Name", "Time zone", "Date format"}, {"S", "NONE", "NONE"}, err)
     End Sub
 
     Sub L_CUCM_PresenceGroup(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
     End Sub
 
     Function GetRegionbyUUID(ByVal axl As Cisco_AXL.AXLAPIService, ByVal uuid As String) As Cisco_AXL.XRegion
-        Return Nothing
+        Dim req As New Cisco_AXL.NameAndGUIDRequest
+        req.uuid = uuid
+        Return axl.getRegion(req).return.region
     End Function
 
     Sub L_CUCM_Region(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        Dim arr(,) As String = Nothing, h As Hashtable = Nothing
+        GetSqlcmdArr("select pkid from region order by name", arr, h, err)
+        If err <> "" Then
+            HTMLstr = strErrorOccuredC
+            Exit Sub
+        End If
+        Dim t As New CTable(arr.GetLength(0), "Region")
+        t.AddHeader({"Region", "To region", "Audio codec", "Video bandwidth (kbps)"})
+        Try
+            For r As Integer = 0 To arr.GetLength(0) - 1
+                Dim region As Cisco_AXL.XRegion = GetRegionbyUUID(axl, arr(r, 0))
+                For Each rel As Cisco_AXL.XRegionRelatedRegion In region.relatedRegions
+                    t.AddRow({S(region.name), S(rel.regionName), NONE(rel.bandwidth), NoneUnlimited(rel.videoBandwidth)})
+                Next
+            Next
+        Catch ex As Exception
+            err = AxlError(ex)
+            HTMLstr = strErrorOccuredC
+            Exit Sub
+        End Try
+        If arr.GetLength(0) = 0 Then t.NoRecords()
+        t.Close()
+        HTMLstr = t.html
     End Sub
 
     Sub L_CUCM_DevicePool(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = ChapterTable("Device Pool", "select p.name, g.name as cmgroup, d.name as datetime, r.name as region, l.name as location from devicepool p left join callmanagergroup g on g.pkid = p.fkcallmanagergroup left join datetimesetting d on d.pkid = p.fkdatetimesetting left join region r on r.pkid = p.fkregion left join location l on l.pkid = p.fklocation order by p.name",
+                               {"Name", "Cisco Unified CM Group", "Date/Time Group", "Region", "Location"}, {"S", "NONE", "NONE", "NONE", "NONE"}, err)
     End Sub
     '###################################################################################################################################################################################
     Sub L_CUCM_DeviceMobilityGroup(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
@@ -238,6 +304,7 @@ Module AXL_Funcs
 
 
     Sub L_CUCM_Location(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = ChapterTable("Location", "select name, kbits, videokbits from location order by name", {"Name", "Audio bandwidth (kbps)", "Video bandwidth (kbps)"}, {"S", "NoneUnlimited", "NoneUnlimited"}, err)
     End Sub
     '###################################################################################################################################################################################
     Sub L_CUCM_PhysicalLocation(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)

@@ -32,6 +32,7 @@ Partial Class Form1
         Me.B_Generate_Test = New System.Windows.Forms.Button()
         Me.B_Generate_CUCM_Report = New System.Windows.Forms.Button()
         Me.B_Generate_Inventory = New System.Windows.Forms.Button()
+        Me.Button6 = New System.Windows.Forms.Button()
         Me.GroupBox7 = New System.Windows.Forms.GroupBox()
         Me.L_Soap_Stats_TxRx = New System.Windows.Forms.Label()
         Me.SOAP_TxRxMsgs = New System.Windows.Forms.Label()
@@ -130,6 +131,7 @@ Partial Class Form1
         Me.Generate.Controls.Add(Me.GroupBox2)
         Me.Generate.Controls.Add(Me.GroupBox1)
         Me.Generate.Controls.Add(Me.GroupBox7)
+        Me.Generate.Controls.Add(Me.Button6)
         Me.Generate.Controls.Add(Me.B_Generate_Inventory)
         Me.Generate.Controls.Add(Me.B_Generate_CUCM_Report)
         Me.Generate.Controls.Add(Me.B_Generate_Test)
@@ -217,6 +219,15 @@ Partial Class Form1
         Me.B_Generate_Inventory.TabIndex = 3
         Me.B_Generate_Inventory.UseVisualStyleBackColor = True
         '
+        'Button6
+        '
+        Me.Button6.Location = New System.Drawing.Point(170, 480)
+        Me.Button6.Size = New System.Drawing.Size(150, 28)
+        Me.Button6.Text = "Cancel"
+        Me.Button6.Name = "Button6"
+        Me.Button6.TabIndex = 4
+        Me.Button6.UseVisualStyleBackColor = True
+        '
         'GroupBox7
         '
         Me.GroupBox7.Controls.Add(Me.SOAP_TxRxBytes)
@@ -227,7 +238,7 @@ Partial Class Form1
         Me.GroupBox7.Size = New System.Drawing.Size(272, 74)
         Me.GroupBox7.Text = "SOAP statistics"
         Me.GroupBox7.Name = "GroupBox7"
-        Me.GroupBox7.TabIndex = 4
+        Me.GroupBox7.TabIndex = 5
         Me.GroupBox7.TabStop = False
         '
         'L_Soap_Stats_TxRx
@@ -270,7 +281,7 @@ Partial Class Form1
         Me.GroupBox1.Size = New System.Drawing.Size(600, 62)
         Me.GroupBox1.Text = "Total"
         Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.TabIndex = 5
+        Me.GroupBox1.TabIndex = 6
         Me.GroupBox1.TabStop = False
         '
         'PB_Total
@@ -296,7 +307,7 @@ Partial Class Form1
         Me.GroupBox2.Size = New System.Drawing.Size(600, 62)
         Me.GroupBox2.Text = "Detail"
         Me.GroupBox2.Name = "GroupBox2"
-        Me.GroupBox2.TabIndex = 6
+        Me.GroupBox2.TabIndex = 7
         Me.GroupBox2.TabStop = False
         '
         'PB_Detail
@@ -317,11 +328,11 @@ Partial Class Form1
         'RTB_Logging
         '
         Me.RTB_Logging.Location = New System.Drawing.Point(12, 220)
-        Me.RTB_Logging.Size = New System.Drawing.Size(600, 252)
+        Me.RTB_Logging.Size = New System.Drawing.Size(600, 250)
         Me.RTB_Logging.ReadOnly = True
         Me.RTB_Logging.Text = ""
         Me.RTB_Logging.Name = "RTB_Logging"
-        Me.RTB_Logging.TabIndex = 7
+        Me.RTB_Logging.TabIndex = 8
         '
         'LinkLabel_ViewReport
         '
@@ -330,7 +341,7 @@ Partial Class Form1
         Me.LinkLabel_ViewReport.Location = New System.Drawing.Point(12, 480)
         Me.LinkLabel_ViewReport.Text = "View report"
         Me.LinkLabel_ViewReport.Name = "LinkLabel_ViewReport"
-        Me.LinkLabel_ViewReport.TabIndex = 8
+        Me.LinkLabel_ViewReport.TabIndex = 9
         '
         'GroupBox4
         '

@@ -86,7 +86,20 @@ Public Class Form1
     Private ConfigData As ConfigC
     Dim HtmlFile As CHTMLfile
     Dim ChmFile As CHM_file
-    Public Sub B_CfgSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_CfgSave.Click
+    ''' <summary>
+    ''' File of the last report written, opened by LinkLabel_ViewReport.
+    ''' </summary>
+    Private ReportFile As String
+    ''' <summary>
+    ''' Whether LDAP synchronization is enabled, as the LDAP System chapter tells; the LDAP
+    ''' Directory chapter follows it.
+    ''' </summary>
+    Private SyncEnabled As Boolean
+
+    ''' <summary>
+    ''' Takes every control of the Config tab into ConfigData.data.
+    ''' </summary>
+    Private Sub GUItoConfigData()
         With ConfigData.data
             .AXLserver = T_IP.Text
             .AXLserverAdmin = T_User.Text
@@ -105,6 +118,9 @@ Public Class Form1
             .CB_PI_RegisteredFirst = CB_PI_RegisteredFirst.Checked
             .CB_PI_Sort = CB_PI_Sort.SelectedIndex
         End With
+    End Sub
+    Public Sub B_CfgSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_CfgSave.Click
+        GUItoConfigData()
         ConfigData.Save()
     End Sub
     Private Function CountOptionsSelected() As Integer
@@ -159,10 +175,123 @@ Public Class Form1
     End Sub
 
     Private Sub B_Generate_CUCM_Report_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Generate_CUCM_Report.Click
-
+        StartReport(False)
     End Sub
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        CancelGenerate = True
+    End Sub
 
+    ''' <summary>
+    ''' Checks the settings, then writes the report (or, with test, the short test report) on a
+    ''' worker thread.
+    ''' </summary>
+    Private Sub StartReport(ByVal test As Boolean)
+        GUItoConfigData()
+        If Not IsIpAddressValid(ConfigData.data.AXLserver) Then
+            LogMe("No valid server address on the Config tab: nothing was generated.")
+            Exit Sub
+        End If
+        If ConfigData.data.T_outputPath = "" OrElse Not Directory.Exists(ConfigData.data.T_outputPath) Then
+            LogMe("The output folder '" & ConfigData.data.T_outputPath & "' does not exist: nothing was generated.")
+            Exit Sub
+        End If
+        LogClear()
+        CsoapStats.DeleteCounters()
+        LinkLabel_ViewReport.Enabled = False
+        CancelGenerate = False
+        Dim t As New Threading.Thread(Sub() GenerateReport(test))
+        t.IsBackground = True
+        t.Start()
+    End Sub
+
+    Private Sub GenerateReport(ByVal test As Boolean)
+        Dim d As DataC = ConfigData.data
+        Dim err As String = "", msg As String = "", version As String = ""
+        Dim passed As Boolean
+        Try
+            AXL_Init(d.AXLserver, d.AXLserverAdmin, d.AXLserverPwd)
+            TestCCMVersion(err, msg, version, passed)
+            LogMe(msg)
+            If Not passed Then
+                LogMe("The report was not generated.")
+                Exit Sub
+            End If
+            CTable.licensed = License.Licensed
+            SyncEnabled = True
+            HtmlFile = New CHTMLfile(d.T_outputPath, d.T_Report, d.T_Comment, d.AXLserver, version, Path.Combine(My.Application.Info.DirectoryPath, "styles", "" & d.CB_Report_CSS), d.CB_Report_SIDETOC)
+            If test Then
+                SetTotalSteps(1)
+                AddHeaderToDocuments("Test", 1)
+                RunChapter(GetType(AXL_CUPS_Funcs).GetMethod("L_CUPS_SysInfo_Test"), "System Information", New CobjSettings)
+            Else
+                SetTotalSteps(CountOptionsSelected())
+                For Each group As String In Chapters.Select(Function(c) c(0)).Distinct().ToArray()
+                    Dim headerWritten As Boolean = False
+                    For Each c As String() In Chapters.Where(Function(x) x(0) = group)
+                        Dim settings As CobjSettings = Nothing
+                        GetSettings(ChapterPath(c), settings)
+                        If Not settings.checked Then Continue For
+                        If CancelGenerate Then
+                            LogMe("Cancelled: the report holds the chapters written so far.")
+                            Exit For
+                        End If
+                        If Not headerWritten Then AddHeaderToDocuments(group, 1)
+                        headerWritten = True
+                        IncTotalSteps(c(2))
+                        If c(1) = "LDAPDirectory" AndAlso Not SyncEnabled Then
+                            AddChapterToDocuments(c(2), 2, "<div class=""norecords"">LDAP synchronization is not enabled</div>")
+                        Else
+                            RunChapter(GetType(AXL_Funcs).GetMethod("L_CUCM_" & c(1)), c(2), settings)
+                        End If
+                    Next
+                    If CancelGenerate Then Exit For
+                Next
+            End If
+            HtmlFile.Save()
+            ReportFile = HtmlFile.filename
+            LogMe("Report written: " & ReportFile)
+            OnMainWindow(Sub() MainWindow.LinkLabel_ViewReport.Enabled = True)
+        Catch ex As Exception
+            CLogger.Exc("GenerateReport", ex)
+            LogMe("The report failed: " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Calls one chapter routine with the arguments its signature asks for and adds what it wrote:
+    ''' the short table when the short format is chosen and the routine has one, and one sub-chapter
+    ''' per title when it returns Titles, HTMLtables and PhoneCounters.
+    ''' </summary>
+    Private Sub RunChapter(ByVal m As Reflection.MethodInfo, ByVal title As String, ByVal settings As CobjSettings)
+        Dim p() As Reflection.ParameterInfo = m.GetParameters()
+        Dim args(p.Length - 1) As Object
+        For i As Integer = 0 To p.Length - 1
+            Select Case p(i).ParameterType.GetElementType()
+                Case GetType(String) : args(i) = ""
+                Case GetType(CobjSettings) : args(i) = settings
+                Case GetType(Boolean) : args(i) = True
+                Case GetType(ArrayList) : args(i) = New ArrayList
+            End Select
+        Next
+        SetDetailSteps(1)
+        SetDetailStepsText(title)
+        m.Invoke(Nothing, args)
+        Dim err As String = args(0)
+        If err <> "" Then
+            LogMe(title & ": " & err)
+            AddChapterToDocuments(title, 2, strErrorOccuredC)
+        ElseIf TypeOf args(1) Is ArrayList Then
+            AddChapterToDocuments(title, 2, "")
+            For i As Integer = 0 To args(1).Count - 1
+                AddChapterToDocuments(args(1)(i) & " (" & args(3)(i) & ")", 3, args(2)(i), True)
+            Next
+        Else
+            If TypeOf args(p.Length - 1) Is Boolean Then SyncEnabled = args(p.Length - 1)
+            Dim html As String = args(1)
+            If p(2).ParameterType.GetElementType() Is GetType(String) AndAlso ConfigData.data.CB_Format = 1 Then html = args(2)
+            AddChapterToDocuments(title, 2, html)
+        End If
+        IncDetailSteps(title)
     End Sub
 
     Public Sub OpenBrowser(ByVal sURL As String)
@@ -190,7 +319,7 @@ Public Class Form1
     End Sub
 
     Private Sub B_Generate_Test_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Generate_Test.Click
-
+        StartReport(True)
     End Sub
     Private Sub T_IP_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_IP.LostFocus
         If Not IsIpAddressValid(T_IP.Text) Then
@@ -260,7 +389,7 @@ Public Class Form1
     End Sub
 
     Private Sub LinkLabel_ViewReport_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel_ViewReport.LinkClicked
-
+        OpenBrowser(ReportFile)
     End Sub
 
     ''' <summary>
@@ -295,10 +424,16 @@ Public Class Form1
         settings.checked = ConfigData.IsChecked(obj)
     End Sub
     Public Sub AddChapterToDocuments(ByVal title As String, ByVal level As Integer, ByVal html As String, Optional ByVal NoDescription As Boolean = False)
-
+        Dim description As String = ""
+        If ConfigData.data.CB_Descriptions AndAlso Not NoDescription Then
+            For Each c As String() In Chapters
+                If c(2) = title Then description = c(3)
+            Next
+        End If
+        HtmlFile.AddChapter(title, level, html, description)
     End Sub
     Public Sub AddHeaderToDocuments(ByVal title As String, ByVal level As Integer)
-
+        HtmlFile.AddHeader(title, level)
     End Sub
 
 #End Region

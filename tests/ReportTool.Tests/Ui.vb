@@ -47,6 +47,54 @@ Public Module Ui
     End Function
 
     ''' <summary>
+    ''' The main window set to the stand-in's server and a new, empty output folder; returns the folder.
+    ''' </summary>
+    Public Function ReadyForStandIn(ByVal f As Form1) As String
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "reporttool-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        f.T_IP.Text = AxlTests.Server
+        f.T_User.Text = AxlTests.User
+        f.T_password.Text = AxlTests.Password
+        f.T_OutputPath.Text = dir
+        f.T_Report.Text = "Test report"
+        f.CB_Format.SelectedIndex = 0
+        f.RTB_Logging.Clear()
+        Return dir
+    End Function
+
+    ''' <summary>
+    ''' Checks in the report-content dialog, as a user does, only the chapters of these titles.
+    ''' </summary>
+    Public Sub ChooseChapters(ByVal f As Form1, ByVal ParamArray titles() As String)
+        Dim dialog As FormReportContent = Global.ReportTool.My.MyProject.Forms.FormReportContent
+        Dim choose As EventHandler = Sub()
+                                         For Each g As TreeNode In dialog.TV_Content.Nodes(0).Nodes
+                                             For Each c As TreeNode In g.Nodes
+                                                 c.Checked = titles.Contains(c.Text)
+                                             Next
+                                         Next
+                                         dialog.B_ReportContent_SaveClose.PerformClick()
+                                     End Sub
+        AddHandler dialog.Shown, choose
+        f.TabControl1.SelectedTab = f.Config
+        f.B_Show_ReportContents.PerformClick()
+        RemoveHandler dialog.Shown, choose
+        f.TabControl1.SelectedTab = f.Generate
+    End Sub
+
+    ''' <summary>
+    ''' Presses a Generate-tab button and waits until the log names the file written; returns its text.
+    ''' </summary>
+    Public Function Generate(ByVal f As Form1, ByVal button As Button) As String
+        f.TabControl1.SelectedTab = f.Generate
+        button.PerformClick()
+        WaitFor(Function() f.RTB_Logging.Text.Contains("written: ") OrElse f.RTB_Logging.Text.Contains("failed"))
+        Dim m = Text.RegularExpressions.Regex.Match(f.RTB_Logging.Text, "Report written: (.*)")
+        Assert.True(m.Success, f.RTB_Logging.Text)
+        Return File.ReadAllText(m.Groups(1).Value.Trim())
+    End Function
+
+    ''' <summary>
     ''' Pumps the window's messages until done() or the timeout.
     ''' </summary>
     Public Sub WaitFor(ByVal done As Func(Of Boolean), Optional ByVal seconds As Integer = 60)
