@@ -2,6 +2,7 @@
 # Installs what is missing, builds, starts the stand-ins the tests need and runs the tests.
 set -euo pipefail
 cd "$(dirname "$0")/.."
+export PATH="$PWD/stubs:$PATH"
 SUDO=""; [ "$(id -u)" = 0 ] || SUDO=sudo
 need=""
 for p in mono-devel ca-certificates-mono xvfb xauth fp-utils openssl; do

@@ -92,3 +92,14 @@ insert into devicenumplanmap values ('dnm-1', 'dev-1', 'np-1', 1, 'Alice', 'Alic
   ('dnm-9', 'dev-9', 'np-9', 1, 'Ivan', 'Ivan I'), ('dnm-10', 'dev-10', 'np-10', 1, 'Judy', 'Judy J'),
   ('dnm-11', 'dev-11', 'np-11', 1, 'Mallory', 'Mallory M'), ('dnm-12', 'dev-12', 'np-12', 1, 'Lobby', 'Lobby'),
   ('dnm-13', 'dev-1', 'np-2', 2, 'Bob (shared)', 'Bob B');
+
+-- == System, Security, Service, Class of Control ==
+
+-- == Route Plan ==
+
+-- == Media Resources, Voice Mail, Devices, Device Settings ==
+
+-- == Users, User Management, Bulk Administration ==
+
+-- == Phone inventory ==
+
