@@ -86,6 +86,7 @@ Partial Class Form1
         Me.L_Version = New System.Windows.Forms.Label()
         Me.LinkLabel_ReleaseNotes = New System.Windows.Forms.LinkLabel()
         Me.LinkLabel_Datasheet = New System.Windows.Forms.LinkLabel()
+        Me.PB_LogoFix = New System.Windows.Forms.PictureBox()
         Me.GroupBox3 = New System.Windows.Forms.GroupBox()
         Me.L_License = New System.Windows.Forms.Label()
         Me.L_License_Register = New System.Windows.Forms.Label()
@@ -161,6 +162,7 @@ Partial Class Form1
         'About
         '
         Me.About.Controls.Add(Me.GroupBox3)
+        Me.About.Controls.Add(Me.PB_LogoFix)
         Me.About.Controls.Add(Me.LinkLabel_Datasheet)
         Me.About.Controls.Add(Me.LinkLabel_ReleaseNotes)
         Me.About.Controls.Add(Me.L_Version)
@@ -700,6 +702,14 @@ Partial Class Form1
         Me.LinkLabel_Datasheet.Name = "LinkLabel_Datasheet"
         Me.LinkLabel_Datasheet.TabIndex = 4
         '
+        'PB_LogoFix
+        '
+        Me.PB_LogoFix.Location = New System.Drawing.Point(496, 12)
+        Me.PB_LogoFix.Size = New System.Drawing.Size(116, 34)
+        Me.PB_LogoFix.TabStop = False
+        Me.PB_LogoFix.Name = "PB_LogoFix"
+        Me.PB_LogoFix.TabIndex = 5
+        '
         'GroupBox3
         '
         Me.GroupBox3.Controls.Add(Me.LinkLabelEULA)
@@ -713,7 +723,7 @@ Partial Class Form1
         Me.GroupBox3.Size = New System.Drawing.Size(600, 180)
         Me.GroupBox3.Text = "Licence"
         Me.GroupBox3.Name = "GroupBox3"
-        Me.GroupBox3.TabIndex = 5
+        Me.GroupBox3.TabIndex = 6
         Me.GroupBox3.TabStop = False
         '
         'L_License

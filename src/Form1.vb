@@ -164,14 +164,28 @@ Public Class Form1
         CB_Report_CSS.SelectedIndex = Math.Max(CB_Report_CSS.Items.IndexOf("" & filename), 0)
     End Sub
     Public Sub DisplayLicenseStatus()
-
+        If License.Licensed Then
+            Dim ip As String = "", version As String = "", err As String = ""
+            Get_License_Details(ip, version, err)
+            L_License.Text = "Licensed"
+            L_License_Register.Text = "For the server " & ip & ", version " & version & " " & err
+        Else
+            L_License.Text = "Not licensed"
+            L_License_Register.Text = "Without a licence the report tables and the inventory show their first " & CTable.UnlicensedRowsC & " rows only."
+        End If
+        T_HID.Text = License.HardwareID
     End Sub
     ''' <summary>
     ''' All three parameters are ByRef, so the method can assign new values to the caller's
     ''' variables; pass variables, not literals, to get results back.
     ''' </summary>
     Public Sub Get_License_Details(ByRef IP As String, ByRef Version As String, ByRef err As String)
-
+        If License.KeyValueList.ContainsKey("IP") AndAlso License.KeyValueList.ContainsKey("Version") Then
+            IP = License.KeyValueList("IP")
+            Version = License.KeyValueList("Version")
+        Else
+            err = "The licence names no server."
+        End If
     End Sub
 
     Private Sub B_Generate_CUCM_Report_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Generate_CUCM_Report.Click
@@ -209,6 +223,7 @@ Public Class Form1
         Dim err As String = "", msg As String = "", version As String = ""
         Dim passed As Boolean
         Try
+            CLogger.Info(ShowSystemInfo())
             AXL_Init(d.AXLserver, d.AXLserverAdmin, d.AXLserverPwd)
             TestCCMVersion(err, msg, version, passed)
             LogMe(msg)
@@ -302,17 +317,22 @@ Public Class Form1
         End If
     End Sub
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
-
+        OpenBrowser(My.Settings.URL_ReportTool)
     End Sub
     Private Sub LinkLabelGetLicense_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelGetLicense.LinkClicked
-
+        OpenBrowser(My.Settings.URL_GetLicense)
     End Sub
 
     Private Sub LinkLabelEULA_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelEULA.LinkClicked
-
+        OpenBrowser(My.Settings.URL_EULA)
     End Sub
     Private Sub B_ImportLicense_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_ImportLicense.Click
-
+        Using dialog As New OpenFileDialog
+            If dialog.ShowDialog() <> DialogResult.OK Then Exit Sub
+            License.LoadLicense(dialog.FileName)
+            DisplayLicenseStatus()
+            If Not License.Licensed Then L_License_Register.Text = "The licence file " & dialog.FileName & " was not accepted: the program is still not licensed."
+        End Using
     End Sub
     Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
         lasttab = TabControl1.SelectedIndex
@@ -369,6 +389,10 @@ Public Class Form1
             ConfigData.data.N_Objects = paths.Count
         End If
         LoadGUIfromConfigData()
+        L_Version.Text = "Version " & version & " of " & ReleaseDate
+        PB_LogoFix.Image = IIf(IsClassicTheme(), My.Resources.logofix2, My.Resources.logofix)
+        DisplayLicenseStatus()
+        StartNotifier()
     End Sub
 
     Private Sub B_Generate_Inventory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Generate_Inventory.Click
@@ -381,7 +405,7 @@ Public Class Form1
     ''' renaming that control means renaming it here too.
     ''' </summary>
     Private Sub LinkLabelReportTool_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelReportTool.LinkClicked
-
+        OpenBrowser(My.Settings.URL_ReportTool)
     End Sub
 
     Private Sub B_DirOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_DirOpen.Click
@@ -397,10 +421,10 @@ Public Class Form1
     ''' above.
     ''' </summary>
     Private Sub LinkLabel_ReleaseNotes_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel_ReleaseNotes.LinkClicked
-
+        OpenBrowser(My.Settings.URL_ReleaseNotes)
     End Sub
     Private Sub LinkLabel_Datasheet_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel_Datasheet.LinkClicked
-
+        OpenBrowser(My.Settings.URL_Datasheet)
     End Sub
 
 

@@ -17,7 +17,15 @@ Module RIS_Funcs
     ''' Downloads a web page from the internet
     ''' </summary>
     Public Sub GetWebPage(ByVal URL As String, ByRef document As String, ByRef err As String)
-
+        Try
+            Using response As WebResponse = WebRequest.Create(URL).GetResponse()
+                Using reader As New IO.StreamReader(response.GetResponseStream())
+                    document = reader.ReadToEnd()
+                End Using
+            End Using
+        Catch ex As Exception
+            err = ex.Message
+        End Try
     End Sub
 
     ''' <summary>

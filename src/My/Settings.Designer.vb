@@ -35,6 +35,60 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://www.example.com/reporttool/")>  _
+        Public ReadOnly Property URL_ReportTool() As String
+            Get
+                Return CType(Me("URL_ReportTool"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://www.example.com/reporttool/releasenotes.html")>  _
+        Public ReadOnly Property URL_ReleaseNotes() As String
+            Get
+                Return CType(Me("URL_ReleaseNotes"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://www.example.com/reporttool/datasheet.pdf")>  _
+        Public ReadOnly Property URL_Datasheet() As String
+            Get
+                Return CType(Me("URL_Datasheet"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://www.example.com/reporttool/eula.html")>  _
+        Public ReadOnly Property URL_EULA() As String
+            Get
+                Return CType(Me("URL_EULA"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://www.example.com/reporttool/licence.html")>  _
+        Public ReadOnly Property URL_GetLicense() As String
+            Get
+                Return CType(Me("URL_GetLicense"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://www.example.com/reporttool/version.txt")>  _
+        Public ReadOnly Property URL_VersionCheck() As String
+            Get
+                Return CType(Me("URL_VersionCheck"),String)
+            End Get
+        End Property
     End Class
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
