@@ -234,6 +234,8 @@ Module AXL_Funcs
     End Sub
 
     Sub L_CUCM_PhoneNTPReference(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = ChapterTable("Phone NTP Reference", "select n.ipaddress, n.description, t.name as mode from phonentp n left join typephonentpmode t on t.enum = n.tkphonentpmode order by n.ipaddress",
+                               {"IP address", "Description", "Mode"}, {"S", "NONE", "NONE"}, err)
     End Sub
 
     Sub L_CUCM_DateTimeGroup(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
@@ -241,6 +243,7 @@ Module AXL_Funcs
     End Sub
 
     Sub L_CUCM_PresenceGroup(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = ChapterTable("Presence Group", "select name, description from presencegroup order by name", {"Name", "Description"}, {"S", "NONE"}, err)
     End Sub
 
     Function GetRegionbyUUID(ByVal axl As Cisco_AXL.AXLAPIService, ByVal uuid As String) As Cisco_AXL.XRegion
@@ -281,24 +284,43 @@ Module AXL_Funcs
     End Sub
     '###################################################################################################################################################################################
     Sub L_CUCM_DeviceMobilityGroup(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = ChapterTable("Device Mobility Group", "select name, description from devicemobilitygroup order by name", {"Name", "Description"}, {"S", "NONE"}, err)
     End Sub
 
     Sub L_CUCM_DeviceMobilityInfo(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = ChapterTable("Device Mobility Info", "select m.name, m.subnet, m.subnetmasksz, p.name as devicepool from devicemobility m left join devicepooldevicemobilitymap x on x.fkdevicemobility = m.pkid left join devicepool p on p.pkid = x.fkdevicepool order by m.name, p.name",
+                               {"Name", "Subnet", "Subnet mask (bits)", "Device pool"}, {"S", "S", "S", "NONE"}, err)
     End Sub
 
     Sub L_CUCM_DHCPServer(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = ChapterTable("DHCP Server", "select p.name, d.primarydnsipaddress, d.domainname, d.primarytftpserveripaddress from dhcpserver d left join processnode p on p.pkid = d.fkprocessnode order by p.name",
+                               {"Server", "Primary DNS", "Domain name", "TFTP server"}, {"S", "NONE", "NONE", "NONE"}, err)
     End Sub
     '###################################################################################################################################################################################
     Sub L_CUCM_DHCPSubnet(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = ChapterTable("DHCP Subnet", "select p.name, s.subnetipaddress, s.subnetmask, s.primarystartipaddress, s.primaryendipaddress, s.primaryrouteripaddress from dhcpsubnet s left join dhcpserver d on d.pkid = s.fkdhcpserver left join processnode p on p.pkid = d.fkprocessnode order by p.name, s.subnetipaddress",
+                               {"Server", "Subnet", "Subnet mask", "First address", "Last address", "Router"}, {"S", "S", "S", "S", "S", "NONE"}, err)
     End Sub
 
     Sub L_CUCM_LDAPSystem(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings, ByRef SyncEnabled As Boolean)
+        Dim arr(,) As String = Nothing, h As Hashtable = Nothing
+        GetSqlcmdArr("select c.syncenabled, t.name as servertype from ldapsystemconfig c left join typeldapserver t on t.enum = c.tkldapserver", arr, h, err)
+        If err <> "" Then
+            HTMLstr = strErrorOccuredC
+            Exit Sub
+        End If
+        SyncEnabled = arr.GetLength(0) > 0 AndAlso arr(0, 0) = "t"
+        HTMLstr = ArrTable(arr, "LDAP System", {"Synchronizing from LDAP server", "LDAP server type"}, {"BoolEnabled", "NONE"})
     End Sub
     '###################################################################################################################################################################################
     Sub L_CUCM_LDAPDirectory(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = ChapterTable("LDAP Directory", "select c.name, c.ldapdn, c.usersearchbase, h.hostname, h.portnumber, h.sslenabled from directorypluginconfig c left join directorypluginhost h on h.fkdirectorypluginconfig = c.pkid order by c.name, h.priority",
+                               {"Name", "Manager DN", "User search base", "Server", "Port", "SSL"}, {"S", "S", "S", "NONE", "S", "YN"}, err)
     End Sub
     '###################################################################################################################################################################################
     Sub L_CUCM_LDAPAuthentication(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = ChapterTable("LDAP Authentication", "select a.ldapdn, a.usersearchbase, h.hostname, h.portnumber, h.sslenabled from ldapauthentication a left join ldapauthenticationhost h on h.fkldapauthentication = a.pkid order by h.priority",
+                               {"Manager DN", "User search base", "Server", "Port", "SSL"}, {"S", "S", "NONE", "S", "YN"}, err)
     End Sub
     '###################################################################################################################################################################################
 
@@ -308,19 +330,27 @@ Module AXL_Funcs
     End Sub
     '###################################################################################################################################################################################
     Sub L_CUCM_PhysicalLocation(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = ChapterTable("Physical Location", "select name, description from physicallocation order by name", {"Name", "Description"}, {"S", "NONE"}, err)
     End Sub
 
     Sub L_CUCM_SRST(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = ChapterTable("SRST", "select name, ipaddress, port, sipnetworkipaddress, sipport from srst order by name",
+                               {"Name", "IP address", "Port", "SIP network address", "SIP port"}, {"S", "NONE", "S", "NONE", "S"}, err)
     End Sub
 
     Sub L_CUCM_MLPPDomain(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = ChapterTable("MLPP Domain", "select name, domainid from mlppdomain order by name", {"Name", "Domain ID"}, {"S", "S"}, err)
     End Sub
 
     '###################################################################################################################################################################################
     Sub L_CUCM_EnterpriseParameters(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = ChapterTable("Enterprise Parameters", "select c.paramname, c.paramvalue from processconfig c join processnode p on p.pkid = c.fkprocessnode where p.systemnode = ? order by c.paramname",
+                               {"Parameter", "Value"}, {"S", "NONE"}, err, {"t"})
     End Sub
 
     Sub L_CUCM_ServiceParameters(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = ChapterTable("Service Parameters", "select p.name, s.name as service, c.paramname, c.paramvalue from processconfig c join processnode p on p.pkid = c.fkprocessnode left join typeservice s on s.enum = c.tkservice where p.systemnode = ? order by p.name, s.name, c.paramname",
+                               {"Server", "Service", "Parameter", "Value"}, {"S", "NONE", "S", "NONE"}, err, {"f"})
     End Sub
 
 #End Region
@@ -328,18 +358,26 @@ Module AXL_Funcs
 #Region " LISTS -  SECURITY "
 
     Sub L_CUCM_PhoneSecurityProfile(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = ChapterTable("Phone Security Profile", "select s.name, s.description, m.name as model, p.name as protocol, d.name as securitymode from securityprofile s join typemodel m on m.enum = s.tkmodel left join typedeviceprotocol p on p.enum = s.tkdeviceprotocol left join typedevicesecuritymode d on d.enum = s.tkdevicesecuritymode where m.tkclass = ? order by s.name",
+                               {"Name", "Description", "Phone model", "Protocol", "Device security mode"}, {"S", "NONE", "S", "S", "NONE"}, err, {"1"})
     End Sub
     '###################################################################################################################################################################################
     Sub L_CUCM_SIPTrunkSecurityProfile(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = ChapterTable("SIP Trunk Security Profile", "select s.name, s.description, d.name as securitymode, s.incomingport, s.enabledigestauthentication from securityprofile s join typemodel m on m.enum = s.tkmodel left join typedevicesecuritymode d on d.enum = s.tkdevicesecuritymode where m.tkclass = ? order by s.name",
+                               {"Name", "Description", "Device security mode", "Incoming port", "Digest authentication"}, {"S", "NONE", "NONE", "S", "YN"}, err, {"18"})
     End Sub
 #End Region
 
 #Region " LISTS - SERVICE "
     '###################################################################################################################################################################################
     Sub L_CUCM_ApplicationServer(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = ChapterTable("Application Server", "select a.name, t.name as servertype, a.ipaddress from appserver a left join typeappserver t on t.enum = a.tkappserver order by a.name",
+                               {"Name", "Type", "IP address"}, {"S", "NONE", "NONE"}, err)
     End Sub
 
     Sub L_CUCM_LicenseUnitReport(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = ChapterTable("License Unit Report", "select t.name, l.unitsauthorized, l.unitsused from licensedistributionused l left join typelicensefeature t on t.enum = l.tklicensefeature order by t.name",
+                               {"Feature", "Units authorized", "Units used"}, {"S", "S", "S"}, err)
     End Sub
 
 #End Region
@@ -347,15 +385,28 @@ Module AXL_Funcs
 #Region " LISTS - CALL ROUTING - CLASS OF CONTROL "
     '###################################################################################################################################################################################
     Sub L_CUCM_AARGroup(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = ChapterTable("AAR Group", "select f.name, t.name as togroup, m.prefixdigits from aargroup f left join aargroupmatrix m on m.fkaargroup_from = f.pkid left join aargroup t on t.pkid = m.fkaargroup_to order by f.name, t.name",
+                               {"Name", "To AAR group", "Prefix digits"}, {"S", "NONE", "NONE"}, err)
     End Sub
     '###################################################################################################################################################################################
     Sub L_CUCM_ApplicationDialRules(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = DialRulesTable("Application Dial Rules", "Application", err)
     End Sub
 
     Sub L_CUCM_DirectoryLookupDialRules(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = DialRulesTable("Directory Lookup Dial Rules", "Directory Lookup", err)
     End Sub
 
+    ''' <summary>
+    ''' The dial rules of one kind (typedialpattern), each with its patterns' parameters in order.
+    ''' </summary>
+    Function DialRulesTable(ByVal caption As String, ByVal kind As String, ByRef err As String) As String
+        Return ChapterTable(caption, "select r.name, r.description, t.name as parameter, p.value from dialrules r join typedialpattern k on k.enum = r.tkdialpattern left join dialrulespatterns p on p.fkdialrules = r.pkid left join typedialparameter t on t.enum = p.tkdialparameter where k.name = ? order by r.name, p.selectionorder",
+                            {"Name", "Description", "Parameter", "Value"}, {"S", "NONE", "NONE", "S"}, err, {kind})
+    End Function
+
     Sub L_CUCM_SIPDialRules(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = DialRulesTable("SIP Dial Rules", "SIP", err)
     End Sub
 
     '###################################################################################################################################################################################

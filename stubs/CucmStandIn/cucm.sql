@@ -94,6 +94,81 @@ insert into devicenumplanmap values ('dnm-1', 'dev-1', 'np-1', 1, 'Alice', 'Alic
   ('dnm-13', 'dev-1', 'np-2', 2, 'Bob (shared)', 'Bob B');
 
 -- == System, Security, Service, Class of Control ==
+create table typephonentpmode (enum integer primary key, name text);
+insert into typephonentpmode values (0, 'Directed Broadcast'), (1, 'Unicast'), (2, 'Multicast'), (3, 'Anycast');
+create table phonentp (pkid text primary key, ipaddress text, description text, tkphonentpmode integer);
+insert into phonentp values ('sys-ntp-1', '192.0.2.123', 'Main time server', 1), ('sys-ntp-2', '192.0.2.124', '', 2);
+create table presencegroup (pkid text primary key, name text, description text);
+insert into presencegroup values ('sys-pg-1', 'Standard Presence group', 'Default presence group'), ('sys-pg-2', 'PG_Managers', 'Managers and assistants');
+create table devicemobilitygroup (pkid text primary key, name text, description text);
+insert into devicemobilitygroup values ('sys-dmg-1', 'DMG_Europe', 'European sites'), ('sys-dmg-2', 'DMG_America', '');
+create table devicemobility (pkid text primary key, name text, subnet text, subnetmasksz integer);
+insert into devicemobility values ('sys-dm-1', 'DMI_HQ', '10.1.0.0', 16), ('sys-dm-2', 'DMI_Branch', '10.2.0.0', 24);
+create table devicepooldevicemobilitymap (pkid text primary key, fkdevicemobility text, fkdevicepool text);
+insert into devicepooldevicemobilitymap values ('sys-dpm-1', 'sys-dm-1', 'dp-1'), ('sys-dpm-2', 'sys-dm-2', 'dp-2'), ('sys-dpm-3', 'sys-dm-2', 'dp-1');
+create table dhcpserver (pkid text primary key, fkprocessnode text, primarydnsipaddress text, domainname text, primarytftpserveripaddress text);
+insert into dhcpserver values ('sys-dhs-1', 'pn-1', '192.0.2.53', 'example.com', '127.0.0.1'), ('sys-dhs-2', 'pn-2', '', '', '127.0.0.2');
+create table dhcpsubnet (pkid text primary key, fkdhcpserver text, subnetipaddress text, subnetmask text, primarystartipaddress text, primaryendipaddress text, primaryrouteripaddress text);
+insert into dhcpsubnet values ('sys-dsn-1', 'sys-dhs-1', '10.1.10.0', '255.255.255.0', '10.1.10.10', '10.1.10.200', '10.1.10.1'),
+  ('sys-dsn-2', 'sys-dhs-2', '10.2.10.0', '255.255.255.0', '10.2.10.10', '10.2.10.100', '');
+create table typeldapserver (enum integer primary key, name text);
+insert into typeldapserver values (1, 'Microsoft Active Directory'), (2, 'Netscape or Sun ONE LDAP Server');
+-- One row, as in Unified CM: synchronization is off.
+create table ldapsystemconfig (pkid text primary key, syncenabled text, tkldapserver integer);
+insert into ldapsystemconfig values ('sys-ldsys-1', 'f', 1);
+create table directorypluginconfig (pkid text primary key, name text, ldapdn text, usersearchbase text);
+insert into directorypluginconfig values ('sys-ldd-1', 'LDAP_Corp', 'cn=sync,ou=service,dc=example,dc=com', 'ou=users,dc=example,dc=com'),
+  ('sys-ldd-2', 'LDAP_Lab', 'cn=admin,dc=lab,dc=example,dc=com', 'dc=lab,dc=example,dc=com');
+create table directorypluginhost (pkid text primary key, fkdirectorypluginconfig text, hostname text, portnumber integer, sslenabled text, priority integer);
+insert into directorypluginhost values ('sys-ldh-1', 'sys-ldd-1', 'dc1.example.com', 389, 'f', 1), ('sys-ldh-2', 'sys-ldd-1', 'dc2.example.com', 636, 't', 2),
+  ('sys-ldh-3', 'sys-ldd-2', 'ldap.lab.example.com', 389, 'f', 1);
+-- One row, as in Unified CM.
+create table ldapauthentication (pkid text primary key, ldapdn text, usersearchbase text);
+insert into ldapauthentication values ('sys-lda-1', 'cn=auth,ou=service,dc=example,dc=com', 'ou=users,dc=example,dc=com');
+create table ldapauthenticationhost (pkid text primary key, fkldapauthentication text, hostname text, portnumber integer, sslenabled text, priority integer);
+insert into ldapauthenticationhost values ('sys-ldah-1', 'sys-lda-1', 'dc1.example.com', 636, 't', 1), ('sys-ldah-2', 'sys-lda-1', 'dc2.example.com', 636, 't', 2);
+create table physicallocation (pkid text primary key, name text, description text);
+insert into physicallocation values ('sys-phl-1', 'Zurich HQ', 'Head office'), ('sys-phl-2', 'Boston', '');
+create table srst (pkid text primary key, name text, ipaddress text, port integer, sipnetworkipaddress text, sipport integer);
+insert into srst values ('sys-srst-1', 'SRST_Branch', '10.2.0.1', 2000, '10.2.0.1', 5060), ('sys-srst-2', 'SRST_Lab', '10.3.0.1', 2000, '', 5060);
+create table mlppdomain (pkid text primary key, name text, domainid text);
+insert into mlppdomain values ('sys-mlpp-1', 'MLPP_Default', '000000'), ('sys-mlpp-2', 'MLPP_Ops', '0000FF');
+create table typeservice (enum integer primary key, name text);
+insert into typeservice values (0, 'Cisco CallManager'), (1, 'Cisco Tftp'), (11, 'Enterprise Wide');
+create table processconfig (pkid text primary key, fkprocessnode text, tkservice integer, paramname text, paramvalue text);
+insert into processconfig values ('sys-pc-1', 'pn-0', 11, 'ClusterID', 'StandAloneCluster'), ('sys-pc-2', 'pn-0', 11, 'URLDirectories', 'http://127.0.0.1:8080/ccmcip/xmldirectory.jsp'),
+  ('sys-pc-3', 'pn-1', 0, 'T302Timer', '10000'), ('sys-pc-4', 'pn-2', 1, 'MaxServingCount', '500');
+create table typedevicesecuritymode (enum integer primary key, name text);
+insert into typedevicesecuritymode values (1, 'Non Secure'), (2, 'Authenticated'), (3, 'Encrypted');
+create table securityprofile (pkid text primary key, name text, description text, tkmodel integer, tkdeviceprotocol integer, tkdevicesecuritymode integer, incomingport integer, enabledigestauthentication text);
+insert into securityprofile values ('sys-sp-1', 'Cisco 7960 - Standard SCCP Non-Secure Profile', 'Non secure profile', 7, 0, 1, null, null),
+  ('sys-sp-2', 'Cisco 7970 - Standard SIP Secure Profile', 'Encrypted SIP', 30006, 11, 3, null, null),
+  ('sys-sp-3', 'Non Secure SIP Trunk Profile', 'Default trunk profile', 131, 11, 1, 5060, 'f'),
+  ('sys-sp-4', 'SIP Trunk Digest Profile', '', 131, 11, 2, 5061, 't');
+create table typeappserver (enum integer primary key, name text);
+insert into typeappserver values (1, 'Cisco Unity'), (2, 'Cisco Unity Connection');
+create table appserver (pkid text primary key, name text, tkappserver integer, ipaddress text);
+insert into appserver values ('sys-as-1', 'Unity_HQ', 1, '192.0.2.20'), ('sys-as-2', 'CUC_Branch', 2, '192.0.2.21');
+create table typelicensefeature (enum integer primary key, name text);
+insert into typelicensefeature values (1, 'Phone Unit License'), (2, 'Node License');
+create table licensedistributionused (pkid text primary key, tklicensefeature integer, unitsauthorized integer, unitsused integer);
+insert into licensedistributionused values ('sys-lic-1', 1, 100, 37), ('sys-lic-2', 2, 2, 2);
+create table aargroup (pkid text primary key, name text);
+insert into aargroup values ('sys-aar-1', 'AAR_HQ'), ('sys-aar-2', 'AAR_Branch');
+create table aargroupmatrix (pkid text primary key, fkaargroup_from text, fkaargroup_to text, prefixdigits text);
+insert into aargroupmatrix values ('sys-aarm-1', 'sys-aar-1', 'sys-aar-2', '0041445'), ('sys-aarm-2', 'sys-aar-2', 'sys-aar-1', '0041446');
+create table typedialpattern (enum integer primary key, name text);
+insert into typedialpattern values (0, 'Application'), (1, 'Directory Lookup'), (2, 'SIP');
+create table typedialparameter (enum integer primary key, name text);
+insert into typedialparameter values (1, 'Number Begins With'), (2, 'Number of Digits'), (3, 'Total Digits to be Removed'), (4, 'Prefix With Pattern'), (5, 'Pattern');
+create table dialrules (pkid text primary key, name text, description text, tkdialpattern integer);
+insert into dialrules values ('sys-dr-1', 'AppRule_National', 'Add the outside line', 0), ('sys-dr-2', 'AppRule_Intl', '', 0),
+  ('sys-dr-3', 'DirRule_Internal', 'Keep the extension', 1), ('sys-dr-4', 'DirRule_Zurich', '', 1),
+  ('sys-dr-5', 'SIP_7960', '7940 and 7960 rules', 2), ('sys-dr-6', 'SIP_Emergency', '', 2);
+create table dialrulespatterns (pkid text primary key, fkdialrules text, selectionorder integer, tkdialparameter integer, value text);
+insert into dialrulespatterns values ('sys-drp-1', 'sys-dr-1', 1, 1, '044'), ('sys-drp-2', 'sys-dr-1', 2, 4, '0'),
+  ('sys-drp-3', 'sys-dr-2', 1, 1, '+'), ('sys-drp-4', 'sys-dr-3', 1, 2, '10'), ('sys-drp-5', 'sys-dr-3', 2, 3, '6'),
+  ('sys-drp-6', 'sys-dr-4', 1, 1, '4144'), ('sys-drp-7', 'sys-dr-5', 1, 5, '1...'), ('sys-drp-8', 'sys-dr-6', 1, 5, '112');
 
 -- == Route Plan ==
 
