@@ -364,77 +364,195 @@ Module AXL_Funcs
 
 #Region " LISTS - CALL ROUTING - ROUTE PLAN "
 
+    ''' <summary>
+    ''' A table of arr's rows (ordered by entry) as ArrTable makes it, but the rows of one entry (the
+    ''' same first nKey values) make one row, the other columns' values joined with "<br>".
+    ''' </summary>
+    Function GroupTable(ByRef arr(,) As String, ByVal caption As String, ByVal headers() As String, ByVal formats() As String, ByVal nKey As Integer) As String
+        Dim t As New CTable(arr.GetLength(0), caption)
+        t.AddHeader(headers)
+        Dim vals() As String = Nothing, key As String = Nothing
+        For r As Integer = 0 To arr.GetLength(0) - 1
+            Dim k As String = ""
+            For c As Integer = 0 To nKey - 1
+                k &= arr(r, c) & vbTab
+            Next
+            If k = key Then
+                For c As Integer = nKey To headers.Length - 1
+                    vals(c) &= "<br>" & FormatValue(formats(c), arr(r, c))
+                Next
+                Continue For
+            End If
+            If vals IsNot Nothing Then t.AddRow(vals)
+            key = k
+            ReDim vals(headers.Length - 1)
+            For c As Integer = 0 To headers.Length - 1
+                vals(c) = FormatValue(formats(c), arr(r, c))
+            Next
+        Next
+        If vals IsNot Nothing Then t.AddRow(vals) Else t.NoRecords()
+        t.Close()
+        Return t.html
+    End Function
+
+    ''' <summary>
+    ''' ChapterTable with the rows of one entry grouped as GroupTable does.
+    ''' </summary>
+    Function GroupChapter(ByVal caption As String, ByVal SQLcmd As String, ByVal headers() As String, ByVal formats() As String, ByVal nKey As Integer, ByRef err As String, Optional ByVal values() As String = Nothing) As String
+        Dim arr(,) As String = Nothing, h As Hashtable = Nothing
+        GetSqlcmdArr(SQLcmd, arr, h, err, values)
+        If err <> "" Then Return strErrorOccuredC
+        Return GroupTable(arr, caption, headers, formats, nKey)
+    End Function
+
+    ''' <summary>
+    ''' From one query the detail table of every column and the short one of the first nShort columns.
+    ''' </summary>
+    Sub PairTables(ByVal caption As String, ByVal SQLcmd As String, ByVal headers() As String, ByVal formats() As String, ByVal nKey As Integer, ByVal nShort As Integer,
+                   ByRef err As String, ByRef HTMLdetail As String, ByRef HTMLshort As String, Optional ByVal values() As String = Nothing)
+        Dim arr(,) As String = Nothing, h As Hashtable = Nothing
+        GetSqlcmdArr(SQLcmd, arr, h, err, values)
+        If err <> "" Then
+            HTMLdetail = strErrorOccuredC
+            HTMLshort = strErrorOccuredC
+            Exit Sub
+        End If
+        HTMLdetail = GroupTable(arr, caption, headers, formats, nKey)
+        HTMLshort = GroupTable(arr, caption, headers.Take(nShort).ToArray(), formats, Math.Min(nKey, nShort))
+    End Sub
+
+    Const PatternSqlC As String = "select n.dnorpattern, p.name as pt, n.description from numplan n left join routepartition p on p.pkid = n.fkroutepartition where n.tkpatternusage = ? order by n.dnorpattern, p.name"
+    Const DNSqlC As String = "select n.dnorpattern, p.name as pt, n.description, n.alertingname, d.name as devname from numplan n left join routepartition p on p.pkid = n.fkroutepartition left join devicenumplanmap m on m.fknumplan = n.pkid left join device d on d.pkid = m.fkdevice where n.tkpatternusage = ? order by n.dnorpattern, p.name, d.name"
+    Const TranslationSqlC As String = "select n.dnorpattern, p.name as pt, n.description, c.name as css, n.calledpartytransformationmask, n.prefixdigitsout, n.blockenable from numplan n left join routepartition p on p.pkid = n.fkroutepartition left join callingsearchspace c on c.pkid = n.fkcallingsearchspace_translation where n.tkpatternusage = ? order by n.dnorpattern, p.name"
+    Const PartitionSqlC As String = "select p.name, p.description, s.name as timeschedule from routepartition p left join timeschedule s on s.pkid = p.fktimeschedule where p.tkpatternusage = ? order by p.name"
+    Const CSSSqlC As String = "select c.name, c.description, p.name as pt from callingsearchspace c left join callingsearchspacemember m on m.fkcallingsearchspace = c.pkid left join routepartition p on p.pkid = m.fkroutepartition where c.tkpatternusage = ? order by c.name, m.sortorder"
+
     Sub L_CUCM_RouteFilter(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = ChapterTable("Route Filter", "select f.name, d.name as dialplan, f.clause from routefilter f left join dialplan d on d.pkid = f.fkdialplan order by f.name",
+                               {"Name", "Dial plan", "Clause"}, {"S", "NONE", "NONE"}, err)
     End Sub
     '###################################################################################################################################################################################
     Sub L_CUCM_RouteList_RouteGroup(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        Dim arr(,) As String = Nothing, h As Hashtable = Nothing
+        GetSqlcmdArr("select d.name, d.description, g.name as routegroup, g.pkid from device d join routelist l on l.fkdevice = d.pkid join routegroup g on g.pkid = l.fkroutegroup order by d.name, l.selectionorder", arr, h, err)
+        For r As Integer = 0 To arr.GetLength(0) - 1
+            Dim list As String = ""
+            MemberPortList("select d.name, m.port from routegroupdevicemap m join device d on d.pkid = m.fkdevice where m.fkroutegroup = ? order by m.deviceselectionorder", list, err, {arr(r, 3)})
+            arr(r, 3) = list
+        Next
+        If err <> "" Then
+            HTMLstr = strErrorOccuredC
+            Exit Sub
+        End If
+        HTMLstr = GroupTable(arr, "Route List / Route Group", {"Route List", "Description", "Route Group", "Members"}, {"S", "NONE", "S", ""}, 2)
     End Sub
 
+    ''' <summary>
+    ''' The members of one route group (values: its pkid) with their ports, in order, joined with ", ".
+    ''' </summary>
     Sub MemberPortList(ByVal SQLcmd As String, ByRef list As String, ByRef err As String, Optional ByVal values() As String = Nothing)
+        Dim arr(,) As String = Nothing, h As Hashtable = Nothing
+        list = ""
+        GetSqlcmdArr(SQLcmd, arr, h, err, values)
+        For r As Integer = 0 To arr.GetLength(0) - 1
+            If r > 0 Then list &= ", "
+            list &= S(arr(r, 0)) & IIf(arr(r, 1) = "0", " (all ports)", " (port " & S(arr(r, 1)) & ")")
+        Next
     End Sub
 
     Sub L_CUCM_RoutePattern(ByRef err As String, ByRef HTMLstr As String, ByRef HTMLshort As String, ByRef settings As CobjSettings)
+        PairTables("Route Pattern", "select n.dnorpattern, p.name as pt, d.name as devname, n.description, f.name as routefilter, n.blockenable, n.calledpartytransformationmask, n.prefixdigitsout from numplan n left join routepartition p on p.pkid = n.fkroutepartition left join devicenumplanmap m on m.fknumplan = n.pkid left join device d on d.pkid = m.fkdevice left join routefilter f on f.pkid = n.fkroutefilter where n.tkpatternusage = 5 order by n.dnorpattern, p.name",
+                   {"Route Pattern", "Partition", "Gateway / Route List", "Description", "Route Filter", "Blocked", "Called party mask", "Prefix digits"}, {"S", "NONE", "NONE", "NONE", "NONE", "YN", "NONE", "NONE"}, 8, 3, err, HTMLstr, HTMLshort)
     End Sub
     '###################################################################################################################################################################################
     Sub L_CUCM_HP_HL_LG(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = GroupChapter("Hunt Pilot / Hunt List / Line Group", "select n.dnorpattern, p.name as pt, d.name as huntlist, g.name as linegroup, a.name as algorithm, mn.dnorpattern as member from numplan n left join routepartition p on p.pkid = n.fkroutepartition left join devicenumplanmap dm on dm.fknumplan = n.pkid left join device d on d.pkid = dm.fkdevice left join routelist l on l.fkdevice = d.pkid left join linegroup g on g.pkid = l.fklinegroup left join typedistributealgorithm a on a.enum = g.tkdistributealgorithm left join linegroupnumplanmap gm on gm.fklinegroup = g.pkid left join numplan mn on mn.pkid = gm.fknumplan where n.tkpatternusage = 7 order by n.dnorpattern, p.name, l.selectionorder, gm.lineselectionorder",
+                               {"Hunt Pilot", "Partition", "Hunt List", "Line Group", "Distribution", "Members"}, {"S", "NONE", "NONE", "NONE", "NONE", "NONE"}, 5, err)
     End Sub
 
     Sub L_CUCM_HuntPilot(ByRef err As String, ByRef HTMLstr As String, ByRef HTMLshort As String, ByRef settings As CobjSettings)
+        PairTables("Hunt Pilot", "select n.dnorpattern, p.name as pt, d.name as huntlist, n.description, n.alertingname, n.blockenable from numplan n left join routepartition p on p.pkid = n.fkroutepartition left join devicenumplanmap m on m.fknumplan = n.pkid left join device d on d.pkid = m.fkdevice where n.tkpatternusage = 7 order by n.dnorpattern, p.name",
+                   {"Hunt Pilot", "Partition", "Hunt List", "Description", "Alerting name", "Blocked"}, {"S", "NONE", "NONE", "NONE", "NONE", "YN"}, 6, 3, err, HTMLstr, HTMLshort)
     End Sub
     '###################################################################################################################################################################################
     Sub L_CUCM_SIPRoutePattern(ByRef err As String, ByRef HTMLstr As String, ByRef HTMLshort As String, ByRef settings As CobjSettings)
+        PairTables("SIP Route Pattern", "select n.dnorpattern, p.name as pt, d.name as devname, n.description, n.blockenable from numplan n left join routepartition p on p.pkid = n.fkroutepartition left join devicenumplanmap m on m.fknumplan = n.pkid left join device d on d.pkid = m.fkdevice where n.tkpatternusage = 9 order by n.dnorpattern, p.name",
+                   {"Pattern", "Partition", "SIP Trunk", "Description", "Blocked"}, {"S", "NONE", "NONE", "NONE", "YN"}, 5, 3, err, HTMLstr, HTMLshort)
     End Sub
     '###################################################################################################################################################################################
     Sub L_CUCM_TimeScheduleAndPeriod(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = GroupChapter("Time Schedule / Time Period", "select s.name, s.description, t.name as timeperiod, ds.name as startday, de.name as endday from timeschedule s left join timescheduletimeperiodmap m on m.fktimeschedule = s.pkid left join timeperiod t on t.pkid = m.fktimeperiod left join typedayofweek ds on ds.enum = t.tkdayofweek_start left join typedayofweek de on de.enum = t.tkdayofweek_end order by s.name, t.name",
+                               {"Time Schedule", "Description", "Time Period", "From", "To"}, {"S", "NONE", "NONE", "NONE", "NONE"}, 2, err)
     End Sub
     '###################################################################################################################################################################################
     Sub L_CUCM_Partition(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = ChapterTable("Partition", PartitionSqlC, {"Name", "Description", "Time Schedule"}, {"S", "NONE", "NONE"}, err, {"2"})
     End Sub
     '###################################################################################################################################################################################
     Sub L_CUCM_CallingSearchSpace(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = GroupChapter("Calling Search Space", CSSSqlC, {"Name", "Description", "Partitions"}, {"S", "NONE", "NONE"}, 2, err, {"2"})
     End Sub
     '###################################################################################################################################################################################
     Sub L_CUCM_IntercomRoutePartition(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = ChapterTable("Intercom Route Partition", PartitionSqlC, {"Name", "Description", "Time Schedule"}, {"S", "NONE", "NONE"}, err, {"13"})
     End Sub
 
     Sub L_CUCM_IntercomCallingSearchSpace(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+        HTMLstr = GroupChapter("Intercom Calling Search Space", CSSSqlC, {"Name", "Description", "Partitions"}, {"S", "NONE", "NONE"}, 2, err, {"13"})
     End Sub
 
     Sub L_CUCM_IntercomDirectoryNumber(ByRef err As String, ByRef HTMLdetail As String, ByRef HTMLshort As String, ByRef settings As CobjSettings)
+        PairTables("Intercom Directory Number", DNSqlC, {"Directory Number", "Partition", "Description", "Alerting name", "Devices"}, {"S", "NONE", "NONE", "NONE", "NONE"}, 4, 3, err, HTMLdetail, HTMLshort, {"13"})
     End Sub
 	'###################################################################################################################################################################################
 	Sub L_CUCM_IntercomTranslationPattern(ByRef err As String, ByRef HTMLstr As String, ByRef HTMLshort As String, ByRef settings As CobjSettings)
+		PairTables("Intercom Translation Pattern", TranslationSqlC, {"Pattern", "Partition", "Description", "Calling Search Space", "Called party mask", "Prefix digits", "Blocked"},
+		           {"S", "NONE", "NONE", "NONE", "NONE", "NONE", "YN"}, 7, 3, err, HTMLstr, HTMLshort, {"14"})
 	End Sub
 
 	'###################################################################################################################################################################################
 	Sub L_CUCM_ClientMatterCodes(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = ChapterTable("Client Matter Codes", "select code, description from cmcinfo order by code", {"Code", "Description"}, {"S", "NONE"}, err)
 	End Sub
 	'###################################################################################################################################################################################
 	Sub L_CUCM_ForcedAuthorizationCodes(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = ChapterTable("Forced Authorization Codes", "select name, code, authorizationlevel from facinfo order by name", {"Name", "Code", "Authorization level"}, {"S", "S", "S"}, err)
 	End Sub
 
 	Sub L_CUCM_TranslationPattern(ByRef err As String, ByRef HTMLstr As String, ByRef HTMLshort As String, ByRef settings As CobjSettings)
+		PairTables("Translation Pattern", TranslationSqlC, {"Pattern", "Partition", "Description", "Calling Search Space", "Called party mask", "Prefix digits", "Blocked"},
+		           {"S", "NONE", "NONE", "NONE", "NONE", "NONE", "YN"}, 7, 3, err, HTMLstr, HTMLshort, {"3"})
 	End Sub
 
 	Sub L_CUCM_CallPark(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = ChapterTable("Call Park", PatternSqlC, {"Number", "Partition", "Description"}, {"S", "NONE", "NONE"}, err, {"0"})
 	End Sub
 
 	Sub L_CUCM_DirectedCallPark(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = ChapterTable("Directed Call Park", PatternSqlC, {"Number", "Partition", "Description"}, {"S", "NONE", "NONE"}, err, {"12"})
 	End Sub
 	'###################################################################################################################################################################################
 	Sub L_CUCM_CallPickupGroup(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = GroupChapter("Call Pickup Group", "select g.name, n.dnorpattern, p.name as pt, mn.dnorpattern as member from pickupgroup g left join numplan n on n.pkid = g.fknumplan_pickup left join routepartition p on p.pkid = n.fkroutepartition left join pickupgrouplinemap m on m.fkpickupgroup = g.pkid left join numplan mn on mn.pkid = m.fknumplan_line order by g.name, mn.dnorpattern",
+		                       {"Name", "Number", "Partition", "Members"}, {"S", "NONE", "NONE", "NONE"}, 3, err)
 	End Sub
 
 	Sub L_CUCM_DirectoryNumber(ByRef err As String, ByRef HTMLdetail As String, ByRef HTMLshort As String, ByRef settings As CobjSettings)
+		PairTables("Directory Number", DNSqlC, {"Directory Number", "Partition", "Description", "Alerting name", "Devices"}, {"S", "NONE", "NONE", "NONE", "NONE"}, 4, 3, err, HTMLdetail, HTMLshort, {"2"})
 	End Sub
 	'###################################################################################################################################################################################
 	Sub L_CUCM_MeetMeNumberPattern(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = ChapterTable("Meet-Me Number/Pattern", PatternSqlC, {"Number / Pattern", "Partition", "Description"}, {"S", "NONE", "NONE"}, err, {"1"})
 	End Sub
 	'###################################################################################################################################################################################
 	Sub L_CUCM_RoutePlanReport(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = GroupChapter("Route Plan Report", "select n.dnorpattern, p.name as pt, t.name as patternusage, n.description, d.name as devname from numplan n left join routepartition p on p.pkid = n.fkroutepartition left join typepatternusage t on t.enum = n.tkpatternusage left join devicenumplanmap m on m.fknumplan = n.pkid left join device d on d.pkid = m.fkdevice order by n.dnorpattern, p.name, d.name",
+		                       {"Pattern", "Partition", "Type", "Description", "Leads to"}, {"S", "NONE", "S", "NONE", "NONE"}, 4, err)
 	End Sub
 	'###################################################################################################################################################################################
 	Sub L_CUCM_TransformationPattern(ByRef err As String, ByRef HTMLstr As String, ByRef HTMLshort As String, ByRef settings As CobjSettings)
+		PairTables("Transformation Pattern", "select n.dnorpattern, p.name as pt, t.name as patternusage, n.description, n.callingpartytransformationmask, n.calledpartytransformationmask, n.prefixdigitsout from numplan n left join routepartition p on p.pkid = n.fkroutepartition left join typepatternusage t on t.enum = n.tkpatternusage where n.tkpatternusage = 15 or n.tkpatternusage = 20 order by n.dnorpattern, p.name",
+		           {"Pattern", "Partition", "Type", "Description", "Calling party mask", "Called party mask", "Prefix digits"}, {"S", "NONE", "S", "NONE", "NONE", "NONE", "NONE"}, 7, 3, err, HTMLstr, HTMLshort)
 	End Sub
 
 

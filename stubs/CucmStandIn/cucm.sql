@@ -96,6 +96,96 @@ insert into devicenumplanmap values ('dnm-1', 'dev-1', 'np-1', 1, 'Alice', 'Alic
 -- == System, Security, Service, Class of Control ==
 
 -- == Route Plan ==
+alter table routepartition add column tkpatternusage integer default 2;
+alter table routepartition add column fktimeschedule text;
+alter table callingsearchspace add column tkpatternusage integer default 2;
+alter table numplan add column blockenable text default 'f';
+alter table numplan add column fkroutefilter text;
+alter table numplan add column fkcallingsearchspace_translation text;
+alter table numplan add column calledpartytransformationmask text;
+alter table numplan add column callingpartytransformationmask text;
+alter table numplan add column prefixdigitsout text;
+insert or ignore into typeclass (enum, name) values (9, 'Hunt List'), (13, 'Route List');
+create table typedistributealgorithm (enum integer primary key, name text);
+insert into typedistributealgorithm values (1, 'Top Down'), (2, 'Circular'), (3, 'Longest Idle Time'), (4, 'Broadcast');
+create table typedayofweek (enum integer primary key, name text);
+insert into typedayofweek values (1, 'Sunday'), (2, 'Monday'), (3, 'Tuesday'), (4, 'Wednesday'), (5, 'Thursday'), (6, 'Friday'), (7, 'Saturday');
+create table dialplan (pkid text primary key, name text);
+insert into dialplan values ('rp-dp-1', 'NANP'), ('rp-dp-2', 'Generic');
+create table routefilter (pkid text primary key, name text, fkdialplan text, clause text);
+insert into routefilter values ('rp-rf-1', 'RF_National', 'rp-dp-1', '(AREA-CODE EXISTS)'), ('rp-rf-2', 'RF_Local', 'rp-dp-1', '(AREA-CODE DOES-NOT-EXIST)');
+create table timeschedule (pkid text primary key, name text, description text);
+insert into timeschedule values ('rp-ts-1', 'TS_OfficeHours', 'Opening hours'), ('rp-ts-2', 'TS_Weekend', 'Weekend');
+create table timeperiod (pkid text primary key, name text, tkdayofweek_start integer, tkdayofweek_end integer);
+insert into timeperiod values ('rp-tp-1', 'TP_Weekdays', 2, 6), ('rp-tp-2', 'TP_Saturday', 7, 7), ('rp-tp-3', 'TP_Sunday', 1, 1);
+create table timescheduletimeperiodmap (pkid text primary key, fktimeschedule text, fktimeperiod text);
+insert into timescheduletimeperiodmap values ('rp-tsm-1', 'rp-ts-1', 'rp-tp-1'), ('rp-tsm-2', 'rp-ts-1', 'rp-tp-2'),
+  ('rp-tsm-3', 'rp-ts-2', 'rp-tp-2'), ('rp-tsm-4', 'rp-ts-2', 'rp-tp-3');
+insert into routepartition (pkid, name, description, tkpatternusage, fktimeschedule) values ('rp-pt-1', 'PT_OfficeHours', 'Routed in office hours', 2, 'rp-ts-1'),
+  ('rp-pt-ic1', 'PT_Intercom', 'Intercom lines', 13, null), ('rp-pt-ic2', 'PT_Intercom_Branch', 'Branch intercom lines', 13, null);
+insert into callingsearchspace (pkid, name, description, tkpatternusage) values ('rp-css-ic1', 'CSS_Intercom', 'Intercom calls', 13),
+  ('rp-css-ic2', 'CSS_Intercom_All', 'Every intercom line', 13);
+insert into callingsearchspacemember (pkid, fkcallingsearchspace, fkroutepartition, sortorder) values ('rp-cssm-1', 'rp-css-ic1', 'rp-pt-ic1', 1),
+  ('rp-cssm-2', 'rp-css-ic2', 'rp-pt-ic1', 2), ('rp-cssm-3', 'rp-css-ic2', 'rp-pt-ic2', 1);
+-- Gateways, SIP trunks, route lists (tkclass 13) and hunt lists (tkclass 9).
+insert into device (pkid, name, description, tkclass, tkmodel, tkdeviceprotocol, fkdevicepool) values
+  ('rp-dev-gw1', 'GW_HQ', 'HQ gateway', 2, 121, 6, 'dp-1'), ('rp-dev-gw2', 'GW_Branch', 'Branch gateway', 2, 120, 6, 'dp-2'),
+  ('rp-dev-sip1', 'SIP_Provider', 'SIP provider', 18, 131, 11, 'dp-1'), ('rp-dev-sip2', 'SIP_Partner', 'Partner company', 18, 131, 11, 'dp-1'),
+  ('rp-dev-rl1', 'RL_PSTN', 'Outside calls', 13, null, null, null), ('rp-dev-rl2', 'RL_International', 'International calls', 13, null, null, null),
+  ('rp-dev-hl1', 'HL_Sales', 'Sales hunting', 9, null, null, null), ('rp-dev-hl2', 'HL_Support', 'Support hunting', 9, null, null, null);
+create table routegroup (pkid text primary key, name text, tkdistributealgorithm integer);
+insert into routegroup values ('rp-rg-1', 'RG_HQ', 1), ('rp-rg-2', 'RG_Branch', 2);
+create table routegroupdevicemap (pkid text primary key, fkroutegroup text, fkdevice text, deviceselectionorder integer, port integer);
+insert into routegroupdevicemap values ('rp-rgm-1', 'rp-rg-1', 'rp-dev-sip1', 2, 0), ('rp-rgm-2', 'rp-rg-1', 'rp-dev-gw1', 1, 0),
+  ('rp-rgm-3', 'rp-rg-2', 'rp-dev-gw2', 1, 1);
+create table linegroup (pkid text primary key, name text, tkdistributealgorithm integer);
+insert into linegroup values ('rp-lg-1', 'LG_Sales', 1), ('rp-lg-2', 'LG_Overflow', 4), ('rp-lg-3', 'LG_Support', 2);
+create table linegroupnumplanmap (pkid text primary key, fklinegroup text, fknumplan text, lineselectionorder integer);
+insert into linegroupnumplanmap values ('rp-lgm-1', 'rp-lg-1', 'np-2', 2), ('rp-lgm-2', 'rp-lg-1', 'np-1', 1), ('rp-lgm-3', 'rp-lg-2', 'np-3', 1),
+  ('rp-lgm-4', 'rp-lg-3', 'np-4', 1), ('rp-lgm-5', 'rp-lg-3', 'np-5', 2);
+-- A route list's route groups (fkroutegroup) and a hunt list's line groups (fklinegroup), in selection order.
+create table routelist (pkid text primary key, fkdevice text, fkroutegroup text, fklinegroup text, selectionorder integer);
+insert into routelist values ('rp-rl-1', 'rp-dev-rl1', 'rp-rg-2', null, 2), ('rp-rl-2', 'rp-dev-rl1', 'rp-rg-1', null, 1),
+  ('rp-rl-3', 'rp-dev-rl2', 'rp-rg-1', null, 1), ('rp-rl-4', 'rp-dev-hl1', null, 'rp-lg-2', 2), ('rp-rl-5', 'rp-dev-hl1', null, 'rp-lg-1', 1),
+  ('rp-rl-6', 'rp-dev-hl2', null, 'rp-lg-3', 1);
+insert into numplan (pkid, dnorpattern, fkroutepartition, tkpatternusage, description, alertingname, blockenable, fkroutefilter,
+  fkcallingsearchspace_translation, calledpartytransformationmask, callingpartytransformationmask, prefixdigitsout) values
+  ('rp-np-1', '9.@', 'pt-2', 5, 'National calls', '', 'f', 'rp-rf-1', null, null, null, null),
+  ('rp-np-2', '9.00!', 'pt-2', 5, 'International calls', '', 'f', null, null, null, null, '00'),
+  ('rp-np-3', '9.0900XXXXXX', 'pt-2', 5, 'Premium numbers', '', 't', null, null, null, null, null),
+  ('rp-np-4', '2000', 'pt-1', 7, 'Sales', 'Sales', 'f', null, null, null, null, null),
+  ('rp-np-5', '2100', 'pt-1', 7, 'Support', 'Support', 'f', null, null, null, null, null),
+  ('rp-np-6', 'provider.example.com', 'pt-2', 9, 'SIP provider', '', 'f', null, null, null, null, null),
+  ('rp-np-7', 'partner.example.net', 'pt-1', 9, 'Partner company', '', 'f', null, null, null, null, null),
+  ('rp-np-8', '0', 'pt-1', 3, 'Operator', '', 'f', null, 'css-1', '1001', null, null),
+  ('rp-np-9', '4144668XXXX', 'pt-2', 3, 'Incoming DID', '', 'f', null, 'css-1', 'XXXX', null, '1'),
+  ('rp-np-10', '8001', 'rp-pt-ic1', 13, 'Alice intercom', 'Alice', 'f', null, null, null, null, null),
+  ('rp-np-11', '8002', 'rp-pt-ic1', 13, 'Bob intercom', 'Bob', 'f', null, null, null, null, null),
+  ('rp-np-12', '88XX', 'rp-pt-ic1', 14, 'Intercom to branch', '', 'f', null, 'rp-css-ic2', '80XX', null, null),
+  ('rp-np-13', '89XX', 'rp-pt-ic2', 14, 'Branch to HQ', '', 'f', null, 'rp-css-ic1', '80XX', null, null),
+  ('rp-np-14', '7001', 'pt-1', 0, 'Park slot 1', '', 'f', null, null, null, null, null),
+  ('rp-np-15', '7002', 'pt-1', 0, 'Park slot 2', '', 'f', null, null, null, null, null),
+  ('rp-np-16', '7100', 'pt-1', 12, 'Directed park 1', '', 'f', null, null, null, null, null),
+  ('rp-np-17', '7101', 'pt-1', 12, 'Directed park 2', '', 'f', null, null, null, null, null),
+  ('rp-np-18', '6001', 'pt-1', 4, 'Pickup sales', '', 'f', null, null, null, null, null),
+  ('rp-np-19', '6002', 'pt-1', 4, 'Pickup support', '', 'f', null, null, null, null, null),
+  ('rp-np-20', '5000', 'pt-1', 1, 'Meet-me 1', '', 'f', null, null, null, null, null),
+  ('rp-np-21', '5001', 'pt-1', 1, 'Meet-me 2', '', 'f', null, null, null, null, null),
+  ('rp-np-22', '1XXX', 'pt-2', 15, 'Outgoing caller id', '', 'f', null, null, null, '+4144668XXXX', null),
+  ('rp-np-23', '0!', 'pt-2', 20, 'Strip the access code', '', 'f', null, null, '!', null, null);
+insert into devicenumplanmap (pkid, fkdevice, fknumplan, numplanindex, label, display) values
+  ('rp-dnm-1', 'rp-dev-rl1', 'rp-np-1', 1, '', ''), ('rp-dnm-2', 'rp-dev-rl2', 'rp-np-2', 1, '', ''), ('rp-dnm-3', 'rp-dev-gw1', 'rp-np-3', 1, '', ''),
+  ('rp-dnm-4', 'rp-dev-hl1', 'rp-np-4', 1, '', ''), ('rp-dnm-5', 'rp-dev-hl2', 'rp-np-5', 1, '', ''),
+  ('rp-dnm-6', 'rp-dev-sip1', 'rp-np-6', 1, '', ''), ('rp-dnm-7', 'rp-dev-sip2', 'rp-np-7', 1, '', ''),
+  ('rp-dnm-8', 'dev-1', 'rp-np-10', 2, 'Intercom', 'Alice'), ('rp-dnm-9', 'dev-2', 'rp-np-11', 2, 'Intercom', 'Bob');
+create table pickupgroup (pkid text primary key, name text, fknumplan_pickup text);
+insert into pickupgroup values ('rp-pg-1', 'PG_Sales', 'rp-np-18'), ('rp-pg-2', 'PG_Support', 'rp-np-19');
+create table pickupgrouplinemap (pkid text primary key, fkpickupgroup text, fknumplan_line text);
+insert into pickupgrouplinemap values ('rp-pgm-1', 'rp-pg-1', 'np-2'), ('rp-pgm-2', 'rp-pg-1', 'np-1'), ('rp-pgm-3', 'rp-pg-2', 'np-4');
+create table cmcinfo (pkid text primary key, code text, description text);
+insert into cmcinfo values ('rp-cmc-1', '1001', 'Project Alpha'), ('rp-cmc-2', '1002', 'Project Beta');
+create table facinfo (pkid text primary key, name text, code text, authorizationlevel integer);
+insert into facinfo values ('rp-fac-1', 'FAC_Manager', '4711', 50), ('rp-fac-2', 'FAC_Staff', '1234', 10);
 
 -- == Media Resources, Voice Mail, Devices, Device Settings ==
 
