@@ -567,62 +567,109 @@ Module AXL_Funcs
 
 	'###################################################################################################################################################################################
 	Sub L_CUCM_CommonPhoneProfile(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = ChapterTable("Common Phone Profile", "select c.name, c.description, t.name as dndoption from commonphoneconfig c left join typedndoption t on t.enum = c.tkdndoption order by c.name",
+							   {"Name", "Description", "DND option"}, {"S", "NONE", "NONE"}, err)
 	End Sub
 	'###################################################################################################################################################################################
 	Sub L_CUCM_RemoteDestinationProfile(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = ChapterTable("Remote Destination Profile", "select d.name, d.description, p.name as devicepool, c.name as css from device d left join devicepool p on p.pkid = d.fkdevicepool left join callingsearchspace c on c.pkid = d.fkcallingsearchspace where d.tkclass = 20 order by d.name",
+							   {"Name", "Description", "Device Pool", "Calling Search Space"}, {"S", "NONE", "NONE", "NONE"}, err)
 	End Sub
 #End Region
 
 #Region " LISTS - USER - SETTINGS "
 	'###################################################################################################################################################################################
 	Sub L_CUCM_RecordingProfile(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = ChapterTable("Recording Profile", "select r.name, c.name as css, r.recorderdestination from recordingprofile r left join callingsearchspace c on c.pkid = r.fkcallingsearchspace order by r.name",
+							   {"Name", "Recording Calling Search Space", "Recording Destination Address"}, {"S", "NONE", "NONE"}, err)
 	End Sub
 #End Region
 
 #Region " LISTS - USER - CApF "
 	'###################################################################################################################################################################################
 	Sub L_CUCM_AC_PilotPoint(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = ChapterTable("Pilot Point", "select d.name, d.description, p.name as devicepool from pilotpoint pp join device d on d.pkid = pp.fkdevice left join devicepool p on p.pkid = d.fkdevicepool order by d.name",
+							   {"Name", "Description", "Device Pool"}, {"S", "NONE", "NONE"}, err)
 	End Sub
 #End Region
 
 #Region " LISTS - USER - CApF - AC PHONE PROFILE "
 	'###################################################################################################################################################################################
 	Sub L_CUCM_ACUser(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = ChapterTable("Attendant Console User", "select userid from attendantconsoleuser order by userid", {"User ID"}, {"S"}, err)
 	End Sub
 #End Region
 
 #Region " LISTS - USER_MGT - PARAMETERS- CREDENTIAL POLICY"
 	Sub L_CUCM_CredentialPolicyDefault(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = ChapterTable("Credential Policy Default", "select u.name as credentialuser, t.name as credential, p.name as policy, d.credmustchange, d.credusercantchange, d.creddoesnotexpire from credentialpolicydefault d left join typecredentialuser u on u.enum = d.tkcredentialuser left join typecredential t on t.enum = d.tkcredential left join credentialpolicy p on p.pkid = d.fkcredentialpolicy order by u.name, t.name",
+							   {"Credential user", "Credential type", "Credential policy", "User must change at next login", "User cannot change", "Does not expire"}, {"S", "S", "NONE", "YN", "YN", "YN"}, err)
 	End Sub
 
 	'###################################################################################################################################################################################
 	Sub L_CUCM_CredentialPolicy(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = ChapterTable("Credential Policy", "select name, failedlogon, resetfailedlogonminutes, lockoutduration, minimumlength, credexpiresafterdays from credentialpolicy order by name",
+							   {"Name", "Failed logon", "Reset failed logon (minutes)", "Lockout duration (minutes)", "Minimum length", "Expires after (days)"}, {"S", "NoneUnlimited", "S", "S", "S", "NoneUnlimited"}, err)
 	End Sub
 #End Region
 
 #Region "LISTS - USER_MGT - USERS - APPLICATION USER"
 	Sub L_CUCM_ApplicationUser(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = ChapterTable("Application User", "select name, isstandard, aclpresencesubscription, acloodrefer from applicationuser order by name",
+							   {"User ID", "Standard", "Accept presence subscription", "Accept out-of-dialog REFER"}, {"S", "YN", "YN", "YN"}, err)
 	End Sub
 #End Region
 
 #Region "LISTS  - USER_MGT - USERS - END USER"
 	Sub L_CUCM_EndUser(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = ChapterTable("End User", "select userid, firstname, lastname, department, telephonenumber, mailid from enduser order by userid",
+							   {"User ID", "First name", "Last name", "Department", "Telephone number", "Mail ID"}, {"S", "NONE", "NONE", "NONE", "NONE", "NONE"}, err)
 	End Sub
 #End Region
 
 #Region "LISTS  - USER_MGT - USER GROUPS - ROLE"
 	Sub L_CUCM_Role(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = ChapterTable("Role", "select name, description, isstandard from functionrole order by name", {"Name", "Description", "Standard"}, {"S", "NONE", "YN"}, err)
 	End Sub
 
 	Sub L_CUCM_UserGroup(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		Dim arr(,) As String = Nothing, h As Hashtable = Nothing
+		GetSqlcmdArr("select g.name, r.name as role, u.userid, a.name as appuser from dirgroup g left join functionroledirgroupmap rm on rm.fkdirgroup = g.pkid left join functionrole r on r.pkid = rm.fkfunctionrole left join enduserdirgroupmap um on um.fkdirgroup = g.pkid left join enduser u on u.pkid = um.fkenduser left join applicationuserdirgroupmap am on am.fkdirgroup = g.pkid left join applicationuser a on a.pkid = am.fkapplicationuser order by g.name, r.name, u.userid, a.name", arr, h, err)
+		If err <> "" Then
+			HTMLstr = strErrorOccuredC
+			Exit Sub
+		End If
+		' one row per group; the join repeats roles and members, so each cell keeps every name once
+		Dim groups As New List(Of String), cells As New Dictionary(Of String, List(Of String)())
+		For r As Integer = 0 To arr.GetLength(0) - 1
+			If Not cells.ContainsKey(arr(r, 0)) Then
+				groups.Add(arr(r, 0))
+				cells(arr(r, 0)) = {New List(Of String), New List(Of String), New List(Of String)}
+			End If
+			For c As Integer = 1 To 3
+				If arr(r, c) <> "" AndAlso Not cells(arr(r, 0))(c - 1).Contains(S(arr(r, c))) Then cells(arr(r, 0))(c - 1).Add(S(arr(r, c)))
+			Next
+		Next
+		Dim t(groups.Count - 1, 3) As String
+		For r As Integer = 0 To groups.Count - 1
+			t(r, 0) = groups(r)
+			For c As Integer = 1 To 3
+				t(r, c) = If(cells(groups(r))(c - 1).Count = 0, NONE(""), String.Join("<br>", cells(groups(r))(c - 1)))
+			Next
+		Next
+		HTMLstr = ArrTable(t, "User Group", {"Name", "Roles", "End users", "Application users"}, {"S", "", "", ""})
 	End Sub
 #End Region
 
 #Region "LISTS  - USER_MGT - USER GROUPS - ROLE"
 	Sub L_CUCM_ApplicationUserCAPFProfile(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = ChapterTable("Application User CAPF Profile", "select u.name, c.instanceid, o.name as operation, m.name as authmode from capfprofile c join applicationuser u on u.pkid = c.fkapplicationuser left join typecertificateoperation o on o.enum = c.tkcertificateoperation left join typeauthenticationmode m on m.enum = c.tkauthenticationmode order by u.name, c.instanceid",
+							   {"User ID", "Instance ID", "Certificate operation", "Authentication mode"}, {"S", "S", "NONE", "NONE"}, err)
 	End Sub
 
 	Sub L_CUCM_EndUserCAPFProfile(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = ChapterTable("End User CAPF Profile", "select u.userid, c.instanceid, o.name as operation, m.name as authmode from capfprofile c join enduser u on u.pkid = c.fkenduser left join typecertificateoperation o on o.enum = c.tkcertificateoperation left join typeauthenticationmode m on m.enum = c.tkauthenticationmode order by u.userid, c.instanceid",
+							   {"User ID", "Instance ID", "Certificate operation", "Authentication mode"}, {"S", "S", "NONE", "NONE"}, err)
 	End Sub
 
 
@@ -630,6 +677,7 @@ Module AXL_Funcs
 
 #Region "LISTS  - BULK_ADMIN - UPDATE PHONES - SIP REALM"
 	Sub L_CUCM_SIPRealm(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = ChapterTable("SIP Realm", "select realm, userid from siprealm order by realm, userid", {"Realm", "User"}, {"S", "S"}, err)
 	End Sub
 #End Region
 

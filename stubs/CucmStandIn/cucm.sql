@@ -100,6 +100,57 @@ insert into devicenumplanmap values ('dnm-1', 'dev-1', 'np-1', 1, 'Alice', 'Alic
 -- == Media Resources, Voice Mail, Devices, Device Settings ==
 
 -- == Users, User Management, Bulk Administration ==
+create table typedndoption (enum integer primary key, name text);
+insert into typedndoption values (0, 'Ringer Off'), (1, 'Call Reject');
+create table commonphoneconfig (pkid text primary key, name text, description text, tkdndoption integer);
+insert into commonphoneconfig values ('us-cpc-1', 'Standard Common Phone Profile', 'Default', 0), ('us-cpc-2', 'CPP_Reception', 'Reception desks', 1);
+insert into device (pkid, name, description, tkclass, tkmodel, fkdevicepool, fkcallingsearchspace) values
+  ('us-rdp-1', 'RDP_Alice', 'Alice mobile', 20, 134, 'dp-1', 'css-2'), ('us-rdp-2', 'RDP_Bob', 'Bob mobile', 20, 134, 'dp-2', 'css-1'),
+  ('us-cti-1', 'AC_Pilot_Main', 'Main attendant pilot', 10, 73, 'dp-1', 'css-1'), ('us-cti-2', 'AC_Pilot_Night', 'Night service pilot', 10, 73, 'dp-2', 'css-1');
+create table recordingprofile (pkid text primary key, name text, fkcallingsearchspace text, recorderdestination text);
+insert into recordingprofile values ('us-rec-1', 'Rec_Sales', 'css-1', '1900'), ('us-rec-2', 'Rec_Support', 'css-2', '1901');
+create table pilotpoint (pkid text primary key, fkdevice text);
+insert into pilotpoint values ('us-pp-1', 'us-cti-1'), ('us-pp-2', 'us-cti-2');
+create table attendantconsoleuser (pkid text primary key, userid text);
+insert into attendantconsoleuser values ('us-acu-1', 'operator1'), ('us-acu-2', 'operator2');
+create table typecredential (enum integer primary key, name text);
+insert into typecredential values (3, 'Password'), (4, 'PIN');
+create table typecredentialuser (enum integer primary key, name text);
+insert into typecredentialuser values (1, 'Application User'), (2, 'End User');
+create table credentialpolicy (pkid text primary key, name text, failedlogon integer, resetfailedlogonminutes integer, lockoutduration integer,
+  minimumlength integer, credexpiresafterdays integer);
+insert into credentialpolicy values ('us-cp-1', 'Default Credential Policy', 3, 30, 30, 8, 180), ('us-cp-2', 'Relaxed PIN Policy', 0, 0, 0, 4, 0);
+create table credentialpolicydefault (pkid text primary key, tkcredentialuser integer, tkcredential integer, fkcredentialpolicy text,
+  credentials text, credmustchange text, credusercantchange text, creddoesnotexpire text);
+insert into credentialpolicydefault values ('us-cpd-1', 1, 3, 'us-cp-1', 'AppDefault#Pw9', 'f', 'f', 't'),
+  ('us-cpd-2', 2, 3, 'us-cp-1', 'UserDefault#Pw7', 't', 'f', 'f'), ('us-cpd-3', 2, 4, 'us-cp-2', '738291', 't', 'f', 'f');
+create table applicationuser (pkid text primary key, name text, isstandard text, aclpresencesubscription text, acloodrefer text);
+insert into applicationuser values ('us-au-1', 'CCMAdministrator', 't', 'f', 'f'), ('us-au-2', 'jtapi_acd', 'f', 't', 't');
+create table enduser (pkid text primary key, userid text, firstname text, lastname text, department text, telephonenumber text, mailid text);
+insert into enduser values ('us-eu-1', 'alice', 'Alice', 'Archer', 'Sales', '1001', 'alice@example.com'),
+  ('us-eu-2', 'bob', 'Bob', 'Baker', 'Support', '1002', 'bob@example.com'), ('us-eu-3', 'carol', 'Carol', 'Cole', 'Sales', '1003', '');
+create table functionrole (pkid text primary key, name text, description text, isstandard text);
+insert into functionrole values ('us-fr-1', 'Standard CCM Admin Users', 'Log on to the administration pages', 't'),
+  ('us-fr-2', 'Standard CCMUSER Administration', 'User options pages', 't'), ('us-fr-3', 'Helpdesk', 'Read-only device pages', 'f');
+create table dirgroup (pkid text primary key, name text);
+insert into dirgroup values ('us-dg-1', 'Standard CCM End Users'), ('us-dg-2', 'Standard CCM Super Users'), ('us-dg-3', 'Helpdesk Group');
+create table functionroledirgroupmap (pkid text primary key, fkfunctionrole text, fkdirgroup text);
+insert into functionroledirgroupmap values ('us-frm-1', 'us-fr-2', 'us-dg-1'), ('us-frm-2', 'us-fr-1', 'us-dg-2'), ('us-frm-3', 'us-fr-2', 'us-dg-2');
+create table enduserdirgroupmap (pkid text primary key, fkenduser text, fkdirgroup text);
+insert into enduserdirgroupmap values ('us-edm-1', 'us-eu-1', 'us-dg-1'), ('us-edm-2', 'us-eu-2', 'us-dg-1'), ('us-edm-3', 'us-eu-3', 'us-dg-1'),
+  ('us-edm-4', 'us-eu-2', 'us-dg-2');
+create table applicationuserdirgroupmap (pkid text primary key, fkapplicationuser text, fkdirgroup text);
+insert into applicationuserdirgroupmap values ('us-adm-1', 'us-au-1', 'us-dg-2'), ('us-adm-2', 'us-au-2', 'us-dg-1');
+create table typecertificateoperation (enum integer primary key, name text);
+insert into typecertificateoperation values (1, 'No Pending Operation'), (2, 'Install/Upgrade'), (3, 'Delete'), (4, 'Troubleshoot');
+create table typeauthenticationmode (enum integer primary key, name text);
+insert into typeauthenticationmode values (1, 'By Authentication String'), (2, 'By Null String'), (3, 'By Existing Certificate (precedence to LSC)');
+create table capfprofile (pkid text primary key, instanceid text, fkenduser text, fkapplicationuser text, tkcertificateoperation integer,
+  tkauthenticationmode integer);
+insert into capfprofile values ('us-capf-1', 'alice-capf', 'us-eu-1', null, 2, 1), ('us-capf-2', 'bob-capf', 'us-eu-2', null, 1, 2),
+  ('us-capf-3', 'jtapi-capf', null, 'us-au-2', 2, 1), ('us-capf-4', 'admin-capf', null, 'us-au-1', 1, 3);
+create table siprealm (pkid text primary key, realm text, userid text, digestcredentials text);
+insert into siprealm values ('us-sr-1', 'ccmsipline', 'alice', 'Digest#Secret1'), ('us-sr-2', 'trunk.example.com', 'trunkuser', 'Digest#Secret2');
 
 -- == Phone inventory ==
 
