@@ -16,6 +16,7 @@ Public Class SettingsTests
         f.CB_CreateCHM.Checked = True
         Dim dialog As FormReportContent = Global.ReportTool.My.MyProject.Forms.FormReportContent
         AddHandler dialog.Shown, Sub()
+                                     dialog.B_CheckAll.PerformClick()
                                      dialog.TV_Content.Nodes(0).Nodes(0).Nodes(1).Checked = False
                                      dialog.B_ReportContent_SaveClose.PerformClick()
                                  End Sub
