@@ -1,8 +1,9 @@
 ' CUCM stand-in: a plain stand-in for the Cisco Unified CM server that ReportTool reads. It serves
-' AXL (executeSQLQuery, getCCMVersion, getRegion) over HTTPS on 127.0.0.1:8443 with HTTP Basic
-' authentication, doing the work on its own SQLite database, which is built fresh at start from
-' cucm.sql beside it. Arguments: the SQL file, the server certificate (PKCS#12, password
-' "standin").
+' AXL (executeSQLQuery, getCCMVersion, getRegion) and RIS (SelectCmDevice) over HTTPS on
+' 127.0.0.1:8443 with HTTP Basic authentication, doing the work on its own SQLite database, which is
+' built fresh at start from cucm.sql beside it. It also stands in for the phones: each phone's
+' device-information page on port 80 of the phone's own address (table standin_phone). Arguments:
+' the SQL file, the server certificate (PKCS#12, password "standin").
 Imports System.Net
 Imports System.Net.Security
 Imports System.Net.Sockets
@@ -14,6 +15,7 @@ Imports Mono.Data.Sqlite
 Module Program
     Const SoapEnv As String = "http://schemas.xmlsoap.org/soap/envelope/"
     Const AxlNs As String = "http://www.cisco.com/AXL/API/1.0"
+    Const RisNs As String = "http://schemas.cisco.com/ast/soap/"
 
     Dim db As SqliteConnection
     Dim cert As X509Certificate2
@@ -37,6 +39,9 @@ Module Program
         account = rows(0)("username") & ":" & rows(0)("password")
         cert = New X509Certificate2(args(1), "standin")
         Listen(New IPEndPoint(IPAddress.Loopback, 8443), True)
+        For Each phone As Dictionary(Of String, String) In Query("select ipaddress from standin_phone where httpd = 't'")
+            Listen(New IPEndPoint(IPAddress.Parse(phone("ipaddress")), 80), False)
+        Next
         Console.WriteLine("CUCM stand-in listening on 127.0.0.1:8443")
         Thread.Sleep(Timeout.Infinite)
     End Sub
@@ -107,10 +112,13 @@ Module Program
     End Sub
 
     Function Handle(ByVal path As String, ByVal headers As Dictionary(Of String, String), ByVal body As String, ByVal local As IPAddress) As Reply
+        Dim phone As List(Of Dictionary(Of String, String)) = Query("select d.name, d.tkmodel, p.* from standin_phone p join device d on d.pkid = p.fkdevice where p.ipaddress = @ip", "@ip", local.ToString)
+        If phone.Count > 0 Then Return New Reply With {.ContentType = "text/html", .Body = PhonePage(phone(0))}
         If Not headers.ContainsKey("Authorization") OrElse headers("Authorization") <> "Basic " & Convert.ToBase64String(Encoding.UTF8.GetBytes(account)) Then
             Return New Reply With {.Status = "401 Unauthorized", .ContentType = "text/plain", .Body = "Unauthorized", .Headers = "WWW-Authenticate: Basic realm=""CUCM""" & vbCrLf}
         End If
         If path.StartsWith("/axl") Then Return Axl(body)
+        If path.StartsWith("/realtimeservice/services/RisPort") Then Return Ris(body)
         Return New Reply With {.Status = "404 Not Found", .ContentType = "text/plain", .Body = "Not found"}
     End Function
 
@@ -155,14 +163,69 @@ Module Program
         End Try
     End Function
 
+    ''' <summary>
+    ''' RIS SelectCmDevice (SOAP RPC/encoded): the registration of each phone whose name the
+    ''' selection items give, grouped by node; names it doesn't know are left out. The AstHeader
+    ''' session header goes back as it came.
+    ''' </summary>
+    Function Ris(ByVal body As String) As Reply
+        Try
+            Dim doc As New XmlDocument
+            doc.LoadXml(body)
+            Dim names As List(Of String) = doc.GetElementsByTagName("Item").OfType(Of XmlElement).Where(Function(e) Not e.HasAttribute("href")).Select(Function(e) e.InnerText).ToList()
+            Dim found As List(Of Dictionary(Of String, String)) = Query("select n.name as node, d.name, d.tkmodel, p.ipaddress, p.status, p.timestamp from standin_phone p join device d on d.pkid = p.fkdevice join processnode n on n.pkid = p.fkprocessnode order by n.name, d.name").
+                Where(Function(r) names.Contains(r("name"))).ToList()
+            Dim result As New StringBuilder
+            result.Append("<ris:SelectCmDeviceResponse xmlns:ris=""" & RisNs & """ xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xmlns:soapenc=""http://schemas.xmlsoap.org/soap/encoding/"" soapenv:encodingStyle=""http://schemas.xmlsoap.org/soap/encoding/"">" &
+                          "<SelectCmDeviceResult xsi:type=""ris:SelectCmDeviceResult"">" & Element("TotalDevicesFound", found.Count) &
+                          "<CmNodes xsi:type=""soapenc:Array"" soapenc:arrayType=""ris:CmNode[" & found.Select(Function(r) r("node")).Distinct().Count() & "]"">")
+            For Each node As IGrouping(Of String, Dictionary(Of String, String)) In found.GroupBy(Function(r) r("node"))
+                result.Append("<item xsi:type=""ris:CmNode"">" & Element("ReturnCode", "Ok") & Element("Name", node.Key) & Element("NoChange", "false") &
+                              "<CmDevices xsi:type=""soapenc:Array"" soapenc:arrayType=""ris:CmDevice[" & node.Count() & "]"">")
+                For Each r As Dictionary(Of String, String) In node
+                    result.Append("<item xsi:type=""ris:CmDevice"">" & Element("Name", r("name")) & Element("IpAddress", r("ipaddress")) & Element("Model", r("tkmodel")) &
+                                  Element("Status", r("status")) & Element("TimeStamp", r("timestamp")) & "</item>")
+                Next
+                result.Append("</CmDevices></item>")
+            Next
+            result.Append("</CmNodes></SelectCmDeviceResult>" & Element("StateInfo", "") & "</ris:SelectCmDeviceResponse>")
+            Dim header As XmlNode = doc.GetElementsByTagName("AstHeader", RisNs)(0)
+            Return New Reply With {.Body = Envelope(result.ToString, If(header Is Nothing, "", header.OuterXml))}
+        Catch ex As Exception
+            Return Fault(ex.Message)
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' A phone's device-information page, from its row: the 7920 (tkmodel 30002) and the 7937
+    ''' (tkmodel 431) in their own layouts, every other model in the common one.
+    ''' </summary>
+    Function PhonePage(ByVal phone As Dictionary(Of String, String)) As String
+        Dim items(,) As String = {{"MAC Address", phone("name").Substring(3)}, {"Host Name", phone("name")}, {"Serial Number", phone("serialnumber")},
+            {"Model Number", phone("modelnumber")}, {"Hardware Revision", phone("hardwarerevision")}, {"Version", phone("version")}, {"Load Image", phone("loadimage")},
+            {"Neighbor Device ID", phone("cdpdeviceid")}, {"Neighbor IP Address", phone("cdpipaddress")}, {"Neighbor Port", phone("cdpport")}}
+        Dim page As New StringBuilder("<html><head><title>Device Information</title></head><body><h2>Device Information</h2>" & vbCrLf)
+        Dim layout As String = phone("tkmodel")
+        page.Append(If(layout = "30002", "<dl>", If(layout = "431", "<p>", "<table>")))
+        For i As Integer = 0 To items.GetLength(0) - 1
+            Select Case layout
+                Case "30002" : page.Append("<dt>" & items(i, 0) & "</dt><dd>" & Esc(items(i, 1)) & "</dd>" & vbCrLf)
+                Case "431" : page.Append(items(i, 0) & ": " & Esc(items(i, 1)) & "<br>" & vbCrLf)
+                Case Else : page.Append("<tr><td><b>" & items(i, 0) & "</b></td><td width=20></td><td><b>" & Esc(items(i, 1)) & "</b></td></tr>" & vbCrLf)
+            End Select
+        Next
+        Return page.ToString & If(layout = "30002", "</dl>", If(layout = "431", "</p>", "</table>")) & "</body></html>"
+    End Function
+
     Function Child(ByVal op As XmlElement, ByVal name As String) As String
         Dim e As XmlElement = op.ChildNodes.OfType(Of XmlElement).FirstOrDefault(Function(x) x.LocalName = name)
         If e Is Nothing Then Return Nothing
         Return e.InnerText
     End Function
 
-    Function Envelope(ByVal content As String) As String
-        Return "<?xml version=""1.0"" encoding=""utf-8""?><soapenv:Envelope xmlns:soapenv=""" & SoapEnv & """><soapenv:Body>" & content & "</soapenv:Body></soapenv:Envelope>"
+    Function Envelope(ByVal content As String, Optional ByVal header As String = "") As String
+        Return "<?xml version=""1.0"" encoding=""utf-8""?><soapenv:Envelope xmlns:soapenv=""" & SoapEnv & """>" & If(header = "", "", "<soapenv:Header>" & header & "</soapenv:Header>") &
+            "<soapenv:Body>" & content & "</soapenv:Body></soapenv:Envelope>"
     End Function
 
     Function Fault(ByVal message As String) As Reply

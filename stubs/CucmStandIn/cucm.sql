@@ -103,3 +103,22 @@ insert into devicenumplanmap values ('dnm-1', 'dev-1', 'np-1', 1, 'Alice', 'Alic
 
 -- == Phone inventory ==
 
+-- The stand-in's own data, not Unified CM's: each phone's registration as RIS answers it (node,
+-- address in 127.0.0.0/8, status, time stamp) and what its device-information page on port 80
+-- of that address shows; httpd 'f': the page can't be reached.
+create table standin_phone (fkdevice text primary key, fkprocessnode text, ipaddress text, status text, timestamp integer,
+  httpd text, serialnumber text, modelnumber text, hardwarerevision text, version text, loadimage text,
+  cdpdeviceid text, cdpipaddress text, cdpport text);
+insert into standin_phone values
+  ('dev-1', 'pn-1', '127.0.0.11', 'Registered', 1215000000, 't', 'INM10011001', 'CP-7960G', '11', '8.1(2.0)', 'P00308010200', 'SW-HQ-1', '127.0.0.201', 'FastEthernet0/1'),
+  ('dev-2', 'pn-1', '127.0.0.12', 'Registered', 1215000060, 't', 'INM10011002', 'CP-7960G', '11', '8.1(2.0)', 'P00308010200', 'SW-HQ-1', '127.0.0.201', 'FastEthernet0/2'),
+  ('dev-3', 'pn-2', '127.0.0.13', 'Registered', 1215000120, 't', 'FCH10011003', 'CP-7970G', '2', '8.3(4)', 'SIP70.8-3-4S', 'SW-HQ-2', '127.0.0.202', 'FastEthernet0/3'),
+  ('dev-4', 'pn-2', '127.0.0.14', 'Registered', 1215000180, 'f', 'INM10011004', 'CP-7940G', '11', '8.1(2.0)', 'P00308010200', 'SW-BR-1', '127.0.0.203', 'FastEthernet0/4'),
+  ('dev-5', 'pn-2', '127.0.0.15', 'Registered', 1215000240, 't', 'WAB10011005', 'CP-7920', '4', '3.0.2', 'cmterm_7920.3.0-02-06', 'AP-BR-1', '127.0.0.204', 'Dot11Radio0'),
+  ('dev-6', 'pn-1', '127.0.0.16', 'Registered', 1215000300, 't', 'PVT10011006', 'CP-7937G', '1', '1.1(1)', 'apollo-1-1-1', 'SW-HQ-1', '127.0.0.201', 'FastEthernet0/6'),
+  ('dev-7', 'pn-1', '127.0.0.17', 'Registered', 1215000360, 't', 'INM10011007', 'CP-7960G', '11', '8.1(2.0)', 'P00308010200', 'SW-HQ-2', '127.0.0.202', 'FastEthernet0/7'),
+  ('dev-8', 'pn-2', '127.0.0.18', 'Registered', 1215000420, 't', 'FCH10011008', 'CP-7961G', '3', '8.3(5)', 'SIP41.8-3-5S', 'SW-BR-1', '127.0.0.203', 'FastEthernet0/8'),
+  ('dev-9', 'pn-1', '127.0.0.19', 'UnRegistered', 1214900000, 't', 'INM10011009', 'CP-7960G', '11', '8.1(2.0)', 'P00308010200', 'SW-HQ-1', '127.0.0.201', 'FastEthernet0/9'),
+  ('dev-10', 'pn-1', '127.0.0.20', 'Registered', 1215000540, 't', 'INM10011010', 'CP-7940G', '11', '8.1(2.0)', 'P00308010200', 'SW-HQ-2', '127.0.0.202', 'FastEthernet0/10'),
+  ('dev-11', 'pn-2', '127.0.0.21', 'Registered', 1215000600, 't', 'INM10011011', 'CP-7960G', '11', '8.1(2.0)', 'P00308010200', 'SW-BR-1', '127.0.0.203', 'FastEthernet0/11'),
+  ('dev-12', 'pn-1', '127.0.0.22', 'UnRegistered', 1214800000, 't', 'FCH10011012', 'CP-7970G', '2', '8.3(4)', 'SCCP70.8-3-4S', 'SW-HQ-1', '127.0.0.201', 'FastEthernet0/12');
