@@ -85,6 +85,17 @@ Module AXL_Funcs
 #Region " GET PHONES "
     '###################################################################################################################################################################################
     Sub GetPhones(ByRef err As String, ByRef PhoneAllInfo() As CPhoneAllInfo, ByVal licensed As String)
+        Dim arr(,) As String = Nothing, h As Hashtable = Nothing
+        GetSqlcmdArr("select d.name, m.name as model, d.description, d.tkmodel, d.tkdeviceprotocol, n.dnorpattern, l.label from device d join typemodel m on m.enum = d.tkmodel left join devicenumplanmap l on l.fkdevice = d.pkid and l.numplanindex = 1 left join numplan n on n.pkid = l.fknumplan where d.tkclass = 1 order by d.name", arr, h, err)
+        Dim count As Integer = arr.GetLength(0)
+        If Not CBool(licensed) AndAlso count > CTable.UnlicensedRowsC Then
+            count = CTable.UnlicensedRowsC
+            LogMe("Not licensed: the inventory holds the first " & count & " of " & arr.GetLength(0) & " phones; the rest needs a licence.")
+        End If
+        PhoneAllInfo = New CPhoneAllInfo(count - 1) {}
+        For r As Integer = 0 To count - 1
+            PhoneAllInfo(r) = New CPhoneAllInfo With {.Name = arr(r, 0), .Model = arr(r, 1), .Description = arr(r, 2), .tkModel = arr(r, 3), .tkDeviceProtocol = arr(r, 4), .Extension = arr(r, 5), .Label = arr(r, 6)}
+        Next
     End Sub
 #End Region
 
@@ -504,6 +515,33 @@ Module AXL_Funcs
 
 #Region " LISTS - DEVICE - PHONE "
 	Sub ListPhonesDetail_HTML(ByRef err As String, ByRef D_HTMLstr As String, ByRef S_HTMLstr As String, ByRef CSVfilename As String)
+		Dim headers() As String = {"Name", "Description", "Model", "Extension", "Label", "Registration", "IP address", "Node", "Time stamp", "MAC address", "Serial number",
+		                           "Model number", "Hardware revision", "Version", "Load image", "Neighbor device ID", "Neighbor IP address", "Neighbor port", "Status"}
+		Dim t As New CTable(Form1.Phones.Length, "Phones", -1)
+		Dim models As New Cstats, registration As New Cstats
+		Try
+			Dim csv As New Ccsv(CSVfilename)
+			t.AddHeader(headers)
+			csv.AddHeader(headers)
+			For Each p As CPhoneAllInfo In Form1.Phones
+				Dim r As RISphoneInfo = If(p.RISphoneInfo, New RISphoneInfo)
+				Dim i As PhoneInfo = p.PhoneInfo
+				Dim vals() As String = {p.Name, p.Description, p.Model, p.Extension, p.Label, IIf(p.registered, "Registered", "Unregistered"), r.IP, r.CCMregistered,
+				                        IIf(r.Timestamp = 0, "", TimestampToTime(r.Timestamp)), i.MAC_Address, i.Serial_Number, i.Model_Number, i.Hardware_Revision, i.Version,
+				                        i.Load_Image, i.neighbor_DeviceID, i.neighbor_IP, i.neighbor_Port, i.process_status}
+				t.AddRow(vals.Select(AddressOf S).ToArray())
+				csv.Add(vals)
+				models.Inc(p.Model)
+				registration.Inc(vals(5))
+			Next
+		Catch ex As Exception
+			err = ex.Message
+		End Try
+		If Form1.Phones.Length = 0 Then t.NoRecords()
+		t.Close()
+		D_HTMLstr = t.html
+		models.Sort()
+		S_HTMLstr = models.GetSimpleTable("Phones per model") & registration.GetSimpleTable("Registration")
 	End Sub
 
 

@@ -371,9 +371,94 @@ Public Class Form1
         LoadGUIfromConfigData()
     End Sub
 
+    ''' <summary>
+    ''' The phones of the inventory being written, read by ListPhonesDetail_HTML.
+    ''' </summary>
+    Public Shared Phones() As CPhoneAllInfo
+
+    ''' <summary>
+    ''' Checks the settings, then writes the phone inventory on a worker thread.
+    ''' </summary>
     Private Sub B_Generate_Inventory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Generate_Inventory.Click
+        GUItoConfigData()
+        If Not IsIpAddressValid(ConfigData.data.AXLserver) Then
+            LogMe("No valid server address on the Config tab: nothing was generated.")
+            Exit Sub
+        End If
+        If ConfigData.data.T_outputPath = "" OrElse Not Directory.Exists(ConfigData.data.T_outputPath) Then
+            LogMe("The output folder '" & ConfigData.data.T_outputPath & "' does not exist: nothing was generated.")
+            Exit Sub
+        End If
+        LogClear()
+        CsoapStats.DeleteCounters()
+        LinkLabel_ViewReport.Enabled = False
+        CancelGenerate = False
+        Dim t As New Threading.Thread(AddressOf GenerateInventory)
+        t.IsBackground = True
+        t.Start()
+    End Sub
 
-
+    ''' <summary>
+    ''' Every phone (AXL), its registration (RIS) and, for a registered phone, the values of its web
+    ''' page, sorted as the Config tab says, written as the inventory report and a CSV file beside it.
+    ''' </summary>
+    Private Sub GenerateInventory()
+        Dim d As DataC = ConfigData.data
+        Dim err As String = "", msg As String = "", version As String = ""
+        Dim passed As Boolean
+        Try
+            AXL_Init(d.AXLserver, d.AXLserverAdmin, d.AXLserverPwd)
+            TestCCMVersion(err, msg, version, passed)
+            LogMe(msg)
+            If Not passed Then
+                LogMe("The inventory was not generated.")
+                Exit Sub
+            End If
+            GetPhones(err, Phones, License.Licensed)
+            Dim RISphoneInfos As New ArrayList
+            If err = "" Then GetPhonesByNames(Phones.Select(Function(p) p.Name).ToArray(), RISphoneInfos, d.AXLserver, d.AXLserverAdmin, d.AXLserverPwd, err)
+            If err <> "" Then
+                LogMe("The inventory failed: " & err)
+                Exit Sub
+            End If
+            LogMe(Phones.Length & " phones, " & RISphoneInfos.Count & " found in RIS")
+            SetTotalSteps(Phones.Length)
+            For Each p As CPhoneAllInfo In Phones
+                If CancelGenerate Then
+                    LogMe("Cancelled: the inventory was not written.")
+                    Exit Sub
+                End If
+                IncTotalSteps(p.Name)
+                p.PhoneInfo = New PhoneInfo
+                p.RISphoneInfo = RISphoneInfos.Cast(Of RISphoneInfo).FirstOrDefault(Function(r) r.Name = p.Name)
+                p.registered = p.RISphoneInfo IsNot Nothing AndAlso p.RISphoneInfo.registered
+                If p.registered Then
+                    err = ""
+                    GetValuesFromPhone(p.RISphoneInfo.IP, p.PhoneInfo, p.tkModel, err)
+                    If err <> "" Then LogMe(p.Name & " (" & p.RISphoneInfo.IP & "): " & err)
+                End If
+            Next
+            CPhoneAllInfo.Sort_ByModel = d.CB_PI_ByModel
+            CPhoneAllInfo.Sort_RegisteredFirst = d.CB_PI_RegisteredFirst
+            CPhoneAllInfo.Sort_Value = IIf(d.CB_PI_Sort = 1, -1, 1)
+            Array.Sort(Phones)
+            HtmlFile = New CHTMLfile(d.T_outputPath, "Phone Inventory", d.T_Comment, d.AXLserver, version, Path.Combine(My.Application.Info.DirectoryPath, "styles", "" & d.CB_Report_CSS), d.CB_Report_SIDETOC)
+            Dim detail As String = "", summary As String = "", csv As String = Path.ChangeExtension(HtmlFile.filename, ".csv")
+            err = ""
+            ListPhonesDetail_HTML(err, detail, summary, csv)
+            If err <> "" Then LogMe("Phone inventory: " & err)
+            AddHeaderToDocuments("Phone Inventory", 1)
+            AddChapterToDocuments("Summary", 2, summary, True)
+            AddChapterToDocuments("Phones", 2, detail, True)
+            HtmlFile.Save()
+            ReportFile = HtmlFile.filename
+            LogMe("CSV file: " & csv)
+            LogMe("Report written: " & ReportFile)
+            OnMainWindow(Sub() MainWindow.LinkLabel_ViewReport.Enabled = True)
+        Catch ex As Exception
+            CLogger.Exc("GenerateInventory", ex)
+            LogMe("The inventory failed: " & ex.Message)
+        End Try
     End Sub
 
     ''' <summary>

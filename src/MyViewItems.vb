@@ -46,10 +46,11 @@ Public Class RISphoneInfo
     Public Timestamp As UInteger
     Public registered As Boolean
     ''' <summary>
-    ''' Object.ToString gives the type name, not the phone's fields.
+    ''' The fields joined with ";" in declaration order, as PhoneInfo.ToString does.
     ''' </summary>
     Public Overrides Function ToString() As String
-        Return MyBase.ToString
+        Dim Sep As String = ";"
+        Return MAC + Sep + Name + Sep + IP + Sep + Model + Sep + CCMregistered + Sep + CStr(Timestamp) + Sep + CStr(registered)
     End Function
 
 End Class

@@ -17,7 +17,13 @@ Module RIS_Funcs
     ''' Downloads a web page from the internet
     ''' </summary>
     Public Sub GetWebPage(ByVal URL As String, ByRef document As String, ByRef err As String)
-
+        Try
+            Using client As New WebClient
+                document = client.DownloadString(URL)
+            End Using
+        Catch ex As Exception
+            err = ex.Message
+        End Try
     End Sub
 
     ''' <summary>
@@ -34,28 +40,74 @@ Module RIS_Funcs
     ''' ByRef, which lets this routine reassign the caller's variables. CCM_IP is ByVal.
     ''' </summary>
     Public Sub GetPhonesByNames(ByRef Names As String(), ByRef RISphoneInfos As ArrayList, ByVal CCM_IP As String, ByRef CCM_User As String, ByRef CCM_Pswd As String, ByRef err As String)
-
+        Try
+            Dim ris As New RISService(CCM_IP, CCM_User, CCM_Pswd)
+            ris.AstHeaderValue = New AstHeader
+            Dim criteria As New CmSelectionCriteria
+            criteria.MaxReturnedDevices = Names.Length
+            criteria.Class = "Phone"
+            criteria.Model = 255
+            criteria.Status = "Any"
+            criteria.SelectBy = "Name"
+            criteria.SelectItems = Names.Select(Function(n) New SelectItem With {.Item = n}).ToArray()
+            Dim StateInfo As String = ""
+            Dim result As SelectCmDeviceResult = ris.SelectCmDevice(StateInfo, criteria)
+            If result.CmNodes Is Nothing Then Exit Sub
+            For Each node As CmNode In result.CmNodes
+                If node.CmDevices Is Nothing Then Continue For
+                For Each dev As CmDevice In node.CmDevices
+                    Dim info As New RISphoneInfo
+                    info.Name = dev.Name
+                    info.MAC = Mid(dev.Name, 4)
+                    info.IP = dev.IpAddress
+                    info.Model = "" & dev.Model
+                    info.CCMregistered = node.Name
+                    info.Timestamp = dev.TimeStamp.GetValueOrDefault()
+                    info.registered = (dev.Status = CmDevRegStat.Registered)
+                    RISphoneInfos.Add(info)
+                Next
+            Next
+        Catch ex As Exception
+            err = AxlError(ex)
+            CLogger.Err("GetPhonesByNames: " & err)
+        End Try
     End Sub
 
     ''' <summary>
     ''' Returns the actual value corresponding to the requested key
     ''' </summary>
     Public Sub GetValue(ByVal document As String, ByVal Key As String, ByRef Value As String, ByRef err As String)
-
+        ValueBetween(document, "<b>" & Key & "</b>", "<b>", "</b>", Key, Value, err)
     End Sub
 
     ''' <summary>
     ''' Same parameters as GetValue. The found text is returned in Value and any problem in err.
     ''' </summary>
     Public Sub GetValue_7920(ByVal document As String, ByVal Key As String, ByRef Value As String, ByRef err As String)
-
+        ValueBetween(document, "<dt>" & Key & "</dt>", "<dd>", "</dd>", Key, Value, err)
     End Sub
 
     ''' <summary>
     ''' Same parameters as GetValue and GetValue_7920.
     ''' </summary>
     Public Sub GetValue_7937(ByVal document As String, ByVal Key As String, ByRef Value As String, ByRef err As String)
+        ValueBetween(document, Key & ":", "", "<br>", Key, Value, err)
+    End Sub
 
+    ''' <summary>
+    ''' The text between opening and closing that follows the label in the page, without spaces
+    ''' around it and with its HTML entities decoded; a page without the label sets err.
+    ''' </summary>
+    Private Sub ValueBetween(ByVal document As String, ByVal label As String, ByVal opening As String, ByVal closing As String, ByVal Key As String, ByRef Value As String, ByRef err As String)
+        Value = ""
+        Dim i As Integer = document.IndexOf(label, StringComparison.OrdinalIgnoreCase)
+        If i < 0 Then
+            err = "'" & Key & "' is not on the page"
+            Exit Sub
+        End If
+        i = document.IndexOf(opening, i + label.Length, StringComparison.OrdinalIgnoreCase) + opening.Length
+        Dim j As Integer = document.IndexOf(closing, i, StringComparison.OrdinalIgnoreCase)
+        Value = WebUtility.HtmlDecode(document.Substring(i, j - i)).Trim
     End Sub
 
     ''' <summary>
@@ -63,7 +115,14 @@ Module RIS_Funcs
     ''' and errors are reported in err.
     ''' </summary>
     Public Sub GetValuesFromPhone(ByVal IP As String, ByRef PhoneInfo As PhoneInfo, ByVal tkModel As String, ByRef err As String)
-
+        Dim document As String = ""
+        PhoneInfo.device_IP = IP
+        GetWebPage("http://" & IP & "/", document, err)
+        If err <> "" Then
+            PhoneInfo.process_status = "Page not reachable"
+            Exit Sub
+        End If
+        TestValuesFromPhone(document, PhoneInfo, tkModel, err)
     End Sub
 
     ''' <summary>
@@ -71,7 +130,27 @@ Module RIS_Funcs
     ''' GetValuesFromPhone.
     ''' </summary>
     Public Sub TestValuesFromPhone(ByVal document As String, ByRef PhoneInfo As PhoneInfo, ByVal tkModel As String, ByRef err As String)
-
+        Dim keys() As String = {"MAC Address", "Serial Number", "Model Number", "Hardware Revision", "Version", "Load Image", "Neighbor Device ID", "Neighbor IP Address", "Neighbor Port"}
+        Dim vals(keys.Length - 1) As String
+        For i As Integer = 0 To keys.Length - 1
+            Select Case tkModel
+                Case "30002" : GetValue_7920(document, keys(i), vals(i), err)
+                Case "431" : GetValue_7937(document, keys(i), vals(i), err)
+                Case Else : GetValue(document, keys(i), vals(i), err)
+            End Select
+        Next
+        With PhoneInfo
+            .MAC_Address = vals(0)
+            .Serial_Number = vals(1)
+            .Model_Number = vals(2)
+            .Hardware_Revision = vals(3)
+            .Version = vals(4)
+            .Load_Image = vals(5)
+            .neighbor_DeviceID = vals(6)
+            .neighbor_IP = vals(7)
+            .neighbor_Port = vals(8)
+            .process_status = IIf(err = "", "OK", err)
+        End With
     End Sub
 
 
@@ -80,7 +159,7 @@ Module RIS_Funcs
     ''' never be negative. It is ByRef, so the routine may reassign the caller's variable.
     ''' </summary>
     Public Function TimestampToTime(ByRef unixTime As UInteger) As String
-        Return ""
+        Return New DateTime(1970, 1, 1, 0, 0, 0, DateTimeKind.Utc).AddSeconds(unixTime).ToString("yyyy-MM-dd HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & " UTC"
     End Function
 
 

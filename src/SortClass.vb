@@ -2,10 +2,9 @@ Public Class SortClass
     Implements IComparer
 
     ''' <summary>
-    ''' Returns 0 for every pair. A sort then sees all items as equal, and their final order is not
-    ''' defined.
+    ''' Orders the entries of Cstats (StatEntry) by their key.
     ''' </summary>
     Public Function Compare(ByVal x As Object, ByVal y As Object) As Integer Implements IComparer.Compare
-        Return 0
+        Return String.Compare(CType(x, StatEntry).key, CType(y, StatEntry).key)
     End Function
 End Class

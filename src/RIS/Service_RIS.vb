@@ -59,7 +59,10 @@ Namespace RIS
         Private useDefaultCredentialsSetExplicitly As Boolean
 
         Public Sub New(CCM_IP As String, CCM_User As String, CCM_Pswd As String)
-
+            MyBase.New()
+            Me.Url = "https://" & CCM_IP & ":8443/realtimeservice/services/RisPort"
+            Me.Credentials = New System.Net.NetworkCredential(CCM_User, CCM_Pswd)
+            System.Net.ServicePointManager.ServerCertificateValidationCallback = AddressOf ValidateCertificate
         End Sub
 
         ''' <summary>
@@ -72,7 +75,10 @@ Namespace RIS
         End Function
 
         Protected Overloads Overrides Function GetWebRequest(ByVal Uri As Uri) As System.Net.WebRequest
-            Return Nothing
+            Dim request As System.Net.WebRequest = MyBase.GetWebRequest(Uri)
+            Dim credential As System.Net.NetworkCredential = Me.Credentials.GetCredential(Uri, "Basic")
+            request.Headers("Authorization") = "Basic " & System.Convert.ToBase64String(System.Text.Encoding.UTF8.GetBytes(credential.UserName & ":" & credential.Password))
+            Return request
         End Function
 
         ''' <summary>
@@ -81,9 +87,10 @@ Namespace RIS
         ''' </summary>
         Public Property AstHeaderValue() As AstHeader
             Get
-                Return Nothing
+                Return Me.astHeaderValueField
             End Get
             Set(value As AstHeader)
+                Me.astHeaderValueField = value
             End Set
         End Property
 
@@ -93,9 +100,15 @@ Namespace RIS
         ''' </summary>
         Public Shadows Property Url() As String
             Get
-                Return ""
+                Return MyBase.Url
             End Get
             Set(value As String)
+                If (((Me.IsLocalFileSystemWebService(MyBase.Url) = True) _
+                            AndAlso (Me.useDefaultCredentialsSetExplicitly = False)) _
+                            AndAlso (Me.IsLocalFileSystemWebService(value) = False)) Then
+                    MyBase.UseDefaultCredentials = False
+                End If
+                MyBase.Url = value
             End Set
         End Property
 
@@ -104,9 +117,11 @@ Namespace RIS
         ''' </summary>
         Public Shadows Property UseDefaultCredentials() As Boolean
             Get
-                Return True
+                Return MyBase.UseDefaultCredentials
             End Get
             Set(value As Boolean)
+                MyBase.UseDefaultCredentials = value
+                Me.useDefaultCredentialsSetExplicitly = True
             End Set
         End Property
 
@@ -130,10 +145,12 @@ Namespace RIS
         ''' rejected. StateInfo is ByRef, so the value returned by the service overwrites the
         ''' caller's string. Keep that value if it is to be sent on the next call.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapRpcMethodAttribute("http://schemas.cisco.com/ast/soap/action/#RisPort#SelectCmDevice", RequestNamespace:="http://schemas.cisco.com/ast/soap/", ResponseNamespace:="http://schemas.cisco.com/ast/soap/"), _
+        <TraceExtensionAttribute(), System.Web.Services.Protocols.SoapRpcMethodAttribute("http://schemas.cisco.com/ast/soap/action/#RisPort#SelectCmDevice", RequestNamespace:="http://schemas.cisco.com/ast/soap/", ResponseNamespace:="http://schemas.cisco.com/ast/soap/"), _
          System.Web.Services.Protocols.SoapHeaderAttribute("AstHeaderValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.InOut)> _
         Public Function SelectCmDevice(ByRef StateInfo As String, ByVal CmSelectionCriteria As CmSelectionCriteria) As SelectCmDeviceResult
-            Return Nothing
+            Dim results() As Object = Me.Invoke("SelectCmDevice", New Object() {StateInfo, CmSelectionCriteria})
+            StateInfo = CType(results(1),String)
+            Return CType(results(0),SelectCmDeviceResult)
         End Function
 
         ''' <summary>
@@ -318,9 +335,10 @@ Namespace RIS
 
         Public Property TotalDevicesFound() As UInteger
             Get
-                Return 0
+                Return Me.totalDevicesFoundField
             End Get
             Set(value As UInteger)
+                Me.totalDevicesFoundField = value
             End Set
         End Property
 
@@ -331,9 +349,10 @@ Namespace RIS
         <System.Xml.Serialization.SoapElementAttribute(IsNullable:=True)> _
         Public Property CmNodes() As CmNode()
             Get
-                Return Nothing
+                Return Me.cmNodesField
             End Get
             Set(value As CmNode())
+                Me.cmNodesField = value
             End Set
         End Property
     End Class
@@ -505,9 +524,10 @@ Namespace RIS
 
         Public Property Item() As String
             Get
-                Return ""
+                Return Me.itemField
             End Get
             Set(value As String)
+                Me.itemField = value
             End Set
         End Property
     End Class
