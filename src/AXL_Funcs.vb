@@ -443,61 +443,158 @@ Module AXL_Funcs
 #Region " LISTS - MEDIA RESOURCES "
 
 	Sub L_CUCM_MobilityConfiguration(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = PatternTable("Mobility Configuration", "n.tkpatternusage in (16, 17)", err)
 	End Sub
 	'###################################################################################################################################################################################
 	Sub L_CUCM_Annunciator(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = MediaDevices("Annunciator", "19", err)
 	End Sub
 
 	Sub L_CUCM_ConferenceBridge(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = MediaDevices("Conference Bridge", "4", err)
 	End Sub
 	'###################################################################################################################################################################################
 	Sub L_CUCM_MediaTerminationPoint(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = MediaDevices("Media Termination Point", "5", err)
 	End Sub
 	'###################################################################################################################################################################################
 
 	Sub L_CUCM_MoHSources(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = ChapterTable("Music On Hold Audio Source", "select sourceid, name, sourcefile from mohaudiosource order by sourceid",
+		                       {"Audio source ID", "Name", "Source file"}, {"S", "S", "NONE"}, err)
 	End Sub
 
 	Sub L_CUCM_MoHServers(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = ChapterTable("Music On Hold Server", "select d.name, d.description, p.name as devicepool, s.maxunicastconnections, s.maxmulticastconnections from mohserver s join device d on d.pkid = s.fkdevice left join devicepool p on p.pkid = d.fkdevicepool order by d.name",
+		                       {"Name", "Description", "Device pool", "Maximum half-duplex streams", "Maximum multicast connections"}, {"S", "NONE", "NONE", "NONE", "NONE"}, err)
 	End Sub
 	'###################################################################################################################################################################################
 	Sub L_CUCM_Transcoder(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = MediaDevices("Transcoder", "22", err)
 	End Sub
 	'###################################################################################################################################################################################
+	''' <summary>
+	''' The rows of arr grouped by their first n columns (rows in the query's order): one row per group of
+	''' those n columns and one more that holds the other columns of all its rows, each row's values
+	''' escaped and joined with " / " (empty ones left out), the rows with "<br>".
+	''' </summary>
+	Function GroupRows(ByVal arr(,) As String, ByVal n As Integer) As String(,)
+		Dim groups As New List(Of String())
+		For r As Integer = 0 To arr.GetLength(0) - 1
+			Dim key(n) As String
+			For c As Integer = 0 To n - 1
+				key(c) = arr(r, c)
+			Next
+			If groups.Count = 0 OrElse Not key.Take(n).SequenceEqual(groups.Last.Take(n)) Then groups.Add(key)
+			Dim last() As String = groups.Last
+			Dim vals As New List(Of String)
+			For c As Integer = n To arr.GetLength(1) - 1
+				If arr(r, c) <> "" Then vals.Add(S(arr(r, c)))
+			Next
+			If vals.Count > 0 Then last(n) = If(last(n) = "", "", last(n) & "<br>") & String.Join(" / ", vals)
+		Next
+		Dim res(groups.Count - 1, n) As String
+		For g As Integer = 0 To groups.Count - 1
+			For c As Integer = 0 To n
+				res(g, c) = groups(g)(c)
+			Next
+		Next
+		Return res
+	End Function
+
+	''' <summary>
+	''' ChapterTable of the rows grouped (GroupRows) by all but the last header's columns; formats name
+	''' those columns' formatters, the last column holds the grouped rows.
+	''' </summary>
+	Function GroupTable(ByVal caption As String, ByVal SQLcmd As String, ByVal headers() As String, ByVal formats() As String, ByRef err As String, Optional ByVal values() As String = Nothing) As String
+		Dim arr(,) As String = Nothing, h As Hashtable = Nothing
+		GetSqlcmdArr(SQLcmd, arr, h, err, values)
+		If err <> "" Then Return strErrorOccuredC
+		Return ArrTable(GroupRows(arr, headers.Length - 1), caption, headers, formats.Concat({""}).ToArray())
+	End Function
+
+	''' <summary>
+	''' The devices of class tkclass (media resources) with their type, device pool and location.
+	''' </summary>
+	Function MediaDevices(ByVal caption As String, ByVal tkclass As String, ByRef err As String) As String
+		Return ChapterTable(caption, "select d.name, d.description, m.name as model, p.name as devicepool, l.name as location from device d left join typemodel m on m.enum = d.tkmodel left join devicepool p on p.pkid = d.fkdevicepool left join location l on l.pkid = d.fklocation where d.tkclass = ? order by d.name",
+		                    {"Name", "Description", "Type", "Device pool", "Location"}, {"S", "NONE", "NONE", "NONE", "NONE"}, err, {tkclass})
+	End Function
+
+	''' <summary>
+	''' The numbers (numplan) whose pattern usage cond picks, with their usage and partition.
+	''' </summary>
+	Function PatternTable(ByVal caption As String, ByVal cond As String, ByRef err As String) As String
+		Return ChapterTable(caption, "select u.name as patternusage, n.dnorpattern, r.name as routepartition, n.description from numplan n join typepatternusage u on u.enum = n.tkpatternusage left join routepartition r on r.pkid = n.fkroutepartition where " & cond & " order by u.name, n.dnorpattern",
+		                    {"Type", "Number", "Partition", "Description"}, {"S", "S", "NONE", "NONE"}, err)
+	End Function
+	'###################################################################################################################################################################################
 	Sub L_CUCM_MediaResourceGroupsLists(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = GroupTable("Media Resource Group", "select g.name, g.description, g.multicast, d.name as resourcename, c.name as resourcetype from mediaresourcegroup g left join mediaresourcegroupmember m on m.fkmediaresourcegroup = g.pkid left join device d on d.pkid = m.fkdevice left join typeclass c on c.enum = d.tkclass order by g.name, d.name",
+		                     {"Name", "Description", "Multicast", "Resources"}, {"S", "NONE", "YN"}, err)
+		HTMLstr &= GroupTable("Media Resource Group List", "select l.name, g.name as mediaresourcegroup from mediaresourcelist l left join mediaresourcelistmember m on m.fkmediaresourcelist = l.pkid left join mediaresourcegroup g on g.pkid = m.fkmediaresourcegroup order by l.name, m.sortorder",
+		                     {"Name", "Media resource groups (in order)"}, {"S"}, err)
 	End Sub
 #End Region
 
 #Region " LISTS - VOICE MAIL "
 	'###################################################################################################################################################################################
 	Sub L_CUCM_MobileVoiceAccess(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = PatternTable("Mobile Voice Access", "n.tkpatternusage = 18", err)
 	End Sub
 	'###################################################################################################################################################################################
 	Sub L_CUCM_CiscoVoiceMailPort(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = DeviceLinesTable("Voice Mail Port", "d.tkclass = ?", {"8"}, err)
 	End Sub
 
 	Sub L_CUCM_VoiceMailPilot_Profiles(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = ChapterTable("Voice Mail Pilot", "select v.directorynumber, v.description, c.name as css, v.isdefault from voicemessagingpilot v left join callingsearchspace c on c.pkid = v.fkcallingsearchspace order by v.directorynumber",
+		                       {"Voice mail pilot number", "Description", "Calling search space", "Default"}, {"S", "NONE", "NONE", "YN"}, err)
+		HTMLstr &= ChapterTable("Voice Mail Profile", "select p.name, p.description, v.directorynumber, p.voicemailboxmask, p.isdefault from voicemessagingprofile p left join voicemessagingpilot v on v.pkid = p.fkvoicemessagingpilot order by p.name",
+		                       {"Name", "Description", "Voice mail pilot", "Voice mail box mask", "Default"}, {"S", "NONE", "NONE", "NONE", "YN"}, err)
 	End Sub
 	'###################################################################################################################################################################################
 	Sub L_CUCM_MWI(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = PatternTable("Message Waiting", "n.tkpatternusage = 6", err)
 	End Sub
 	'###################################################################################################################################################################################
 #End Region
 
 #Region " LISTS - DEVICE - GATEWAYS "
 
+	'###################################################################################################################################################################################
+	''' <summary>
+	''' The devices that cond picks (over device d, its values as ?) with model, name, description,
+	''' device pool, calling search space and each line (number / partition), by model, name and line.
+	''' </summary>
+	Function DeviceLinesSql(ByVal cond As String) As String
+		Return "select m.name as model, d.name, d.description, p.name as devicepool, c.name as css, n.dnorpattern, r.name as routepartition from device d left join typemodel m on m.enum = d.tkmodel left join devicepool p on p.pkid = d.fkdevicepool left join callingsearchspace c on c.pkid = d.fkcallingsearchspace left join devicenumplanmap dm on dm.fkdevice = d.pkid left join numplan n on n.pkid = dm.fknumplan left join routepartition r on r.pkid = n.fkroutepartition where " & cond & " order by m.name, d.name, dm.numplanindex"
+	End Function
+
+	Function DeviceLinesTable(ByVal caption As String, ByVal cond As String, ByVal values() As String, ByRef err As String) As String
+		Return GroupTable(caption, DeviceLinesSql(cond), {"Type", "Name", "Description", "Device pool", "Calling search space", "Lines"}, {"NONE", "S", "NONE", "NONE", "NONE"}, err, values)
+	End Function
+	'###################################################################################################################################################################################
 	Sub L_CUCM_CTIRoutePoint(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = DeviceLinesTable("CTI Route Point", "d.tkclass = ?", {"10"}, err)
 	End Sub
 	'###################################################################################################################################################################################
 	Sub L_CUCM_Gatekeeper(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = ChapterTable("Gatekeeper", "select d.name, d.description, g.rrqtimetolive, g.retrytimeout, g.enabledevice from device d left join gatekeeper g on g.fkdevice = d.pkid where d.tkclass = ? order by d.name",
+		                       {"Host name / IP address", "Description", "Registration request time to live (s)", "Registration retry timeout (s)", "Device"}, {"S", "NONE", "NONE", "NONE", "BoolEnabled"}, err, {"15"})
 	End Sub
 	Sub L_CUCM_Gateway_MGCP(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = GroupTable("MGCP Gateway", "select g.domainname, g.description, cg.name as cmgroup, s.slot, sm.name as slotmodule, s.subunit, v.name as subunitmodule, dm.port, d.name as endpoint, p.name as protocol from mgcp g left join callmanagergroup cg on cg.pkid = g.fkcallmanagergroup left join mgcpslotconfig s on s.fkmgcp = g.pkid left join typemgcpslotmodule sm on sm.enum = s.tkmgcpslotmodule left join typemgcpvic v on v.enum = s.tkmgcpvic left join mgcpdevicemember dm on dm.fkmgcp = g.pkid and dm.slot = s.slot and dm.subunit = s.subunit left join device d on d.pkid = dm.fkdevice left join typedeviceprotocol p on p.enum = d.tkdeviceprotocol order by g.domainname, s.slot, s.subunit, dm.port",
+		                     {"Domain name", "Description", "Cisco Unified CM Group", "Slot", "Module", "Subunit", "Subunit module", "Endpoints (port / name / protocol)"}, {"S", "NONE", "NONE", "NONE", "NONE", "NONE", "NONE"}, err)
 	End Sub
 	'###################################################################################################################################################################################
 	Sub L_CUCM_Gateway_H323(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = ChapterTable("H.323 Gateway", "select d.name, d.description, p.name as devicepool, c.name as css, l.name as location from device d left join devicepool p on p.pkid = d.fkdevicepool left join callingsearchspace c on c.pkid = d.fkcallingsearchspace left join location l on l.pkid = d.fklocation where d.tkclass = ? and d.tkdeviceprotocol = ? order by d.name",
+		                       {"Host name / IP address", "Description", "Device pool", "Calling search space", "Location"}, {"S", "NONE", "NONE", "NONE", "NONE"}, err, {"2", "2"})
 	End Sub
 	'###################################################################################################################################################################################
 	Sub L_CUCM_Gateway_Analog(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = DeviceLinesTable("Analog Gateway", "d.tkclass = ? and d.tkdeviceprotocol = ?", {"2", "99"}, err)
 	End Sub
 
 #End Region
@@ -508,15 +605,45 @@ Module AXL_Funcs
 
 
 	Sub L_CUCM_Phone(ByRef err As String, ByRef Titles As ArrayList, ByRef HTMLtables As ArrayList, ByRef PhoneCounters As ArrayList, ByRef settings As CobjSettings)
+		ModelTables({"1", "0"}, err, Titles, HTMLtables, PhoneCounters)
+	End Sub
+
+	''' <summary>
+	''' One title, table and count per model of the devices of class values(0) and profile kind values(1)
+	''' (tkdeviceprofile), each device with its lines.
+	''' </summary>
+	Sub ModelTables(ByVal values() As String, ByRef err As String, ByRef Titles As ArrayList, ByRef HTMLtables As ArrayList, ByRef Counters As ArrayList)
+		Dim arr(,) As String = Nothing, h As Hashtable = Nothing
+		GetSqlcmdArr(DeviceLinesSql("d.tkclass = ? and d.tkdeviceprofile = ?"), arr, h, err, values)
+		If err <> "" Then Exit Sub
+		Dim g(,) As String = GroupRows(arr, 5)
+		Dim first As Integer = 0
+		For r As Integer = 1 To g.GetLength(0)
+			If r < g.GetLength(0) AndAlso g(r, 0) = g(first, 0) Then Continue For
+			Dim part(r - first - 1, 4) As String
+			For i As Integer = 0 To r - first - 1
+				For c As Integer = 0 To 4
+					part(i, c) = g(first + i, c + 1)
+				Next
+			Next
+			Titles.Add(g(first, 0))
+			HTMLtables.Add(ArrTable(part, g(first, 0), {"Name", "Description", "Device pool", "Calling search space", "Lines"}, {"S", "NONE", "NONE", "NONE", ""}))
+			Counters.Add(r - first)
+			first = r
+		Next
 	End Sub
 #End Region 'phones
 
 #Region " LISTS - DEVICE - TRUNK "
 	Sub L_CUCM_Trunk(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = ChapterTable("Trunk", "select d.name, d.description, m.name as model, t.name as protocol, p.name as devicepool, c.name as css from device d left join typemodel m on m.enum = d.tkmodel left join typedeviceprotocol t on t.enum = d.tkdeviceprotocol left join devicepool p on p.pkid = d.fkdevicepool left join callingsearchspace c on c.pkid = d.fkcallingsearchspace where d.tkclass = ? order by d.name",
+		                       {"Name", "Description", "Trunk type", "Protocol", "Device pool", "Calling search space"}, {"S", "NONE", "NONE", "NONE", "NONE", "NONE"}, err, {"18"})
 	End Sub
 
 
 	Sub L_CUCM_RemoteDestination(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = ChapterTable("Remote Destination", "select r.name, r.destination, d.name as profile, r.ismobilephone, r.enablemobileconnect from remotedestination r left join device d on d.pkid = r.fkdevice order by r.name",
+		                       {"Name", "Destination number", "Remote destination profile", "Mobile phone", "Mobile connect"}, {"S", "S", "NONE", "YN", "YN"}, err)
 	End Sub
 
 #End Region 'trunk
@@ -525,39 +652,58 @@ Module AXL_Funcs
 #Region " LISTS - DEVICE - SETTIGS "
 
 	Sub L_CUCM_DeviceDefaults(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = ChapterTable("Device Defaults", "select m.name as model, p.name as protocol, f.loadinformation, d.name as devicepool, t.name as phonetemplate from defaults f left join typemodel m on m.enum = f.tkmodel left join typedeviceprotocol p on p.enum = f.tkdeviceprotocol left join devicepool d on d.pkid = f.fkdevicepool left join phonetemplate t on t.pkid = f.fkphonetemplate order by m.name, p.name",
+		                       {"Device type", "Protocol", "Load information", "Device pool", "Phone button template"}, {"S", "S", "NONE", "NONE", "NONE"}, err)
 	End Sub
 	'###################################################################################################################################################################################
 	Sub L_CUCM_FirmwareLoadInformation(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = GroupTable("Firmware Load Information", "select m.name as model, p.name as protocol, f.loadinformation, d.name from defaults f left join typemodel m on m.enum = f.tkmodel left join typedeviceprotocol p on p.enum = f.tkdeviceprotocol left join device d on d.tkmodel = f.tkmodel and d.tkdeviceprotocol = f.tkdeviceprotocol and d.tkclass = ? order by m.name, p.name, d.name",
+		                     {"Device type", "Protocol", "Default load", "Devices"}, {"S", "S", "NONE"}, err, {"1"})
 	End Sub
 #End Region
 
 #Region " LISTS - DEVICE SETTING - PHONE "
 
 	Sub L_CUCM_DefaultDeviceProfile(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = ChapterTable("Default Device Profile", "select d.name, d.description, m.name as model, p.name as protocol from device d left join typemodel m on m.enum = d.tkmodel left join typedeviceprotocol p on p.enum = d.tkdeviceprotocol where d.tkclass = ? and d.tkdeviceprofile = ? order by d.name",
+		                       {"Name", "Description", "Device type", "Protocol"}, {"S", "NONE", "NONE", "NONE"}, err, {"254", "3"})
 	End Sub
 
 	Sub L_CUCM_DeviceProfile(ByRef err As String, ByRef Titles As ArrayList, ByRef HTMLtables As ArrayList, ByRef PhoneCounters As ArrayList, ByRef settings As CobjSettings)
+		ModelTables({"254", "1"}, err, Titles, HTMLtables, PhoneCounters)
 	End Sub
 
 
 	Sub L_CUCM_PhoneButtonTemplate(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = ChapterTable("Phone Button Template", "select t.name, m.name as model, t.numofbuttons from phonetemplate t left join typemodel m on m.enum = t.tkmodel order by t.name",
+		                       {"Name", "Device type", "Buttons"}, {"S", "NONE", "NONE"}, err)
 	End Sub
 	'###################################################################################################################################################################################
 	Sub L_CUCM_SoftkeyTemplate(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = ChapterTable("Softkey Template", "select name, description from softkeytemplate order by name",
+		                       {"Name", "Description"}, {"S", "NONE"}, err)
 	End Sub
 
 	Sub L_CUCM_PhoneServices(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = ChapterTable("Phone Services", "select name, description, urltemplate from telecasterservice order by name",
+		                       {"Service name", "Description", "Service URL"}, {"S", "NONE", "NONE"}, err)
 	End Sub
 	'###################################################################################################################################################################################
 	Sub L_CUCM_SIPProfile(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = ChapterTable("SIP Profile", "select name, description, timerinvite, timerregister from sipprofile order by name",
+		                       {"Name", "Description", "Timer invite expires (s)", "Timer register expires (s)"}, {"S", "NONE", "NONE", "NONE"}, err)
 	End Sub
 #End Region
 
 #Region " LISTS - DEVICE SETTINGS - DEVICE SETTINGS "
 	Sub L_CUCM_CommonDeviceConfiguration(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = ChapterTable("Common Device Configuration", "select c.name, u.name as userhold, n.name as networkhold from commondeviceconfig c left join mohaudiosource u on u.sourceid = c.userholdmohaudiosourceid left join mohaudiosource n on n.sourceid = c.networkholdmohaudiosourceid order by c.name",
+		                       {"Name", "User hold MoH audio source", "Network hold MoH audio source"}, {"S", "NONE", "NONE"}, err)
 	End Sub
 	'###################################################################################################################################################################################
 	Sub L_CUCM_AccessList(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
+		HTMLstr = GroupTable("Access List", "select a.name, a.description, a.isallowedtype, m.dnmask from accesslist a left join accesslistmember m on m.fkaccesslist = a.pkid order by a.name, m.dnmask",
+		                     {"Name", "Description", "Allowed", "Members"}, {"S", "NONE", "YN"}, err)
 	End Sub
 #End Region
 
