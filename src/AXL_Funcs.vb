@@ -686,7 +686,7 @@ Module AXL_Funcs
 	''' ChapterTable of the rows grouped (GroupRows) by all but the last header's columns; formats name
 	''' those columns' formatters, the last column holds the grouped rows.
 	''' </summary>
-	Function GroupTable(ByVal caption As String, ByVal SQLcmd As String, ByVal headers() As String, ByVal formats() As String, ByRef err As String, Optional ByVal values() As String = Nothing) As String
+	Function GroupRowsChapter(ByVal caption As String, ByVal SQLcmd As String, ByVal headers() As String, ByVal formats() As String, ByRef err As String, Optional ByVal values() As String = Nothing) As String
 		Dim arr(,) As String = Nothing, h As Hashtable = Nothing
 		GetSqlcmdArr(SQLcmd, arr, h, err, values)
 		If err <> "" Then Return strErrorOccuredC
@@ -710,9 +710,9 @@ Module AXL_Funcs
 	End Function
 	'###################################################################################################################################################################################
 	Sub L_CUCM_MediaResourceGroupsLists(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
-		HTMLstr = GroupTable("Media Resource Group", "select g.name, g.description, g.multicast, d.name as resourcename, c.name as resourcetype from mediaresourcegroup g left join mediaresourcegroupmember m on m.fkmediaresourcegroup = g.pkid left join device d on d.pkid = m.fkdevice left join typeclass c on c.enum = d.tkclass order by g.name, d.name",
+		HTMLstr = GroupRowsChapter("Media Resource Group", "select g.name, g.description, g.multicast, d.name as resourcename, c.name as resourcetype from mediaresourcegroup g left join mediaresourcegroupmember m on m.fkmediaresourcegroup = g.pkid left join device d on d.pkid = m.fkdevice left join typeclass c on c.enum = d.tkclass order by g.name, d.name",
 		                     {"Name", "Description", "Multicast", "Resources"}, {"S", "NONE", "YN"}, err)
-		HTMLstr &= GroupTable("Media Resource Group List", "select l.name, g.name as mediaresourcegroup from mediaresourcelist l left join mediaresourcelistmember m on m.fkmediaresourcelist = l.pkid left join mediaresourcegroup g on g.pkid = m.fkmediaresourcegroup order by l.name, m.sortorder",
+		HTMLstr &= GroupRowsChapter("Media Resource Group List", "select l.name, g.name as mediaresourcegroup from mediaresourcelist l left join mediaresourcelistmember m on m.fkmediaresourcelist = l.pkid left join mediaresourcegroup g on g.pkid = m.fkmediaresourcegroup order by l.name, m.sortorder",
 		                     {"Name", "Media resource groups (in order)"}, {"S"}, err)
 	End Sub
 #End Region
@@ -752,7 +752,7 @@ Module AXL_Funcs
 	End Function
 
 	Function DeviceLinesTable(ByVal caption As String, ByVal cond As String, ByVal values() As String, ByRef err As String) As String
-		Return GroupTable(caption, DeviceLinesSql(cond), {"Type", "Name", "Description", "Device pool", "Calling search space", "Lines"}, {"NONE", "S", "NONE", "NONE", "NONE"}, err, values)
+		Return GroupRowsChapter(caption, DeviceLinesSql(cond), {"Type", "Name", "Description", "Device pool", "Calling search space", "Lines"}, {"NONE", "S", "NONE", "NONE", "NONE"}, err, values)
 	End Function
 	'###################################################################################################################################################################################
 	Sub L_CUCM_CTIRoutePoint(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
@@ -764,7 +764,7 @@ Module AXL_Funcs
 		                       {"Host name / IP address", "Description", "Registration request time to live (s)", "Registration retry timeout (s)", "Device"}, {"S", "NONE", "NONE", "NONE", "BoolEnabled"}, err, {"15"})
 	End Sub
 	Sub L_CUCM_Gateway_MGCP(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
-		HTMLstr = GroupTable("MGCP Gateway", "select g.domainname, g.description, cg.name as cmgroup, s.slot, sm.name as slotmodule, s.subunit, v.name as subunitmodule, dm.port, d.name as endpoint, p.name as protocol from mgcp g left join callmanagergroup cg on cg.pkid = g.fkcallmanagergroup left join mgcpslotconfig s on s.fkmgcp = g.pkid left join typemgcpslotmodule sm on sm.enum = s.tkmgcpslotmodule left join typemgcpvic v on v.enum = s.tkmgcpvic left join mgcpdevicemember dm on dm.fkmgcp = g.pkid and dm.slot = s.slot and dm.subunit = s.subunit left join device d on d.pkid = dm.fkdevice left join typedeviceprotocol p on p.enum = d.tkdeviceprotocol order by g.domainname, s.slot, s.subunit, dm.port",
+		HTMLstr = GroupRowsChapter("MGCP Gateway", "select g.domainname, g.description, cg.name as cmgroup, s.slot, sm.name as slotmodule, s.subunit, v.name as subunitmodule, dm.port, d.name as endpoint, p.name as protocol from mgcp g left join callmanagergroup cg on cg.pkid = g.fkcallmanagergroup left join mgcpslotconfig s on s.fkmgcp = g.pkid left join typemgcpslotmodule sm on sm.enum = s.tkmgcpslotmodule left join typemgcpvic v on v.enum = s.tkmgcpvic left join mgcpdevicemember dm on dm.fkmgcp = g.pkid and dm.slot = s.slot and dm.subunit = s.subunit left join device d on d.pkid = dm.fkdevice left join typedeviceprotocol p on p.enum = d.tkdeviceprotocol order by g.domainname, s.slot, s.subunit, dm.port",
 		                     {"Domain name", "Description", "Cisco Unified CM Group", "Slot", "Module", "Subunit", "Subunit module", "Endpoints (port / name / protocol)"}, {"S", "NONE", "NONE", "NONE", "NONE", "NONE", "NONE"}, err)
 	End Sub
 	'###################################################################################################################################################################################
@@ -864,7 +864,7 @@ Module AXL_Funcs
 	End Sub
 	'###################################################################################################################################################################################
 	Sub L_CUCM_FirmwareLoadInformation(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
-		HTMLstr = GroupTable("Firmware Load Information", "select m.name as model, p.name as protocol, f.loadinformation, d.name from defaults f left join typemodel m on m.enum = f.tkmodel left join typedeviceprotocol p on p.enum = f.tkdeviceprotocol left join device d on d.tkmodel = f.tkmodel and d.tkdeviceprotocol = f.tkdeviceprotocol and d.tkclass = ? order by m.name, p.name, d.name",
+		HTMLstr = GroupRowsChapter("Firmware Load Information", "select m.name as model, p.name as protocol, f.loadinformation, d.name from defaults f left join typemodel m on m.enum = f.tkmodel left join typedeviceprotocol p on p.enum = f.tkdeviceprotocol left join device d on d.tkmodel = f.tkmodel and d.tkdeviceprotocol = f.tkdeviceprotocol and d.tkclass = ? order by m.name, p.name, d.name",
 		                     {"Device type", "Protocol", "Default load", "Devices"}, {"S", "S", "NONE"}, err, {"1"})
 	End Sub
 #End Region
@@ -909,7 +909,7 @@ Module AXL_Funcs
 	End Sub
 	'###################################################################################################################################################################################
 	Sub L_CUCM_AccessList(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
-		HTMLstr = GroupTable("Access List", "select a.name, a.description, a.isallowedtype, m.dnmask from accesslist a left join accesslistmember m on m.fkaccesslist = a.pkid order by a.name, m.dnmask",
+		HTMLstr = GroupRowsChapter("Access List", "select a.name, a.description, a.isallowedtype, m.dnmask from accesslist a left join accesslistmember m on m.fkaccesslist = a.pkid order by a.name, m.dnmask",
 		                     {"Name", "Description", "Allowed", "Members"}, {"S", "NONE", "YN"}, err)
 	End Sub
 #End Region
