@@ -350,4 +350,79 @@ End Class
 ''' The HTML Help project of the report, compiled into a .chm.
 ''' </summary>
 Public Class CHM_file
+    Public filename As String
+    Private folder, title, cssName As String
+    Private hhc As New StringBuilder
+    Private files As New StringBuilder
+    Private N, level As Integer
+
+    ''' <summary>
+    ''' The project goes into tempPath (which must exist), the compiled file to chmFile.
+    ''' </summary>
+    Public Sub New(ByVal tempPath As String, ByVal chmFile As String, ByVal title As String, ByVal cssFile As String)
+        folder = tempPath
+        filename = chmFile
+        Me.title = title
+        cssName = ""
+        If File.Exists(cssFile) Then
+            cssName = Path.GetFileName(cssFile)
+            File.Copy(cssFile, Path.Combine(folder, cssName), True)
+            files.Append(cssName & vbCrLf)
+        End If
+    End Sub
+
+    Public Sub AddHeader(ByVal title As String, ByVal level As Integer)
+        AddChapter(title, level, "", "")
+    End Sub
+
+    ''' <summary>
+    ''' One page per chapter, and its entry in the table of contents at its level.
+    ''' </summary>
+    Public Sub AddChapter(ByVal title As String, ByVal level As Integer, ByVal html As String, ByVal description As String)
+        N += 1
+        Dim page As String = "c" & N & ".htm"
+        files.Append(page & vbCrLf)
+        File.WriteAllText(Path.Combine(folder, page), "<html><head><meta charset=""utf-8""><title>" & S(title) & "</title>" &
+                          "<link rel=""stylesheet"" type=""text/css"" href=""" & cssName & """></head>" & vbCrLf & "<body>" & vbCrLf &
+                          "<h" & level + 1 & ">" & S(title) & "</h" & level + 1 & ">" & vbCrLf &
+                          IIf(description = "", "", "<div class=""description"">" & S(description) & "</div>" & vbCrLf) &
+                          html & vbCrLf & "</body></html>" & vbCrLf, Encoding.UTF8)
+        While Me.level < level
+            hhc.Append("<UL>" & vbCrLf)
+            Me.level += 1
+        End While
+        While Me.level > level
+            hhc.Append("</UL>" & vbCrLf)
+            Me.level -= 1
+        End While
+        hhc.Append("<LI><OBJECT type=""text/sitemap""><param name=""Name"" value=""" & S(title) & """><param name=""Local"" value=""" & page & """></OBJECT>" & vbCrLf)
+    End Sub
+
+    ''' <summary>
+    ''' Writes the table of contents and the project and compiles it with hhc, found through PATH.
+    ''' Returns "" or why no .chm was made.
+    ''' </summary>
+    Public Function Compile() As String
+        While level > 0
+            hhc.Append("</UL>" & vbCrLf)
+            level -= 1
+        End While
+        File.WriteAllText(Path.Combine(folder, "report.hhc"), "<HTML><BODY>" & vbCrLf & hhc.ToString & "</BODY></HTML>" & vbCrLf)
+        Dim hhp As String = Path.Combine(folder, "report.hhp")
+        File.WriteAllText(hhp, "[OPTIONS]" & vbCrLf & "Compiled file=" & filename & vbCrLf & "Contents file=report.hhc" & vbCrLf &
+                          "Default topic=c1.htm" & vbCrLf & "Title=" & title & vbCrLf & vbCrLf & "[FILES]" & vbCrLf & files.ToString)
+        Dim output As String
+        Try
+            Dim psi As New ProcessStartInfo("hhc", """" & hhp & """") With {.UseShellExecute = False, .RedirectStandardOutput = True, .WorkingDirectory = folder}
+            Using p As Process = Process.Start(psi)
+                output = p.StandardOutput.ReadToEnd()
+                p.WaitForExit()
+            End Using
+        Catch ex As Exception
+            Return "the HTML Help compiler hhc could not be started (" & ex.Message & ")"
+        End Try
+        ' The exit code is no guide (the compiler returns 1 when it succeeds), the file is.
+        If Not File.Exists(filename) Then Return "hhc made no .chm: " & output
+        Return ""
+    End Function
 End Class

@@ -87,6 +87,14 @@ Public Class Form1
     Dim HtmlFile As CHTMLfile
     Dim ChmFile As CHM_file
     ''' <summary>
+    ''' The report body that the Word document is made from, in the temporary folder.
+    ''' </summary>
+    Dim WordFile As CHTMLfile
+    ''' <summary>
+    ''' Whether a supported Word was found at start.
+    ''' </summary>
+    Private WordSupported As Boolean
+    ''' <summary>
     ''' File of the last report written, opened by LinkLabel_ViewReport.
     ''' </summary>
     Private ReportFile As String
@@ -147,7 +155,7 @@ Public Class Form1
             CB_Report_SIDETOC.Checked = .CB_Report_SIDETOC
             CB_Descriptions.Checked = .CB_Descriptions
             CB_CreateCHM.Checked = .CB_CreateCHM
-            CB_CreateWord.Checked = .CB_CreateWord
+            CB_CreateWord.Checked = .CB_CreateWord AndAlso WordSupported
             CB_DeleteTempFiles.Checked = .CB_DeleteTempFiles
             CB_PI_ByModel.Checked = .CB_PI_ByModel
             CB_PI_RegisteredFirst.Checked = .CB_PI_RegisteredFirst
@@ -218,7 +226,14 @@ Public Class Form1
             End If
             CTable.licensed = License.Licensed
             SyncEnabled = True
-            HtmlFile = New CHTMLfile(d.T_outputPath, d.T_Report, d.T_Comment, d.AXLserver, version, Path.Combine(My.Application.Info.DirectoryPath, "styles", "" & d.CB_Report_CSS), d.CB_Report_SIDETOC)
+            Dim css As String = Path.Combine(My.Application.Info.DirectoryPath, "styles", "" & d.CB_Report_CSS)
+            HtmlFile = New CHTMLfile(d.T_outputPath, d.T_Report, d.T_Comment, d.AXLserver, version, css, d.CB_Report_SIDETOC)
+            Dim tempPath As String = Path.Combine(Path.GetTempPath(), Path.GetFileNameWithoutExtension(HtmlFile.filename))
+            If d.CB_CreateCHM OrElse d.CB_CreateWord Then Directory.CreateDirectory(tempPath)
+            ChmFile = Nothing
+            WordFile = Nothing
+            If d.CB_CreateCHM Then ChmFile = New CHM_file(tempPath, Path.ChangeExtension(HtmlFile.filename, ".chm"), d.T_Report, css)
+            If d.CB_CreateWord Then WordFile = New CHTMLfile(tempPath, d.T_Report, d.T_Comment, d.AXLserver, version, css, False)
             If test Then
                 SetTotalSteps(1)
                 AddHeaderToDocuments("Test", 1)
@@ -248,6 +263,18 @@ Public Class Form1
                 Next
             End If
             HtmlFile.Save()
+            If ChmFile IsNot Nothing Then
+                err = ChmFile.Compile()
+                LogMe(IIf(err = "", "CHM file: " & ChmFile.filename, "No CHM file: " & err))
+            End If
+            If WordFile IsNot Nothing Then
+                WordFile.Save()
+                Dim fnWord As String = Path.ChangeExtension(HtmlFile.filename, ".doc")
+                Dim ok As Boolean
+                CWord.WordActions(Path.Combine(My.Application.Info.DirectoryPath, "ReportTemplate.rtf"), WordFile.filename, fnWord, True, ok)
+                If ok Then LogMe("Word document: " & fnWord)
+            End If
+            If d.CB_DeleteTempFiles AndAlso Directory.Exists(tempPath) Then Directory.Delete(tempPath, True)
             ReportFile = HtmlFile.filename
             LogMe("Report written: " & ReportFile)
             OnMainWindow(Sub() MainWindow.LinkLabel_ViewReport.Enabled = True)
@@ -361,6 +388,10 @@ Public Class Form1
             paths.Add(ChapterPath(c))
         Next
         FormReportContent.LoadTree(paths.ToArray())
+        Dim err As String = "", wordVersion As String = "", wordName As String = ""
+        CWord.CheckWordVersion(err, wordVersion, wordName, WordSupported)
+        L_WordVersion.Text = IIf(err <> "", "not found", wordName & " " & wordVersion & IIf(WordSupported, " (supported)", " (not supported)"))
+        CB_CreateWord.Enabled = WordSupported
         fn_config = Path.Combine(My.Application.Info.DirectoryPath, "ReportTool.cfg")
         ConfigData = New ConfigC(fn_config)
         ConfigData.Load()
@@ -431,9 +462,13 @@ Public Class Form1
             Next
         End If
         HtmlFile.AddChapter(title, level, html, description)
+        If ChmFile IsNot Nothing Then ChmFile.AddChapter(title, level, html, description)
+        If WordFile IsNot Nothing Then WordFile.AddChapter(title, level, html, description)
     End Sub
     Public Sub AddHeaderToDocuments(ByVal title As String, ByVal level As Integer)
         HtmlFile.AddHeader(title, level)
+        If ChmFile IsNot Nothing Then ChmFile.AddHeader(title, level)
+        If WordFile IsNot Nothing Then WordFile.AddHeader(title, level)
     End Sub
 
 #End Region
