@@ -22,7 +22,7 @@ Public Class DeviceChapterTests
         Dim i7960 As Integer = titles.IndexOf("Cisco 7960"), i7970 As Integer = titles.IndexOf("Cisco 7970")
         Assert.Equal(5, counters(i7960))
         Assert.Equal(2, counters(i7970))
-        Assert.Contains("<td>1001 / PT_Internal<br>1002 / PT_Internal</td>", tables(i7960))
+        Assert.Contains("<td>1001 / PT_Internal<br>1002 / PT_Internal<br>8001 / PT_Intercom</td>", tables(i7960))
         Assert.Contains("<td>SEP00112233440C</td>", tables(i7970))
         Assert.DoesNotContain("SEP001122334401", tables(i7970))
     End Sub

@@ -8,7 +8,7 @@ Public Class RoutePlanTests
                    Dim html As String = Ui.Generate(f, f.B_Generate_CUCM_Report)
                    Assert.Contains("<td>9.@</td><td>PT_PSTN</td><td>RL_PSTN</td><td>National calls</td><td>RF_National</td>", html)
                    Assert.Contains("<td>7002</td>", html)
-                   Assert.Contains("<td>1002</td><td>PT_Internal</td><td>Bob</td><td>Bob B</td><td>SEP001122334401<br>SEP001122334402</td>", html)
+                   Assert.Contains("<td>1002</td><td>PT_Internal</td><td>Bob</td><td>Bob B</td><td>SEP001122334401<br>SEP001122334402<br>UDP_Alice<br>UDP_Bob</td>", html)
                    Assert.Contains("<td>1010</td>", html)
                    Assert.DoesNotContain("<td>1011</td>", html)
                    Assert.Contains("needs a licence", html)
