@@ -103,6 +103,7 @@ Public Class CSimpleTable
         doc.closeTR()
     End Sub
     Public Sub AddRow(ByVal col1 As String, ByVal col2 As String)
+        doc.openTR_TD()
         doc.writeTD(col1, col1_width)
         doc.writeTD(col2, col2_width)
         doc.closeTR()

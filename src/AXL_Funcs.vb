@@ -188,26 +188,27 @@ Module AXL_Funcs
     End Sub
 
     Sub GetSqlcmdDoubleList(ByVal SQLcmd As String, ByVal param1 As String, ByVal param2 As String, ByVal separator As String, ByRef list As String, ByRef err As String, Optional ByVal values() As String = Nothing)
+        JoinRows(SQLcmd, param1, param2, separator, False, list, err, values)
+    End Sub
+
+    ''' <summary>
+    ''' Column param1 of every row, with separator and column param2 (none when param2 is Nothing,
+    ''' or when skipEmpty and its value is empty), the rows joined with "<br>".
+    ''' </summary>
+    Private Sub JoinRows(ByVal SQLcmd As String, ByVal param1 As String, ByVal param2 As String, ByVal separator As String, ByVal skipEmpty As Boolean, ByRef list As String, ByRef err As String, ByVal values() As String)
         Dim arr(,) As String = Nothing, h As Hashtable = Nothing
         list = ""
         GetSqlcmdArr(SQLcmd, arr, h, err, values)
         For r As Integer = 0 To arr.GetLength(0) - 1
             If r > 0 Then list &= "<br>"
             list &= S(arr(r, h(param1)))
-            If param2 IsNot Nothing Then list &= separator & S(arr(r, h(param2)))
+            If param2 IsNot Nothing AndAlso Not (skipEmpty AndAlso arr(r, h(param2)) = "") Then list &= separator & S(arr(r, h(param2)))
         Next
     End Sub
 
     '###################################################################################################################################################################################
     Sub GetSqlcmdDNandPartitionList(ByVal SQLcmd As String, ByVal param1 As String, ByVal param2 As String, ByVal separator As String, ByRef list As String, ByRef err As String, Optional ByVal values() As String = Nothing)
-        Dim arr(,) As String = Nothing, h As Hashtable = Nothing
-        list = ""
-        GetSqlcmdArr(SQLcmd, arr, h, err, values)
-        For r As Integer = 0 To arr.GetLength(0) - 1
-            If r > 0 Then list &= "<br>"
-            list &= S(arr(r, h(param1)))
-            If arr(r, h(param2)) <> "" Then list &= separator & S(arr(r, h(param2)))
-        Next
+        JoinRows(SQLcmd, param1, param2, separator, True, list, err, values)
     End Sub
 #End Region
 
@@ -804,6 +805,7 @@ Module AXL_Funcs
 			err = ex.Message
 		End Try
 		If Form1.Phones.Length = 0 Then t.NoRecords()
+		If Not License.Licensed AndAlso Form1.Phones.Length = CTable.UnlicensedRowsC Then t.AddRowSpan("Without a licence only the first " & CTable.UnlicensedRowsC & " phones are listed: the rest needs a licence.")
 		t.Close()
 		D_HTMLstr = t.html
 		models.Sort()

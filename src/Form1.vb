@@ -197,7 +197,7 @@ Public Class Form1
     End Sub
 
     Private Sub B_Generate_CUCM_Report_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Generate_CUCM_Report.Click
-        StartReport(False)
+        StartReport(Sub() GenerateReport(False))
     End Sub
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         CancelGenerate = True
@@ -207,7 +207,7 @@ Public Class Form1
     ''' Checks the settings, then writes the report (or, with test, the short test report) on a
     ''' worker thread.
     ''' </summary>
-    Private Sub StartReport(ByVal test As Boolean)
+    Private Sub StartReport(ByVal job As Threading.ThreadStart)
         GUItoConfigData()
         If Not IsIpAddressValid(ConfigData.data.AXLserver) Then
             LogMe("No valid server address on the Config tab: nothing was generated.")
@@ -221,24 +221,31 @@ Public Class Form1
         CsoapStats.DeleteCounters()
         LinkLabel_ViewReport.Enabled = False
         CancelGenerate = False
-        Dim t As New Threading.Thread(Sub() GenerateReport(test))
+        Dim t As New Threading.Thread(job)
         t.IsBackground = True
         t.Start()
     End Sub
 
+    ''' <summary>
+    ''' The start of every job on the worker thread: AXL_Init with the settings and the connection
+    ''' test, in the log; False when the job can't go on.
+    ''' </summary>
+    Private Function Connect(ByVal d As DataC, ByRef version As String) As Boolean
+        Dim err As String = "", msg As String = ""
+        Dim passed As Boolean
+        AXL_Init(d.AXLserver, d.AXLserverAdmin, d.AXLserverPwd)
+        TestCCMVersion(err, msg, version, passed)
+        LogMe(msg)
+        If Not passed Then LogMe("Nothing was generated.")
+        Return passed
+    End Function
+
     Private Sub GenerateReport(ByVal test As Boolean)
         Dim d As DataC = ConfigData.data
-        Dim err As String = "", msg As String = "", version As String = ""
-        Dim passed As Boolean
+        Dim version As String = ""
         Try
             CLogger.Info(ShowSystemInfo())
-            AXL_Init(d.AXLserver, d.AXLserverAdmin, d.AXLserverPwd)
-            TestCCMVersion(err, msg, version, passed)
-            LogMe(msg)
-            If Not passed Then
-                LogMe("The report was not generated.")
-                Exit Sub
-            End If
+            If Not Connect(d, version) Then Exit Sub
             CTable.licensed = License.Licensed
             SyncEnabled = True
             Dim css As String = Path.Combine(My.Application.Info.DirectoryPath, "styles", "" & d.CB_Report_CSS)
@@ -279,7 +286,7 @@ Public Class Form1
             End If
             HtmlFile.Save()
             If ChmFile IsNot Nothing Then
-                err = ChmFile.Compile()
+                Dim err As String = ChmFile.Compile()
                 LogMe(IIf(err = "", "CHM file: " & ChmFile.filename, "No CHM file: " & err))
             End If
             If WordFile IsNot Nothing Then
@@ -366,7 +373,7 @@ Public Class Form1
     End Sub
 
     Private Sub B_Generate_Test_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Generate_Test.Click
-        StartReport(True)
+        StartReport(Sub() GenerateReport(True))
     End Sub
     Private Sub T_IP_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_IP.LostFocus
         If Not IsIpAddressValid(T_IP.Text) Then
@@ -435,22 +442,7 @@ Public Class Form1
     ''' Checks the settings, then writes the phone inventory on a worker thread.
     ''' </summary>
     Private Sub B_Generate_Inventory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Generate_Inventory.Click
-        GUItoConfigData()
-        If Not IsIpAddressValid(ConfigData.data.AXLserver) Then
-            LogMe("No valid server address on the Config tab: nothing was generated.")
-            Exit Sub
-        End If
-        If ConfigData.data.T_outputPath = "" OrElse Not Directory.Exists(ConfigData.data.T_outputPath) Then
-            LogMe("The output folder '" & ConfigData.data.T_outputPath & "' does not exist: nothing was generated.")
-            Exit Sub
-        End If
-        LogClear()
-        CsoapStats.DeleteCounters()
-        LinkLabel_ViewReport.Enabled = False
-        CancelGenerate = False
-        Dim t As New Threading.Thread(AddressOf GenerateInventory)
-        t.IsBackground = True
-        t.Start()
+        StartReport(AddressOf GenerateInventory)
     End Sub
 
     ''' <summary>
@@ -459,16 +451,9 @@ Public Class Form1
     ''' </summary>
     Private Sub GenerateInventory()
         Dim d As DataC = ConfigData.data
-        Dim err As String = "", msg As String = "", version As String = ""
-        Dim passed As Boolean
+        Dim err As String = "", version As String = ""
         Try
-            AXL_Init(d.AXLserver, d.AXLserverAdmin, d.AXLserverPwd)
-            TestCCMVersion(err, msg, version, passed)
-            LogMe(msg)
-            If Not passed Then
-                LogMe("The inventory was not generated.")
-                Exit Sub
-            End If
+            If Not Connect(d, version) Then Exit Sub
             GetPhones(err, Phones, License.Licensed)
             Dim RISphoneInfos As New ArrayList
             If err = "" Then GetPhonesByNames(Phones.Select(Function(p) p.Name).ToArray(), RISphoneInfos, d.AXLserver, d.AXLserverAdmin, d.AXLserverPwd, err)
@@ -497,6 +482,8 @@ Public Class Form1
             CPhoneAllInfo.Sort_RegisteredFirst = d.CB_PI_RegisteredFirst
             CPhoneAllInfo.Sort_Value = IIf(d.CB_PI_Sort = 1, -1, 1)
             Array.Sort(Phones)
+            ChmFile = Nothing
+            WordFile = Nothing
             HtmlFile = New CHTMLfile(d.T_outputPath, "Phone Inventory", d.T_Comment, d.AXLserver, version, Path.Combine(My.Application.Info.DirectoryPath, "styles", "" & d.CB_Report_CSS), d.CB_Report_SIDETOC)
             Dim detail As String = "", summary As String = "", csv As String = Path.ChangeExtension(HtmlFile.filename, ".csv")
             err = ""
