@@ -258,6 +258,7 @@ Public Class Form1
             If d.CB_CreateWord Then WordFile = New CHTMLfile(tempPath, d.T_Report, d.T_Comment, d.AXLserver, version, css, False)
             If test Then
                 SetTotalSteps(1)
+                IncTotalSteps("System Information")
                 AddHeaderToDocuments("Test", 1)
                 RunChapter(GetType(AXL_CUPS_Funcs).GetMethod("L_CUPS_SysInfo_Test"), "System Information", New CobjSettings)
             Else
