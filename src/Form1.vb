@@ -240,6 +240,22 @@ Public Class Form1
         Return passed
     End Function
 
+    ''' <summary>
+    ''' The style sheet chosen on the Config tab, in the styles folder beside the program.
+    ''' </summary>
+    Private Shared Function CssFile(ByVal d As DataC) As String
+        Return Path.Combine(My.Application.Info.DirectoryPath, "styles", "" & d.CB_Report_CSS)
+    End Function
+
+    ''' <summary>
+    ''' The end of a job that wrote HtmlFile: the log names it and LinkLabel_ViewReport opens it.
+    ''' </summary>
+    Private Sub ReportWritten()
+        ReportFile = HtmlFile.filename
+        LogMe("Report written: " & ReportFile)
+        OnMainWindow(Sub() MainWindow.LinkLabel_ViewReport.Enabled = True)
+    End Sub
+
     Private Sub GenerateReport(ByVal test As Boolean)
         Dim d As DataC = ConfigData.data
         Dim version As String = ""
@@ -248,7 +264,7 @@ Public Class Form1
             If Not Connect(d, version) Then Exit Sub
             CTable.licensed = License.Licensed
             SyncEnabled = True
-            Dim css As String = Path.Combine(My.Application.Info.DirectoryPath, "styles", "" & d.CB_Report_CSS)
+            Dim css As String = CssFile(d)
             HtmlFile = New CHTMLfile(d.T_outputPath, d.T_Report, d.T_Comment, d.AXLserver, version, css, d.CB_Report_SIDETOC)
             Dim tempPath As String = Path.Combine(Path.GetTempPath(), Path.GetFileNameWithoutExtension(HtmlFile.filename))
             If d.CB_CreateCHM OrElse d.CB_CreateWord Then Directory.CreateDirectory(tempPath)
@@ -298,9 +314,7 @@ Public Class Form1
                 If ok Then LogMe("Word document: " & fnWord)
             End If
             If d.CB_DeleteTempFiles AndAlso Directory.Exists(tempPath) Then Directory.Delete(tempPath, True)
-            ReportFile = HtmlFile.filename
-            LogMe("Report written: " & ReportFile)
-            OnMainWindow(Sub() MainWindow.LinkLabel_ViewReport.Enabled = True)
+            ReportWritten()
         Catch ex As Exception
             CLogger.Exc("GenerateReport", ex)
             LogMe("The report failed: " & ex.Message)
@@ -485,7 +499,7 @@ Public Class Form1
             Array.Sort(Phones)
             ChmFile = Nothing
             WordFile = Nothing
-            HtmlFile = New CHTMLfile(d.T_outputPath, "Phone Inventory", d.T_Comment, d.AXLserver, version, Path.Combine(My.Application.Info.DirectoryPath, "styles", "" & d.CB_Report_CSS), d.CB_Report_SIDETOC)
+            HtmlFile = New CHTMLfile(d.T_outputPath, "Phone Inventory", d.T_Comment, d.AXLserver, version, CssFile(d), d.CB_Report_SIDETOC)
             Dim detail As String = "", summary As String = "", csv As String = Path.ChangeExtension(HtmlFile.filename, ".csv")
             err = ""
             ListPhonesDetail_HTML(err, detail, summary, csv)
@@ -494,10 +508,8 @@ Public Class Form1
             AddChapterToDocuments("Summary", 2, summary, True)
             AddChapterToDocuments("Phones", 2, detail, True)
             HtmlFile.Save()
-            ReportFile = HtmlFile.filename
             LogMe("CSV file: " & csv)
-            LogMe("Report written: " & ReportFile)
-            OnMainWindow(Sub() MainWindow.LinkLabel_ViewReport.Enabled = True)
+            ReportWritten()
         Catch ex As Exception
             CLogger.Exc("GenerateInventory", ex)
             LogMe("The inventory failed: " & ex.Message)
