@@ -95,8 +95,7 @@ Public Class FormReportContent
             DoNotProcessEvents = True
             m_in_afterselect = True
 
-            ' TreeNode.ToString yields "TreeNode: " followed by the text, not the text alone.
-            TextBox1.Text = e.Node.ToString
+            TextBox1.Text = e.Node.Text
             ComboBox1.Text = "value_of_collection"
 
         Catch ex As Exception
@@ -365,6 +364,7 @@ Public Class FormReportContent
                     ' The Tag holds four spaces per level of the piece; the third piece of an
                     ' entry gets 12 spaces.
                     TV_Content.SelectedNode.LastNode.Tag = str_offset
+                    TV_Content.SelectedNode = TV_Content.SelectedNode.LastNode ' the next piece goes below it
                     FoundOrInserted = True
                 End If
 

@@ -590,18 +590,24 @@ Namespace Cisco_AXL
         
         ''' <summary>
         ''' With DefaultValue(true) the serializer writes allowDeviceOverride only when it is False;
-        ''' True leaves the element out. The field starts as False, and reading a message without
-        ''' the element leaves the field as it was.
+        ''' True leaves the element out. The field starts as True, so a message without the element
+        ''' reads as True.
         ''' </summary>
         Private allowDeviceOverrideField As Boolean
         
         ''' <summary>
         ''' The same DefaultValue(true) rule as allowDeviceOverride applies: only False is written,
-        ''' and an absent element does not set the field to True.
+        ''' and an absent element reads as True.
         ''' </summary>
         Private provideOutsideDialtoneField As Boolean
         
         Private uuidField As String
+        
+        Public Sub New()
+            MyBase.New
+            Me.allowDeviceOverrideField = true
+            Me.provideOutsideDialtoneField = true
+        End Sub
         
         '''<remarks/>
         <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _

@@ -389,11 +389,10 @@ Namespace Cisco_AXL
         End Property
         
         ''' <summary>
-        ''' This Boolean has no Specified flag or default, so it is always written, false included.
-        ''' The element name is taken from the property name as spelled here, so changing its case
-        ''' changes what goes on the wire.
+        ''' This Boolean has no Specified flag or default, so it is always written, false included,
+        ''' as the schema's element multikey.
         ''' </summary>
-        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
+        <System.Xml.Serialization.XmlElementAttribute("multikey", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
         Public Property Multikey() As Boolean
             Get
                 Return Me.multikeyField

@@ -864,6 +864,8 @@ Namespace Cisco_AXL
         
         Public Sub New()
             MyBase.New
+            Me.allowDeviceOverrideField = true
+            Me.provideOutsideDialtoneField = true
         End Sub
         
         ''' <summary>
@@ -1126,9 +1128,9 @@ Namespace Cisco_AXL
         
         ''' <summary>
         ''' DefaultValue(True) makes the serializer leave this element out whenever the value is
-        ''' True, so the XML carries it only when it is False. The backing field starts as False, so
-        ''' a new instance sends False unless the property is set. On read, a missing element also
-        ''' leaves it at False.
+        ''' True, so the XML carries it only when it is False. The backing field starts as True, so
+        ''' a new instance sends nothing unless the property is set to False, and a missing element
+        ''' reads as True.
         ''' </summary>
         <System.ComponentModel.DefaultValueAttribute(true),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _
@@ -1143,7 +1145,7 @@ Namespace Cisco_AXL
         
         ''' <summary>
         ''' The same rule as allowDeviceOverride applies: True is omitted from the XML and False is
-        ''' written, and the field starts as False.
+        ''' written, and the field starts as True.
         ''' </summary>
         <System.ComponentModel.DefaultValueAttribute(true),  _
          System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>  _

@@ -246,8 +246,8 @@ Namespace RIS_OLD
     Public Delegate Sub SelectCmDeviceCompletedEventHandler(ByVal sender As Object, ByVal e As SelectCmDeviceCompletedEventArgs)
     
     ''' <summary>
-    ''' Completion data for the async SelectCmDevice call. The results array holds StateInfo at
-    ''' index 0 and the result at index 1.
+    ''' Completion data for the async SelectCmDevice call. The results array holds the result at
+    ''' index 0 and StateInfo at index 1.
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -267,16 +267,15 @@ Namespace RIS_OLD
                 ' Throws if the call failed or was cancelled, so reading Result after a failure
                 ' raises an exception instead of returning Nothing.
                 Me.RaiseExceptionIfNecessary
-                ' Index 1 must match the position where the async call stores its return value.
-                ' Index 0 is StateInfo.
-                Return CType(Me.results(1),SelectCmDeviceResult)
+                ' Index 0 is where the async call stores its return value. Index 1 is StateInfo.
+                Return CType(Me.results(0),SelectCmDeviceResult)
             End Get
         End Property
         
         Public ReadOnly Property StateInfo() As String
             Get
                 Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),String)
+                Return CType(Me.results(1),String)
             End Get
         End Property
     End Class
@@ -322,7 +321,7 @@ Namespace RIS_OLD
     Public Delegate Sub SelectCtiItemCompletedEventHandler(ByVal sender As Object, ByVal e As SelectCtiItemCompletedEventArgs)
     
     ''' <summary>
-    ''' Same layout as the SelectCmDevice args: StateInfo at index 0, result at index 1. Both
+    ''' Same layout as the SelectCmDevice args: result at index 0, StateInfo at index 1. Both
     ''' getters throw on failure or cancellation.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
@@ -341,14 +340,14 @@ Namespace RIS_OLD
         Public ReadOnly Property Result() As SelectCtiItemResult
             Get
                 Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(1),SelectCtiItemResult)
+                Return CType(Me.results(0),SelectCtiItemResult)
             End Get
         End Property
         
         Public ReadOnly Property StateInfo() As String
             Get
                 Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),String)
+                Return CType(Me.results(1),String)
             End Get
         End Property
     End Class

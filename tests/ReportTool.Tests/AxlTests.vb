@@ -56,6 +56,25 @@ Public Class AxlTests
     End Sub
 
     <Fact>
+    Public Sub ProxyTypesKeepTheSchemasDefaultsAndNames()
+        Dim translation As Cisco_AXL.XNPTranslationPattern = RoundTrip(New Cisco_AXL.XNPTranslationPattern)
+        Assert.True(translation.allowDeviceOverride And translation.provideOutsideDialtone)
+        Dim pattern As Cisco_AXL.XNPRoutePattern = RoundTrip(New Cisco_AXL.XNPRoutePattern)
+        Assert.True(pattern.allowDeviceOverride And pattern.provideOutsideDialtone)
+        Dim w As New StringWriter
+        Dim rule As New Cisco_AXL.XDynamicListRule
+        rule.Multikey = True
+        Call New Xml.Serialization.XmlSerializer(GetType(Cisco_AXL.XDynamicListRule)).Serialize(w, rule)
+        Assert.Contains("<multikey>true</multikey>", w.ToString)
+    End Sub
+
+    Private Function RoundTrip(Of T)(ByVal value As T) As T
+        Dim ser As New Xml.Serialization.XmlSerializer(GetType(T)), w As New StringWriter
+        ser.Serialize(w, value)
+        Return ser.Deserialize(New StringReader(w.ToString))
+    End Function
+
+    <Fact>
     Public Sub FormattersRules()
         Assert.Equal("Yes", YN("t"))
         Assert.Equal("No", YN("f"))

@@ -23,7 +23,7 @@ Public Class InventoryTests
                    Assert.Contains("""PVT10011006"",""CP-7937G"",""1"",""1.1(1)"",""apollo-1-1-1"",""SW-HQ-1"",""127.0.0.201"",""FastEthernet0/6"",""OK""", csv(6))
                    Assert.Contains("<td>SEP001122334405</td>", html)
                    Assert.Contains("<td>Dot11Radio0</td>", html)
-                   Assert.Contains(">Cisco 7960</td><td width=""160"">4</td>", html)
+                   Assert.Contains("<tr valign=""top""><td width=""90"">Cisco 7960</td><td width=""160"">4</td>", html)
                    Assert.Contains(">Unregistered</td><td width=""160"">1</td>", html)
                    Assert.Contains("SEP001122334404 (127.0.0.14): ", f.RTB_Logging.Text)
                End Sub)

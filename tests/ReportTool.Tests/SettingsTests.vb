@@ -48,6 +48,8 @@ Public Class SettingsTests
                    dialog.GetTree(back, n)
                    Assert.Equal(paths, back)
                    Assert.Equal(5, n)
+                   dialog.LoadTree({"Content;System;Server"})
+                   Assert.Equal("Content;System;Server", dialog.TV_Content.Nodes(0).Nodes(0).Nodes(0).FullPath)
                End Sub)
     End Sub
 
