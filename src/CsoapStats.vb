@@ -5,7 +5,7 @@ Public Class CsoapStats
     ''' Integer totals: a byte count past 2,147,483,647 no longer fits.
     ''' </summary>
     Public Shared Total_TxMsgs, Total_RxMsgs, Total_TxBytes, Total_RxBytes As Integer
-    Public Shared L_TxRxMsgs, L_RxRxBytes As Label
+    Public Shared L_TxRxMsgs, L_TxRxBytes As Label
     ''' <summary>
     ''' Runs once, before any shared member is first used.
     ''' </summary>
@@ -37,7 +37,7 @@ Public Class CsoapStats
         If L_TxRxMsgs Is Nothing OrElse Not L_TxRxMsgs.IsHandleCreated Then Exit Sub
         L_TxRxMsgs.BeginInvoke(New MethodInvoker(Sub()
                                                       L_TxRxMsgs.Text = Total_TxMsgs & " / " & Total_RxMsgs
-                                                      L_RxRxBytes.Text = Total_TxBytes & " / " & Total_RxBytes
+                                                      L_TxRxBytes.Text = Total_TxBytes & " / " & Total_RxBytes
                                                   End Sub))
     End Sub
 

@@ -32,7 +32,7 @@ Partial Class Form1
         Me.B_Generate_Test = New System.Windows.Forms.Button()
         Me.B_Generate_CUCM_Report = New System.Windows.Forms.Button()
         Me.B_Generate_Inventory = New System.Windows.Forms.Button()
-        Me.Button6 = New System.Windows.Forms.Button()
+        Me.B_Cancel = New System.Windows.Forms.Button()
         Me.GroupBox7 = New System.Windows.Forms.GroupBox()
         Me.L_Soap_Stats_TxRx = New System.Windows.Forms.Label()
         Me.SOAP_TxRxMsgs = New System.Windows.Forms.Label()
@@ -81,7 +81,7 @@ Partial Class Form1
         Me.L_WordVersion = New System.Windows.Forms.Label()
         Me.B_CfgSave = New System.Windows.Forms.Button()
         Me.B_CfgCancel = New System.Windows.Forms.Button()
-        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
+        Me.PB_Logo = New System.Windows.Forms.PictureBox()
         Me.LinkLabelReportTool = New System.Windows.Forms.LinkLabel()
         Me.L_Version = New System.Windows.Forms.Label()
         Me.LinkLabel_ReleaseNotes = New System.Windows.Forms.LinkLabel()
@@ -132,7 +132,7 @@ Partial Class Form1
         Me.Generate.Controls.Add(Me.GroupBox2)
         Me.Generate.Controls.Add(Me.GroupBox1)
         Me.Generate.Controls.Add(Me.GroupBox7)
-        Me.Generate.Controls.Add(Me.Button6)
+        Me.Generate.Controls.Add(Me.B_Cancel)
         Me.Generate.Controls.Add(Me.B_Generate_Inventory)
         Me.Generate.Controls.Add(Me.B_Generate_CUCM_Report)
         Me.Generate.Controls.Add(Me.B_Generate_Test)
@@ -167,7 +167,7 @@ Partial Class Form1
         Me.About.Controls.Add(Me.LinkLabel_ReleaseNotes)
         Me.About.Controls.Add(Me.L_Version)
         Me.About.Controls.Add(Me.LinkLabelReportTool)
-        Me.About.Controls.Add(Me.PictureBox1)
+        Me.About.Controls.Add(Me.PB_Logo)
         Me.About.Text = "About"
         Me.About.Location = New System.Drawing.Point(4, 22)
         Me.About.Size = New System.Drawing.Size(624, 507)
@@ -221,14 +221,14 @@ Partial Class Form1
         Me.B_Generate_Inventory.TabIndex = 3
         Me.B_Generate_Inventory.UseVisualStyleBackColor = True
         '
-        'Button6
+        'B_Cancel
         '
-        Me.Button6.Location = New System.Drawing.Point(170, 480)
-        Me.Button6.Size = New System.Drawing.Size(150, 28)
-        Me.Button6.Text = "Cancel"
-        Me.Button6.Name = "Button6"
-        Me.Button6.TabIndex = 4
-        Me.Button6.UseVisualStyleBackColor = True
+        Me.B_Cancel.Location = New System.Drawing.Point(170, 480)
+        Me.B_Cancel.Size = New System.Drawing.Size(150, 28)
+        Me.B_Cancel.Text = "Cancel"
+        Me.B_Cancel.Name = "B_Cancel"
+        Me.B_Cancel.TabIndex = 4
+        Me.B_Cancel.UseVisualStyleBackColor = True
         '
         'GroupBox7
         '
@@ -660,15 +660,15 @@ Partial Class Form1
         Me.B_CfgCancel.TabIndex = 5
         Me.B_CfgCancel.UseVisualStyleBackColor = True
         '
-        'PictureBox1
+        'PB_Logo
         '
-        Me.PictureBox1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PictureBox1.Image = Global.ReportTool.My.Resources.Resources.logo_116x34
-        Me.PictureBox1.Location = New System.Drawing.Point(12, 12)
-        Me.PictureBox1.Size = New System.Drawing.Size(116, 34)
-        Me.PictureBox1.TabStop = False
-        Me.PictureBox1.Name = "PictureBox1"
-        Me.PictureBox1.TabIndex = 0
+        Me.PB_Logo.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.PB_Logo.Image = Global.ReportTool.My.Resources.Resources.logo_116x34
+        Me.PB_Logo.Location = New System.Drawing.Point(12, 12)
+        Me.PB_Logo.Size = New System.Drawing.Size(116, 34)
+        Me.PB_Logo.TabStop = False
+        Me.PB_Logo.Name = "PB_Logo"
+        Me.PB_Logo.TabIndex = 0
         '
         'LinkLabelReportTool
         '
@@ -860,9 +860,9 @@ Partial Class Form1
     Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
     Friend WithEvents Label7 As System.Windows.Forms.Label
-    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents B_Cancel As System.Windows.Forms.Button
     Friend WithEvents Label15 As System.Windows.Forms.Label
-    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PB_Logo As System.Windows.Forms.PictureBox
     Friend WithEvents L_Comment As System.Windows.Forms.Label
     Friend WithEvents L_ReportFor As System.Windows.Forms.Label
     Friend WithEvents T_Comment As System.Windows.Forms.TextBox

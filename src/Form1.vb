@@ -199,7 +199,7 @@ Public Class Form1
     Private Sub B_Generate_CUCM_Report_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Generate_CUCM_Report.Click
         StartReport(Sub() GenerateReport(False))
     End Sub
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+    Private Sub B_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Cancel.Click
         CancelGenerate = True
     End Sub
 
@@ -365,7 +365,7 @@ Public Class Form1
             Process.Start(sURL)
         End If
     End Sub
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
+    Private Sub PB_Logo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PB_Logo.Click
         OpenBrowser(My.Settings.URL_ReportTool)
     End Sub
     Private Sub LinkLabelGetLicense_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelGetLicense.LinkClicked
@@ -422,7 +422,7 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MainWindow = Me
         CsoapStats.L_TxRxMsgs = SOAP_TxRxMsgs
-        CsoapStats.L_RxRxBytes = SOAP_TxRxBytes
+        CsoapStats.L_TxRxBytes = SOAP_TxRxBytes
         Chapters = (From l In File.ReadAllLines(Path.Combine(My.Application.Info.DirectoryPath, "ReportContent.txt")) Where l.Trim <> "" Select l.Split("|"c)).ToArray()
         Dim paths As New List(Of String)({"Content"})
         For Each c As String() In Chapters
