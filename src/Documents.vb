@@ -54,8 +54,7 @@ Public Class CLogger
         Try
             ' A relative name resolves against the current directory. File.Delete does not throw
             ' when the file is absent. Other failures go to GUI.ErrMsg and are not logged.
-            Dim logFile As String = "log.txt"
-            File.Delete(logFile)
+            File.Delete("log.txt")
         Catch ex As Exception
             GUI.ErrMsg("DeleteLogFile: " & ex.Message & " " & ex.StackTrace())
 
@@ -166,8 +165,7 @@ Public Class CTable
         ' width needs at least as many entries as rowVals, or the loop throws
         ' IndexOutOfRangeException.
         For i As Integer = 0 To rowVals.Length - 1
-            Dim val As String = rowVals(i)
-            doc.writeTH(val, width(i))
+            doc.writeTH(rowVals(i), width(i))
         Next
         doc.closeTR()
     End Sub

@@ -85,7 +85,6 @@ Public Class FormReportContent
 
     Private Sub TV_Content_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TV_Content.AfterSelect
         Dim m_in_afterselect As Boolean
-        Dim str As String
 
         If m_in_afterselect Then Exit Sub
         ' Keeps the selected node highlighted when focus leaves the tree.
@@ -119,14 +118,7 @@ Public Class FormReportContent
     ''' before its children.
     ''' </summary>
     Private Sub PrintRecursive(ByVal n As TreeNode, ByRef str As String, ByRef offset As Integer, ByRef Cfg_AL As ArrayList)
-        Dim tmp As String
-        Dim i As Integer
-
         Try
-            For i = 0 To offset
-                tmp += "    "
-            Next i
-
             Dim Key As String = n.Text
             Dim Value As String
             Dim NodeParent As String
@@ -203,14 +195,7 @@ Public Class FormReportContent
     ''' substituted. axl_code gains one copy per node with a non-empty Tag.
     ''' </summary>
     Private Sub PrintRecursiveCode(ByVal n As TreeNode, ByRef main_code As String, ByRef axl_code As String, ByRef offset As Integer, ByVal main_template As String, ByVal axl_template As String)
-        Dim tmp As String
-        Dim i As Integer
-
         Try
-
-            For i = 0 To offset
-                tmp += "    "
-            Next i
 
             Dim Key As String = n.Text
             Dim Value As String
@@ -305,10 +290,6 @@ Public Class FormReportContent
     ' Load Tree
     ' ------------------------------------------------------
     Public Sub LoadTree(ByRef TreeCfg As String())
-        Dim Item As New System.Windows.Forms.TreeNode
-        Dim ItemF As New System.Windows.Forms.TreeNode
-        Dim Sub1 As New System.Windows.Forms.TreeNode
-        Dim Sub2 As New System.Windows.Forms.TreeNode
         Dim subs As New System.Windows.Forms.TreeNode
         Dim sep As String = ";"
 
