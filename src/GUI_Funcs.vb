@@ -3,8 +3,8 @@ Imports ReportTool.RIS
 
 
 ''' <summary>
-''' Wrappers that route log and progress updates through the delegate methods of the default Form1
-''' instance.
+''' Wrappers that route log and progress updates through the Shared delegate methods of Form1,
+''' which reach the window that the UI thread shows.
 ''' </summary>
 Module GUI_Funcs
 
