@@ -858,7 +858,7 @@ Module AXL_Funcs
 #End Region 'trunk
 
 
-#Region " LISTS - DEVICE - SETTIGS "
+#Region " LISTS - DEVICE - SETTINGS "
 
 	Sub L_CUCM_DeviceDefaults(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
 		HTMLstr = ChapterTable("Device Defaults", "select m.name as model, p.name as protocol, f.loadinformation, d.name as devicepool, t.name as phonetemplate from defaults f left join typemodel m on m.enum = f.tkmodel left join typedeviceprotocol p on p.enum = f.tkdeviceprotocol left join devicepool d on d.pkid = f.fkdevicepool left join phonetemplate t on t.pkid = f.fkphonetemplate order by m.name, p.name",
@@ -1016,7 +1016,7 @@ Module AXL_Funcs
 	End Sub
 #End Region
 
-#Region "LISTS  - USER_MGT - USER GROUPS - ROLE"
+#Region "LISTS  - USER_MGT - CAPF PROFILES"
 	Sub L_CUCM_ApplicationUserCAPFProfile(ByRef err As String, ByRef HTMLstr As String, ByRef settings As CobjSettings)
 		HTMLstr = ChapterTable("Application User CAPF Profile", "select u.name, c.instanceid, o.name as operation, m.name as authmode from capfprofile c join applicationuser u on u.pkid = c.fkapplicationuser left join typecertificateoperation o on o.enum = c.tkcertificateoperation left join typeauthenticationmode m on m.enum = c.tkauthenticationmode order by u.name, c.instanceid",
 							   {"User ID", "Instance ID", "Certificate operation", "Authentication mode"}, {"S", "S", "NONE", "NONE"}, err)
